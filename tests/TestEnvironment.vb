@@ -1,5 +1,8 @@
 Imports System.IO
 
+' Windows Forms under mono is not thread-safe: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Paths the tests share: the repository root and the running database stand-in's connection.</summary>
 Friend Module TestEnvironment
 
