@@ -101,13 +101,14 @@ Public Class p_pantalla3
 
     ''' <summary>
     ''' Las áreas se acomodan una tras otra en el orden de Controls, de izquierda a derecha, y pasan a
-    ''' la fila siguiente cuando no caben; así el índice del banner (posicionBanner) elige su lugar.
+    ''' la fila siguiente cuando no caben; así el índice del banner (posicionBanner) elige su lugar. El logo
+    ''' (PictureBox1) queda fijo en su esquina, delante de las demás.
     ''' </summary>
     Protected Overrides Sub OnLayout(ByVal levent As LayoutEventArgs)
         MyBase.OnLayout(levent)
         Dim x, y, alto As Integer
         For Each area As Control In Me.Controls
-            If area.Visible OrElse Not Me.Visible Then
+            If area IsNot PictureBox1 AndAlso (area.Visible OrElse Not Me.Visible) Then
                 If x > 0 AndAlso x + area.Width > Me.ClientSize.Width Then
                     x = 0
                     y += alto
