@@ -6,6 +6,8 @@ cd "$(dirname "$0")"
 dotnet build FilaVirtual.slnx -v q -nologo || exit 1
 export PATH="$PWD/stubs/bin:$PATH" MONO_IOMAP=all
 export SPEECH_WAV_DIR="${SPEECH_WAV_DIR:-$(mktemp -d)}"
+# Saved user settings of one run must not reach the next.
+export XDG_DATA_HOME=$(mktemp -d) XDG_CONFIG_HOME=$(mktemp -d)
 db=$(mktemp -u /tmp/colavirtual-test-XXXXXX.db)
 mono stubs/sqlserver/bin/Debug/net48/SqlServerStandIn.exe 14333 "$db" database/colavirtual.sql &
 server=$!
