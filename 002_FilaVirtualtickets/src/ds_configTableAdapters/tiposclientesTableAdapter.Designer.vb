@@ -192,7 +192,7 @@ Namespace ds_configTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.FilaVirtual_tickets.My.MySettings.Default.colavirtualConnectionString
+            Me._connection.ConnectionString = My.MySettings.Default.colavirtualConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
