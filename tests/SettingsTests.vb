@@ -6,7 +6,7 @@ Public Class SettingsTests
         Dim settings = FilaVirtual_tickets.My.MySettings.Default
         Dim anterior As String = settings.conexion
         Try
-            settings.conexion = "Data Source=127.0.0.1,14334;Initial Catalog=colavirtual;User ID=sa;Password=sa"
+            settings.conexion = "Data Source=127.0.0.1,14334;Initial Catalog=colavirtual;User ID=sa"
             Dim adapter As New FilaVirtual_tickets.ds_ticketsTableAdapters.ticketsTableAdapter
             Assert.Equal(settings.conexion, adapter.Connection.ConnectionString)
         Finally

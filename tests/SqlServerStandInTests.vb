@@ -27,7 +27,7 @@ Public Class StandInServer
             Path.Combine(Folder, "colavirtual.db"), Path.Combine(root, "database", "colavirtual.sql"))) With {
             .UseShellExecute = False, .RedirectStandardOutput = True})
         Server.StandardOutput.ReadLine() ' "... listening on ..." once the schema is in place
-        ConnectionString = "Data Source=127.0.0.1," & port & ";Initial Catalog=colavirtual;User ID=sa;Password=sa"
+        ConnectionString = "Data Source=127.0.0.1," & port & ";Initial Catalog=colavirtual;User ID=sa"
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
