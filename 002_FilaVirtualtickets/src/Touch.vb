@@ -18,6 +18,8 @@ Public Class Touch
     Private ticketFecha As Date
 
     Private Sub Touch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Pantalla completa también sin gestor de ventanas, donde Maximized no ocupa toda la pantalla.
+        Me.Bounds = Screen.FromControl(Me).Bounds
         cargar_config()
     End Sub
 
@@ -73,7 +75,7 @@ Public Class Touch
     End Sub
 
     ''' <summary>Un botón con hijos abre su menú; uno con servicio saca un ticket.</summary>
-    Private Sub boton_Click(sender As Object, e As EventArgs)
+    Friend Sub boton_Click(sender As Object, e As EventArgs)
         Dim fila As ds_tickets.botonesRow = sender.Tag
         TimerMenu.Stop()
         TimerMenu.Start()
@@ -88,13 +90,19 @@ Public Class Touch
         End Try
     End Sub
 
-    Private Sub btnVolver_Click(sender As Object, e As EventArgs) Handles btnVolver.Click
+    Friend Sub btnVolver_Click(sender As Object, e As EventArgs) Handles btnVolver.Click
         Dim padre = BotonesTableAdapter.traerIdpadre(idpadreActual)
         crear_botones(If(padre Is Nothing, 0, CInt(padre)))
     End Sub
 
-    Private Sub TimerMenu_Tick(sender As Object, e As EventArgs) Handles TimerMenu.Tick
+    Friend Sub TimerMenu_Tick(sender As Object, e As EventArgs) Handles TimerMenu.Tick
         If idpadreActual <> 0 Then crear_botones(0)
+    End Sub
+
+    ''' <summary>Doble clic en un lugar libre de la pantalla abre configurar, con adminpassword si adminpedirpassword.</summary>
+    Friend Sub panelBotones_DoubleClick(sender As Object, e As EventArgs) Handles panelBotones.DoubleClick
+        If My.Settings.adminpedirpassword AndAlso InputBox("Contraseña", "Configurar") <> My.Settings.adminpassword Then Exit Sub
+        configurar.Show()
     End Sub
 
     Private Function modoTarjeta() As Boolean
@@ -168,7 +176,7 @@ Public Class Touch
 
 #Region "Tarjeta"
     ''' <summary>El lector de tarjetas teclea los dígitos y Enter.</summary>
-    Private Sub Touch_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Friend Sub Touch_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             datosTarjeta &= e.KeyChar
         ElseIf e.KeyChar = ChrW(Keys.Enter) Then
@@ -197,7 +205,7 @@ Public Class Touch
         TimerVaciarDatosTarjeta.Start()
     End Sub
 
-    Private Sub TimerVaciarDatosTarjeta_Tick(sender As Object, e As EventArgs) Handles TimerVaciarDatosTarjeta.Tick
+    Friend Sub TimerVaciarDatosTarjeta_Tick(sender As Object, e As EventArgs) Handles TimerVaciarDatosTarjeta.Tick
         TimerVaciarDatosTarjeta.Stop()
         tarjetaLeida = Nothing
         lblTarjeta.Text = My.Settings.tarjeta_mensaje
@@ -224,6 +232,7 @@ Public Class Touch
     Private Sub imprimir()
         ' Alto de la página: cada línea ocupa 1,7 veces su tamaño en puntos (centésimas de pulgada).
         Dim alto As Integer = 2 * My.Settings.imprimirMargenVertical + lineasTicket().Sum(Function(l) If(l.Item1 = String.Empty, 0, CInt(l.Item2 * 1.7)))
+        PrintDocument1.DocumentName = "Ticket " & ticketNro
         PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("Ticket", My.Settings.imprimirAnchoPagina, alto)
         PrintDocument1.Print()
     End Sub
@@ -235,13 +244,15 @@ Public Class Touch
             Case Formato.Center : alineacion.Alignment = StringAlignment.Center
             Case Formato.Right : alineacion.Alignment = StringAlignment.Far
         End Select
-        Dim x As Single = My.Settings.imprimirMargenHorizontal
-        Dim y As Single = My.Settings.imprimirMargenVertical
-        Dim ancho As Single = My.Settings.imprimirAnchoPagina - 2 * x
+        ' En puntos: Mono no dibuja el texto en la unidad Display (centésimas de pulgada) de la impresora.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim x As Single = My.Settings.imprimirMargenHorizontal * 0.72F
+        Dim y As Single = My.Settings.imprimirMargenVertical * 0.72F
+        Dim ancho As Single = My.Settings.imprimirAnchoPagina * 0.72F - 2 * x
         For Each linea In lineasTicket()
             If linea.Item1 = String.Empty Then Continue For
             Using fuente As New Font("Arial", linea.Item2, FontStyle.Bold)
-                Dim alto As Single = e.Graphics.MeasureString(linea.Item1, fuente, CInt(ancho), alineacion).Height
+                Dim alto As Single = fuente.GetHeight(e.Graphics)
                 e.Graphics.DrawString(linea.Item1, fuente, Brushes.Black, New RectangleF(x, y, ancho, alto), alineacion)
                 y += alto
             End Using
