@@ -157,6 +157,7 @@ Public Class Touch
     ''' <summary>formNumero pide el número; vuelve solo tras pedirnumero_tiempoParaVolver segundos.</summary>
     Friend Function pedirNumero() As String
         Using f As New formNumero
+            f.Titulo.Text = My.Settings.pedirnumero_titulo_texto
             f.Titulo.ForeColor = My.Settings.pedirnumero_titulo_color
             f.Titulo.Font = My.Settings.pedirnumero_titulo_font
             formNumeroAbierto = f
