@@ -103,7 +103,7 @@ Public Class TouchTests
         Assert.Equal({"A-1 CON False", "A-2 CON False"}, Tickets())
         Assert.Equal(2, impresos)
         Assert.True(Kiosco.mensajeTicketsPanel.Visible)
-        Assert.Contains("A-2", Kiosco.lblMensajeTickets.Text)
+        Assert.EndsWith("A-2", Kiosco.lblMensajeTickets.Text)
     End Sub
 
     <Fact>
