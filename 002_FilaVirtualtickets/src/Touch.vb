@@ -139,6 +139,7 @@ Public Class Touch
             lblMensajeTickets.Text = ticketServicio & vbCrLf & ticketNro
             mensajeTicketsPanel.Visible = True
             mensajeTicketsPanel.BringToFront()
+            TimerMensajeTickets.Stop()
             TimerMensajeTickets.Start()
         End If
 
