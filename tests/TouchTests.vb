@@ -14,7 +14,8 @@ Public Class TouchTests
 
     Public Sub New(server As StandInServer)
         Cs = server.ConnectionString
-        Ejecutar("DELETE FROM tickets; DELETE FROM botones; DELETE FROM servicios; DELETE FROM tarjetas;" &
+        Ejecutar("DELETE FROM tickets; DELETE FROM botones; DELETE FROM servicios; DELETE FROM tarjetas; DELETE FROM mensajes;" &
+                 "INSERT INTO mensajes (texto, color, estado, orden) VALUES (N'Bienvenidos', N'Yellow', 1, 2), (N'Oculto', N'Red', 0, 1), (N'Horario', N'White', 1, 1);" &
                  "INSERT INTO servicios (id, descripcion, ticket) VALUES (N'CAJ', N'Caja', 0), (N'CON', N'Consultas', 0);" &
                  "INSERT INTO tarjetas (idusuario, nombre, tarjeta2, rol) VALUES (N'12345', N'Ana Perez', N'', N'cliente');" &
                  "INSERT INTO botones (nombre, prefijo, texto, idpadre, habilitado, servicio, orden) VALUES " &
@@ -82,9 +83,10 @@ Public Class TouchTests
     End Sub
 
     <Fact>
-    Public Sub AlIniciarMuestraLosBotonesHabilitadosDelMenuRaizEnOrden()
+    Public Sub AlIniciarMuestraLosBotonesYLosMensajesHabilitadosEnOrden()
         Assert.Equal({"Caja", "Atencion"}, Textos())
         Assert.Equal(Settings.boton_ancho, Kiosco.panelBotones.Controls(0).Width)
+        Assert.Equal({"Horario", "Bienvenidos"}, Kiosco.mensaje.Elements.Select(Function(m) m.Text))
     End Sub
 
     <Fact>

@@ -25,6 +25,7 @@ Partial Public Class Touch
         Me.mensajeTicketsPanel = New System.Windows.Forms.Panel()
         Me.lblMensajeTickets = New System.Windows.Forms.Label()
         Me.lblTarjeta = New System.Windows.Forms.Label()
+        Me.mensaje = New MarqueControl.Controls.SuperMarquee()
         Me.TimerMenu = New System.Windows.Forms.Timer(Me.components)
         Me.TimerVaciarDatosTarjeta = New System.Windows.Forms.Timer(Me.components)
         Me.TimerPedirNumero = New System.Windows.Forms.Timer(Me.components)
@@ -36,6 +37,7 @@ Partial Public Class Touch
         Me.TicketsTableAdapter = New FilaVirtual_tickets.ds_ticketsTableAdapters.ticketsTableAdapter()
         Me.TarjetasTableAdapter = New FilaVirtual_tickets.ds_ticketsTableAdapters.tarjetasTableAdapter()
         Me.ServiciosTableAdapter = New FilaVirtual_tickets.ds_configTableAdapters.serviciosTableAdapter()
+        Me.MensajesTableAdapter = New FilaVirtual_tickets.ds_configTableAdapters.mensajesTableAdapter()
         Me.mensajeTicketsPanel.SuspendLayout()
         CType(Me.Ds_tickets, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Ds_config, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -89,6 +91,14 @@ Partial Public Class Touch
         Me.lblTarjeta.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblTarjeta.Visible = False
         '
+        'mensaje
+        '
+        Me.mensaje.BackColor = System.Drawing.Color.Black
+        Me.mensaje.Dock = System.Windows.Forms.DockStyle.Top
+        Me.mensaje.Name = "mensaje"
+        Me.mensaje.Size = New System.Drawing.Size(800, 50)
+        Me.mensaje.Visible = False
+        '
         'TimerMensajeTickets
         '
         Me.TimerMensajeTickets.Interval = 4000
@@ -119,6 +129,10 @@ Partial Public Class Touch
         '
         Me.ServiciosTableAdapter.ClearBeforeFill = True
         '
+        'MensajesTableAdapter
+        '
+        Me.MensajesTableAdapter.ClearBeforeFill = True
+        '
         'Touch
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -129,6 +143,7 @@ Partial Public Class Touch
         Me.Controls.Add(Me.mensajeTicketsPanel)
         Me.Controls.Add(Me.panelBotones)
         Me.Controls.Add(Me.lblTarjeta)
+        Me.Controls.Add(Me.mensaje)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.KeyPreview = True
         Me.Name = "Touch"
@@ -146,6 +161,7 @@ Partial Public Class Touch
     Friend WithEvents mensajeTicketsPanel As System.Windows.Forms.Panel
     Friend WithEvents lblMensajeTickets As System.Windows.Forms.Label
     Friend WithEvents lblTarjeta As System.Windows.Forms.Label
+    Friend WithEvents mensaje As MarqueControl.Controls.SuperMarquee
     Friend WithEvents TimerMenu As System.Windows.Forms.Timer
     Friend WithEvents TimerVaciarDatosTarjeta As System.Windows.Forms.Timer
     Friend WithEvents TimerPedirNumero As System.Windows.Forms.Timer
@@ -157,4 +173,5 @@ Partial Public Class Touch
     Friend WithEvents TicketsTableAdapter As FilaVirtual_tickets.ds_ticketsTableAdapters.ticketsTableAdapter
     Friend WithEvents TarjetasTableAdapter As FilaVirtual_tickets.ds_ticketsTableAdapters.tarjetasTableAdapter
     Friend WithEvents ServiciosTableAdapter As FilaVirtual_tickets.ds_configTableAdapters.serviciosTableAdapter
+    Friend WithEvents MensajesTableAdapter As FilaVirtual_tickets.ds_configTableAdapters.mensajesTableAdapter
 End Class

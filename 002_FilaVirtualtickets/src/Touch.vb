@@ -44,11 +44,27 @@ Public Class Touch
             lblMensajeTickets.Font = My.Settings.mensajeTicketsFuente
             lblTarjeta.Visible = modoTarjeta()
             lblTarjeta.Text = My.Settings.tarjeta_mensaje
+            cargar_mensajes()
             crear_botones(0)
             TimerMenu.Start()
         Catch ex As Exception
             log.WriteToLog(TimeOfDay & "Error en cargar_config:" & ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>Los mensajes habilitados de `mensajes`, en su orden, pasan por la barra superior.</summary>
+    Private Sub cargar_mensajes()
+        MensajesTableAdapter.Fill(Ds_config.mensajes)
+        mensaje.Elements.Clear()
+        For Each fila In Ds_config.mensajes.Where(Function(m) m("estado").Equals(True)).OrderBy(Function(m) Val(m("orden").ToString))
+            mensaje.Elements.Add(New MarqueControl.Entity.TextElement With {.Text = fila("texto").ToString,
+                .ForeColor = ColorTranslator.FromHtml(fila("color").ToString),
+                .Font = New Font(My.Settings.mensajes_font, My.Settings.mensajes_size, FontStyle.Bold, GraphicsUnit.Pixel)})
+        Next
+        mensaje.BackColor = Color.FromArgb(My.Settings.mensajes_color)
+        mensaje.Height = My.Settings.mensajes_size * 2
+        mensaje.Visible = mensaje.Elements.Count > 0
+        mensaje.StartMarquee()
     End Sub
 
     ''' <summary>Un botón por cada fila habilitada de `botones` con ese padre, en su orden.</summary>
