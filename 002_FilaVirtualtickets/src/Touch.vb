@@ -29,6 +29,10 @@ Public Class Touch
             If IO.File.Exists(My.Settings.touch_fondo) Then
                 Me.BackgroundImage = Image.FromFile(My.Settings.touch_fondo)
                 panelBotones.BackgroundImage = Image.FromFile(My.Settings.touch_fondo)
+            Else
+                ' El mismo fondo que configurar muestra cuando no hay archivo.
+                Me.BackgroundImage = My.Resources.Blue71
+                panelBotones.BackgroundImage = My.Resources.Blue71
             End If
             panelBotones.Padding = New Padding(My.Settings.margen_izq, My.Settings.margen_sup, My.Settings.margen_der, My.Settings.margen_inf)
             If My.Settings.ordenarBotones = 1 Then
