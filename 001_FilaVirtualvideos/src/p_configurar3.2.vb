@@ -196,8 +196,8 @@ Partial Public Class p_configurar3
         chkMostrarBanner.Checked = My.Settings.mostrarBanner
         carpetaImagenes.Text = My.Settings.carpetaBanners
         txtExtensionesBanner.Text = My.Settings.extensionesImagenes
-        p_pantalla3.TimerBanner.Interval = numBannerTimer.Value * 1000
         numBannerTimer.Value = My.Settings.timerBanner
+        p_pantalla3.TimerBanner.Interval = numBannerTimer.Value * 1000
     End Sub
 
     ''' <summary>

@@ -129,6 +129,31 @@ Partial Public Class p_configurar3
 
     End Sub
 
+    Private Sub ModoPantalla_CheckedChanged(sender As Object, e As EventArgs) Handles ModoPantallaTV.CheckedChanged, ModoPantallaVideo.CheckedChanged
+        Dim modo As String = If(ModoPantallaTV.Checked, "TV", "Video")
+        If My.Settings.ModoPantalla <> modo Then
+            My.Settings.ModoPantalla = modo
+            My.Settings.Save()
+            Play(If(ModoPantallaTV.Checked, tipoPantalla.TV, tipoPantalla.Video))
+        End If
+    End Sub
+
+    Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles PictureBox8.Click
+        p_pantalla3.cargarVideos(True)
+    End Sub
+
+    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
+        p_pantalla3.cargarVideos(False)
+    End Sub
+
+    Private Sub chkMostrarVideo_CheckedChanged(sender As Object, e As EventArgs) Handles chkMostrarVideo.CheckedChanged
+        If Me.Visible = True Then
+            p_pantalla3.playercontrol.Visible = chkMostrarVideo.Checked
+            My.Settings.mostrarVideo = chkMostrarVideo.Checked
+            My.Settings.Save()
+        End If
+    End Sub
+
     Private Sub list_pantallas_SelectedIndexChanged(sender As Object, e As EventArgs) Handles list_pantallas.SelectedIndexChanged
         Try
             Dim allScreens() As Screen = Screen.AllScreens
@@ -621,8 +646,182 @@ Partial Public Class p_configurar3
         End If
     End Sub
 
-    Private Sub Label19_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label19_DoubleClick(sender As Object, e As EventArgs) Handles Label19.DoubleClick
         CambiarPantalla()
+
+    End Sub
+
+    ''' <summary>
+    ''' Cycles the window through Screen.AllScreens in array order and keeps its offset from the
+    ''' current screen's top-left. Example: at (100,50) on a screen at X=0, moving to a screen at
+    ''' X=1920 gives (2020,50).
+    ''' </summary>
+    Private Sub MoveToNextMonitor()
+        Try
+            Dim screens As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
+            Dim currentScreen As System.Windows.Forms.Screen = System.Windows.Forms.Screen.FromControl(Me)
+            Dim nextIndex As Integer = Array.IndexOf(screens, currentScreen) + 1
+            ' After the last screen it wraps to index 0, so with one monitor the window stays on
+            ' the same screen.
+            If nextIndex = screens.Length Then nextIndex = 0
+            ' Position on next screen
+            Dim offset As New System.Drawing.Point
+            offset.X = Me.Location.X - currentScreen.Bounds.X
+            offset.Y = Me.Location.Y - currentScreen.Bounds.Y
+            Dim nextScreen As System.Windows.Forms.Screen = screens(nextIndex)
+            Dim newPoint As New System.Drawing.Point
+            newPoint.X = nextScreen.Bounds.X + offset.X
+            newPoint.Y = nextScreen.Bounds.Y + offset.Y
+            ' Contains tests only the top-left corner. A corner past the right or bottom edge is
+            ' pulled back by the window's width or height so the window ends flush with that edge.
+            If Not nextScreen.Bounds.Contains(newPoint) Then
+                ' Reset to origin
+                If nextScreen.Bounds.Right < newPoint.X Then
+                    newPoint.X = nextScreen.Bounds.Right - Me.Width
+                ElseIf newPoint.X < nextScreen.Bounds.Left Then
+                    newPoint.X = nextScreen.Bounds.Left
+                End If
+                If newPoint.Y < nextScreen.Bounds.Top Then
+                    newPoint.Y = nextScreen.Bounds.Top
+                ElseIf nextScreen.Bounds.Bottom < newPoint.Y Then
+                    newPoint.Y = nextScreen.Bounds.Bottom - Me.Height
+                End If
+            End If
+            ' The window is shrunk to the target screen's size so that none of it can hang off a
+            ' smaller monitor.
+            If Me.Width > nextScreen.Bounds.Width Then Me.Width = nextScreen.Bounds.Width
+            If Me.Height > nextScreen.Bounds.Height Then Me.Height = nextScreen.Bounds.Height
+            Me.Location = newPoint
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            log.WriteToLog("Error:(MoveToNextMonitor)")
+            log.WriteToLog(ex)
+        End Try
+
+
+    End Sub
+    ''' <summary>
+    ''' vMonitor is an index into Screen.AllScreens. A value equal to the screen count wraps to 0.
+    ''' </summary>
+    Private Sub MoveToMonitor(ByVal vMonitor As Integer)
+
+        Try
+            Dim screens As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
+            Dim currentScreen As System.Windows.Forms.Screen = System.Windows.Forms.Screen.FromControl(Me)
+            Dim nextIndex As Integer = Array.IndexOf(screens, currentScreen)
+            nextIndex = vMonitor
+            If nextIndex = screens.Length Then nextIndex = 0
+            ' Position on next screen
+            Dim offset As New System.Drawing.Point
+            offset.X = Me.Location.X - currentScreen.Bounds.X
+            offset.Y = Me.Location.Y - currentScreen.Bounds.Y
+            Dim nextScreen As System.Windows.Forms.Screen = screens(nextIndex)
+            Dim newPoint As New System.Drawing.Point
+            newPoint.X = nextScreen.Bounds.X + offset.X
+            newPoint.Y = nextScreen.Bounds.Y + offset.Y
+            If Not nextScreen.Bounds.Contains(newPoint) Then
+                ' Reset to origin
+                If nextScreen.Bounds.Right < newPoint.X Then
+                    newPoint.X = nextScreen.Bounds.Right - Me.Width
+                ElseIf newPoint.X < nextScreen.Bounds.Left Then
+                    newPoint.X = nextScreen.Bounds.Left
+                End If
+                If newPoint.Y < nextScreen.Bounds.Top Then
+                    newPoint.Y = nextScreen.Bounds.Top
+                ElseIf nextScreen.Bounds.Bottom < newPoint.Y Then
+                    newPoint.Y = nextScreen.Bounds.Bottom - Me.Height
+                End If
+            End If
+            If Me.Width > nextScreen.Bounds.Width Then Me.Width = nextScreen.Bounds.Width
+            If Me.Height > nextScreen.Bounds.Height Then Me.Height = nextScreen.Bounds.Height
+
+            ' The chosen index is saved as monitorInicial before the window is moved.
+            My.Settings.monitorInicial = nextIndex
+            My.Settings.Save()
+
+            Me.Location = newPoint
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            log.WriteToLog("Error:(MoveToMonitor)")
+            log.WriteToLog(ex)
+        End Try
+
+    End Sub
+
+
+    Private Sub imagen1Boton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imagen1Boton.Click
+        Try
+            If IO.Directory.Exists(Application.StartupPath) Then
+                OpenFileDialog1.InitialDirectory = Application.StartupPath
+            End If
+
+            OpenFileDialog1.ShowDialog()
+            ' The dialog result is not read; a non-empty FileName is taken as the choice. On first
+            ' use, a cancelled dialog leaves it empty and nothing changes.
+            If OpenFileDialog1.FileName <> String.Empty Then
+                Me.imagen1Image.Text = OpenFileDialog1.FileName
+                p_pantalla3.PictureBox1.ImageLocation = OpenFileDialog1.FileName
+
+
+
+                My.Settings.imagen1Image = Me.imagen1Image.Text
+                My.Settings.Save()
+            End If
+
+
+        Catch ex As Exception
+            log.WriteToLog("Error:" + ex.Message)
+        End Try
+    End Sub
+
+    Private Sub imagen1Visible_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMostrarLogo.CheckedChanged
+        Try
+            p_pantalla3.PictureBox1.Visible = Me.chkMostrarLogo.Checked
+            My.Settings.imagen1Visible = Me.chkMostrarLogo.Checked
+            My.Settings.Save()
+        Catch ex As Exception
+            log.WriteToLog("Error:(boton1_visible)")
+            log.WriteToLog(ex)
+        End Try
+    End Sub
+
+    Private Sub imagen1size_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imagen1size.ValueChanged
+        Try
+            ' The same percentage applies to both width and height, so the image area keeps the
+            ' display's aspect ratio. Example: 1920x1080 at 20 gives 384x216.
+            p_pantalla3.PictureBox1.Size = New System.Drawing.Size(p_pantalla3.Width * (Me.imagen1size.Value) / 100, p_pantalla3.Height * Me.imagen1size.Value / 100)
+            Me.imagen1EtiWidth.Text = "Tamaño:" + Me.imagen1size.Value.ToString()
+
+            ' Stored as the computed pixel size, not as the percentage.
+            My.Settings.imagen1Size = p_pantalla3.PictureBox1.Size
+            My.Settings.imagen1scroll = Me.imagen1size.Value
+            My.Settings.Save()
+
+        Catch ex As Exception
+            log.WriteToLog("Error:(botoin1widht_scroll)")
+            log.WriteToLog(ex)
+        End Try
+    End Sub
+
+
+    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles botAbrirLogs.ButtonClick
+
+        ' The logs folder is a subfolder of the user's roaming AppData named by the logs setting.
+        ' It is created if missing so that Explorer always has a folder to open.
+        Dim pathLog As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\" + My.Settings.logs + "\"
+
+        If Not System.IO.Directory.Exists(pathLog) Then
+            System.IO.Directory.CreateDirectory(pathLog)
+        End If
+
+        System.Diagnostics.Process.Start("explorer.exe", pathLog)
+
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+
+        System.Diagnostics.Process.Start("charmap.exe")
 
     End Sub
 End Class

@@ -15,7 +15,7 @@ Partial Public Class p_configurar3
     ''' <summary>
     ''' Shared, so every instance of the form writes to the same log.
     ''' </summary>
-    Private Shared log As ApplicationLogFile
+    Private Shared log As New ApplicationLogFile(ApplicationLogFile.DateEncodingType.YYYYMMDD, True, DateFormat.GeneralDate)
 
     Private Sub cboInputType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboInputType.SelectedIndexChanged
 
@@ -62,6 +62,86 @@ Partial Public Class p_configurar3
                 p_configurar3.log.WriteToLog(ex)
             End Try
         End If
+    End Sub
+
+    Private Sub TvCanal_ValueChanged(sender As Object, e As EventArgs) Handles TvCanal.ValueChanged
+        If FlagConfigCargada And ModoPantallaTV.Checked = True Then
+            Try
+                My.Settings.TvCanal = TvCanal.Value
+                My.Settings.Save()
+                p_pantalla3.capture.Tuner.Channel = TvCanal.Value
+            Catch ex As Exception
+                p_configurar3.log.WriteToLog("Error:(TvCanal_ValueChanged)")
+                p_configurar3.log.WriteToLog(ex)
+            End Try
+        End If
+    End Sub
+
+    Private Sub cboFrameRates_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboFrameRates.SelectedIndexChanged
+        If FlagConfigCargada And ModoPantallaTV.Checked = True Then
+            Try
+                p_pantalla3.capture.dxUtils.VideoStandard = [Enum].Parse(GetType(DShowNET.AnalogVideoStandard), cboFrameRates.Text)
+            Catch ex As Exception
+                p_configurar3.log.WriteToLog("Error:(cboFrameRates_SelectedIndexChanged)")
+                p_configurar3.log.WriteToLog(ex)
+            End Try
+        End If
+    End Sub
+
+    Private Sub cboVideoDevices_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboVideoDevices.SelectedIndexChanged
+        If FlagConfigCargada And ModoPantallaTV.Checked = True Then
+            Try
+                xfilter = p_pantalla3.filters.VideoInputDevices(cboVideoDevices.SelectedIndex)
+                If p_pantalla3.capture Is Nothing OrElse p_pantalla3.capture.VideoDevice.Name <> xfilter.Name Then
+                    p_pantalla3.cargarTV(False)
+                    p_pantalla3.capture = New DirectX.Capture.Capture(xfilter, Nothing, True)
+                    p_pantalla3.capture.PreviewWindow = p_pantalla3.panelTV
+                End If
+            Catch ex As Exception
+                p_configurar3.log.WriteToLog("Error:(cboVideoDevices_SelectedIndexChanged)")
+                p_configurar3.log.WriteToLog(ex)
+            End Try
+        End If
+    End Sub
+
+    Private Sub cboVideoSources_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboVideoSources.SelectedIndexChanged
+        If FlagConfigCargada And ModoPantallaTV.Checked = True Then
+            Try
+                xsource = p_pantalla3.capture.VideoSources(cboVideoSources.SelectedIndex)
+                p_pantalla3.capture.VideoSource = xsource
+            Catch ex As Exception
+                p_configurar3.log.WriteToLog("Error:(cboVideoSources_SelectedIndexChanged)")
+                p_configurar3.log.WriteToLog(ex)
+            End Try
+        End If
+    End Sub
+
+    Private Sub btnTVDetectar_Click(sender As Object, e As EventArgs) Handles btnTVDetectar.Click
+        detectar()
+    End Sub
+
+    Private Sub btnTVprevisualizar_Click(sender As Object, e As EventArgs) Handles btnTVprevisualizar.Click
+        IniciarTVpreview()
+    End Sub
+
+    Private Sub btnTVplay_Click(sender As Object, e As EventArgs) Handles btnTVplay.Click
+        p_pantalla3.cargarTV(True)
+    End Sub
+
+    Private Sub btnTVStop_Click(sender As Object, e As EventArgs) Handles btnTVStop.Click
+        p_pantalla3.cargarTV(False)
+    End Sub
+
+    ''' <summary>
+    ''' Loads the region's defaults (Label33): country code, NTSC M and the NTSC frame size.
+    ''' </summary>
+    Private Sub btnTVConfigPredet_Click(sender As Object, e As EventArgs) Handles btnTVConfigPredet.Click
+        My.Settings.TvCountryCode = DefaultCountryCode
+        My.Settings.TvFrameSize = New Size(720, 480)
+        My.Settings.Save()
+        NumericUpDown2.Value = DefaultCountryCode
+        cboFrameRates.SelectedItem = "NTSC_M"
+        cboFrameSizes.SelectedItem = "NTSC 720x480"
     End Sub
 
     Private Sub NumericUpDown2_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown2.ValueChanged
@@ -263,4 +343,56 @@ Partial Public Class p_configurar3
     End Sub
 
 
+
+    ''' <summary>
+    ''' Needs at least one video input device, otherwise it only shows a message.
+    ''' </summary>
+    Protected Sub IniciarTVpreview()
+        If filters.VideoInputDevices.Count > 0 Then
+            detectar()
+            p_pantalla3.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(0), Nothing, True)
+            p_pantalla3.capture.Tuner.CountryCode = DefaultCountryCode
+            p_pantalla3.capture.Tuner.TuningSpace = 1
+            p_pantalla3.capture.Tuner.SetFrequency(LastTvFrequency)
+            p_pantalla3.capture.Tuner.Channel = TvCanal.Value
+            p_pantalla3.capture.FrameSize = My.Settings.TvFrameSize
+            p_pantalla3.capture.dxUtils.VideoStandard = DShowNET.AnalogVideoStandard.NTSC_M
+            ' The preview window is attached last, after the tuner, frame size and video standard
+            ' are set.
+            p_pantalla3.capture.PreviewWindow = p_pantalla3.panelTV
+        Else
+            MsgBox("No se encuentra un dispositivo de captura de TV", MsgBoxStyle.Exclamation, "Error al detectar TV")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the device and source lists. Device names come from p_pantalla3.filters. The source
+    ''' list reads p_pantalla3.capture, so any exception there is only logged and leaves the source
+    ''' list empty.
+    ''' </summary>
+    Protected Friend Sub detectar()
+        Try
+            If p_pantalla3.capture IsNot Nothing Then
+                Dim dispositivoActual As Filter = p_pantalla3.capture.VideoDevice
+            End If
+            cboVideoDevices.Items.Clear()
+            Dim fuente As Source
+            Dim dispositivo As Filter
+            For i = 0 To p_pantalla3.filters.VideoInputDevices.Count - 1
+                dispositivo = p_pantalla3.filters.VideoInputDevices(i)
+                cboVideoDevices.Items.Add(dispositivo.Name)
+            Next i
+
+            cboVideoSources.Items.Clear()
+            p_pantalla3.capture.VideoSources = Nothing
+            Dim fuenteActual As Source = p_pantalla3.capture.VideoSource
+            For j = 0 To p_pantalla3.capture.VideoSources.Count - 1
+                fuente = p_pantalla3.capture.VideoSources(j)
+                cboVideoSources.Items.Add(fuente.Name)
+            Next j
+        Catch ex As Exception
+            log.WriteToLog("Error:(detectar)")
+            log.WriteToLog(ex)
+        End Try
+    End Sub
 End Class

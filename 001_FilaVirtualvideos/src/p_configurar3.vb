@@ -55,7 +55,7 @@ Partial Public Class p_configurar3
     ''' Dim at class level declares Private fields. The synthesizer holds audio resources and is
     ''' IDisposable, so it should be disposed with the form.
     ''' </summary>
-    Dim p_objSynth As SpeechSynthesizer
+    Dim p_objSynth As New System.Speech.Synthesis.SpeechSynthesizer
     Dim mensaje1 As TextElement
     ''' <summary>
     ''' A DialogResult field starts as None (0) until a dialog result is stored in it.
@@ -77,24 +77,15 @@ Partial Public Class p_configurar3
     Dim CaptureResult As Integer
 
 
-    ''' <summary>
-    ''' This stays Nothing until assigned, so device lists cannot be read from it before then.
-    ''' </summary>
-    Dim filters As DirectX.Capture.Filters
+    Private filters As New DirectX.Capture.Filters
 
-    ''' <summary>
-    ''' This starts at 0, so it holds no valid frequency until one is stored.
-    ''' </summary>
-    Dim LastTvFrequency As Integer
+    Private LastTvFrequency As Integer = 84000000
 
 
 
     ' TV setup
-    Dim DefaultCountryCode As Integer
-    ''' <summary>
-    ''' This and the country code above start at 0 until the TV setup stores real values.
-    ''' </summary>
-    Dim DefaultTuningSpace As Integer
+    Private DefaultCountryCode As Integer = 591 ' Analog Cable
+    Private DefaultTuningSpace As Integer = 1   ' Analog TV
 
     ''' <summary>
     ''' This is the classic Windows Forms MenuItem type, not a ToolStripMenuItem, so it cannot be
@@ -108,6 +99,23 @@ Partial Public Class p_configurar3
     ''' </summary>
     Dim xsource As Source
     Dim xfilter As Filter
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' Runs in Finally so the base form is disposed even if disposing the components
+            ' throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
 
 
 End Class
