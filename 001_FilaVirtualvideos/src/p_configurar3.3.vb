@@ -131,7 +131,7 @@ Partial Public Class p_configurar3
 
     Private Sub ModoPantalla_CheckedChanged(sender As Object, e As EventArgs) Handles ModoPantallaTV.CheckedChanged, ModoPantallaVideo.CheckedChanged
         Dim modo As String = If(ModoPantallaTV.Checked, "TV", "Video")
-        If My.Settings.ModoPantalla <> modo Then
+        If FlagConfigCargada And My.Settings.ModoPantalla <> modo Then
             My.Settings.ModoPantalla = modo
             My.Settings.Save()
             Play(If(ModoPantallaTV.Checked, tipoPantalla.TV, tipoPantalla.Video))
@@ -809,7 +809,7 @@ Partial Public Class p_configurar3
 
         ' The logs folder is a subfolder of the user's roaming AppData named by the logs setting.
         ' It is created if missing so that Explorer always has a folder to open.
-        Dim pathLog As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\" + My.Settings.logs + "\"
+        Dim pathLog As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), My.Settings.logs)
 
         If Not System.IO.Directory.Exists(pathLog) Then
             System.IO.Directory.CreateDirectory(pathLog)
