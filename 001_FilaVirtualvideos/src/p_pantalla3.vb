@@ -176,8 +176,13 @@ Public Class p_pantalla3
     End Sub
 
     Private Sub dep_onchange(ByVal sender As Object, ByVal e As SqlNotificationEventArgs)
+        ' Como en p_pantalla2: el aviso llega en otro hilo y sirve una sola vez; cargarTickets se suscribe de nuevo.
         RemoveHandler CType(sender, SqlDependency).OnChange, AddressOf dep_onchange
-        Me.BeginInvoke(New MethodInvoker(Sub() cargarTickets(True)))
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New MethodInvoker(Sub() cargarTickets(True)))
+        Else
+            cargarTickets(True)
+        End If
     End Sub
 
     Private Sub leerTicket(ByVal ticket As String, ByVal puesto As String, ByVal servicio As String)
