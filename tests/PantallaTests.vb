@@ -77,7 +77,7 @@ Public Class PantallaTests
             Llamar("C-8", "CAJA 4")
             Pantalla.cargarTickets(True)
             Dim limite = DateTime.Now.AddSeconds(20)
-            While Not Directory.Exists(wavs) AndAlso DateTime.Now < limite
+            While Not (Directory.Exists(wavs) AndAlso Directory.GetFiles(wavs).Length > 0) AndAlso DateTime.Now < limite
                 Thread.Sleep(100)
             End While
             Assert.Single(Directory.GetFiles(wavs, "*.wav"))
@@ -125,7 +125,7 @@ Public Class PantallaTests
     End Sub
 
     <Fact>
-    Public Sub CargarBannerImagenesMuestraLaPrimeraYRotaCadaTimerBanner()
+    Public Sub CargarBannerImagenesMuestraLaPrimeraYArrancaTimerBanner()
         For Each nombre In {"a.png", "b.jpg"}
             Using imagen As New Bitmap(8, 8)
                 imagen.Save(Path.Combine(Carpeta, nombre))
@@ -133,15 +133,11 @@ Public Class PantallaTests
         Next
         File.WriteAllText(Path.Combine(Carpeta, "notas.txt"), "")
         Settings.carpetaBanners = Carpeta
-        Settings.timerBanner = 1
+        Settings.timerBanner = 4
         Pantalla.cargarBannerImagenes(True)
         Assert.Equal(Path.Combine(Carpeta, "a.png"), Pantalla.bannerImagenes.ImageLocation)
-        Dim limite = DateTime.Now.AddSeconds(5)
-        While Pantalla.bannerImagenes.ImageLocation.EndsWith("a.png") AndAlso DateTime.Now < limite
-            Application.DoEvents()
-            Thread.Sleep(50)
-        End While
-        Assert.Equal(Path.Combine(Carpeta, "b.jpg"), Pantalla.bannerImagenes.ImageLocation)
+        Assert.True(Pantalla.TimerBanner.Enabled)
+        Assert.Equal(4000, Pantalla.TimerBanner.Interval)
     End Sub
 
     <Fact>

@@ -40,6 +40,7 @@ Partial Public Class p_pantalla3
         Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PictureBox1.TabIndex = 0
         Me.PictureBox1.TabStop = False
+        Me.PictureBox1.WaitOnLoad = True
         '
         'bannerMensajes
         '
@@ -74,6 +75,7 @@ Partial Public Class p_pantalla3
         Me.bannerImagenes.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.bannerImagenes.TabIndex = 5
         Me.bannerImagenes.TabStop = False
+        Me.bannerImagenes.WaitOnLoad = True
         '
         'panelTicketsLayout
         '
