@@ -360,7 +360,9 @@ Public Class p_pantalla3
     ''' F1 abre la configuración y F12 la lista de los últimos tickets atendidos (p_pantalla2).
     ''' </summary>
     Private Sub p_pantalla3_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyCode = Keys.F12 Then
+        If e.KeyCode = Keys.F1 Then
+            My.Forms.p_configurar3.Show()
+        ElseIf e.KeyCode = Keys.F12 Then
             My.Forms.p_pantalla2.Show()
         End If
     End Sub
