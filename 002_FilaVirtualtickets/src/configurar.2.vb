@@ -4,15 +4,15 @@ Option Explicit On
 Partial Public Class configurar
     Inherits System.Windows.Forms.Form
 
-  Private Shared log As ApplicationLogFile
+  Private Shared log As New ApplicationLogFile(ApplicationLogFile.DateEncodingType.YYYYMMDD, True, DateFormat.GeneralDate)
 
-  Private Sub configurar_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+  Private Sub configurar_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     ' Saves every setting, including the ConnectionString copied from conexion on load.
     My.Settings.Save()
   End Sub
 
 
-  Private Sub configurar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub configurar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Try
       ' Runs before testConexion and cargar_config, so anything that reads ConnectionString during
       ' either of them already sees the value saved in conexion.

@@ -309,7 +309,7 @@ Partial Public Class configurar
         My.Settings.Save()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrioridadHabilitar.CheckedChanged
         My.Settings.habilitar_prioridad = chkPrioridadHabilitar.Checked
         My.Settings.Save()
     End Sub

@@ -1,7 +1,7 @@
 Partial Public Class configurar
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
         Try
             ' The dialog opens on the current ticket message font. The setting changes only when
@@ -23,14 +23,14 @@ Partial Public Class configurar
         End Try
 
     End Sub
-    Private Sub CheckBox3_CheckedChanged_1(sender As System.Object, e As System.EventArgs)
+    Private Sub CheckBox3_CheckedChanged_1(sender As System.Object, e As System.EventArgs) Handles CheckBox3.CheckedChanged
 
         My.Settings.mensajeTicketsMostrarEmergente = CheckBox3.Checked
         My.Settings.Save()
 
     End Sub
 
-    Private Sub TrackBar4_Scroll_1(sender As System.Object, e As System.EventArgs)
+    Private Sub TrackBar4_Scroll_1(sender As System.Object, e As System.EventArgs) Handles mensajesTicketsPosicionX.Scroll
 
         My.Settings.mensajeTicketsPosicionX = mensajesTicketsPosicionX.Value
         My.Settings.Save()
@@ -40,7 +40,7 @@ Partial Public Class configurar
 
     End Sub
 
-    Private Sub TrackBar3_Scroll_1(sender As System.Object, e As System.EventArgs)
+    Private Sub TrackBar3_Scroll_1(sender As System.Object, e As System.EventArgs) Handles mensajesTicketsPosicionY.Scroll
 
         My.Settings.mensajeTicketsPosicionY = mensajesTicketsPosicionY.Value
         My.Settings.Save()
@@ -86,7 +86,7 @@ Partial Public Class configurar
 
     Private Sub configAutenticarRol_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles configAutenticarRol.CheckedChanged
         If flagCargado Then
-            daqueries.UpdateValorConfig(configAutenticarRol.Checked, "OPERADOR", "SOLICITAR_ROLES")
+            daqueries.UpdateValorConfig(configAutenticarRol.Checked, "OPERADOR", "SOLICITAR_ROL")
         End If
     End Sub
 

@@ -164,8 +164,8 @@ Partial Public Class configurar
     ''' The methods of a QueriesTableAdapter are not tied to any DataTable. Rows they change in the
     ''' database do not appear in Ds_config until the affected table is filled again.
     ''' </summary>
-    Dim daqueries As ds_configTableAdapters.QueriesTableAdapter
-    Dim mensaje1 As MarqueControl.Entity.TextElement
+    Dim daqueries As New ds_configTableAdapters.QueriesTableAdapter
+    Dim mensaje1 As New MarqueControl.Entity.TextElement
     ''' <summary>
     ''' res defaults to DialogResult.None. It keeps the result of an earlier dialog until the next
     ''' result is stored in it.
