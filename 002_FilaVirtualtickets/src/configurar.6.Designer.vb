@@ -72,6 +72,7 @@ Partial Class configurar
         Dim txtPedirNumeroColorFondoLabel As System.Windows.Forms.Label
         Dim txtPedirNumeroColorTituloLabel As System.Windows.Forms.Label
         Dim txtPedirNumeroColorNumeroLabel As System.Windows.Forms.Label
+        Dim txtPedirNumeroTituloTextoLabel As System.Windows.Forms.Label
         Me.Ds_config = New FilaVirtual_tickets.ds_config
         Me.Ds_cajeros = New FilaVirtual_tickets.ds_cajeros
         Me.MensajesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -349,6 +350,8 @@ Partial Class configurar
         txtPedirNumeroColorNumeroLabel = New System.Windows.Forms.Label
         Me.txtPedirNumeroColorNumero = New System.Windows.Forms.TextBox
         Me.btnPedirNumeroColorNumero = New System.Windows.Forms.Button
+        txtPedirNumeroTituloTextoLabel = New System.Windows.Forms.Label
+        Me.txtPedirNumeroTituloTexto = New System.Windows.Forms.TextBox
         Me.btnPedirNumeroSeleccionarTituloFont = New System.Windows.Forms.Button
         Me.btnPedirNumeroNumeroFont = New System.Windows.Forms.Button
         CType(Me.Ds_config, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -528,6 +531,7 @@ Partial Class configurar
         Me.TableAdapterManager.personasTableAdapter = Me.PersonasTableAdapter
         Me.TableAdapterManager.puestosTableAdapter = Me.PuestosTableAdapter
         Me.TableAdapterManager.servicios1TableAdapter = Me.Servicios1TableAdapter
+        Me.TableAdapterManager.serviciosTableAdapter = Me.ServiciosTableAdapter
         Me.TableAdapterManager.UpdateOrder = FilaVirtual_tickets.ds_configTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'ColorDialog1
@@ -1394,7 +1398,7 @@ Partial Class configurar
         'EstadoCheckBox
         '
         Me.EstadoCheckBox.AutoSize = True
-        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MensajesBindingSource, "estado", True))
+        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MensajesBindingSource, "estado", True))
         Me.EstadoCheckBox.Location = New System.Drawing.Point(550, 110)
         Me.EstadoCheckBox.Name = "EstadoCheckBox"
         Me.EstadoCheckBox.TabIndex = 82
@@ -1580,7 +1584,7 @@ Partial Class configurar
         'HabilitadoCheckBox
         '
         Me.HabilitadoCheckBox.AutoSize = True
-        Me.HabilitadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonasBindingSource, "habilitado", True))
+        Me.HabilitadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "habilitado", True))
         Me.HabilitadoCheckBox.Location = New System.Drawing.Point(550, 136)
         Me.HabilitadoCheckBox.Name = "HabilitadoCheckBox"
         Me.HabilitadoCheckBox.TabIndex = 101
@@ -1590,7 +1594,7 @@ Partial Class configurar
         'LibreCheckBox
         '
         Me.LibreCheckBox.AutoSize = True
-        Me.LibreCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonasBindingSource, "libre", True))
+        Me.LibreCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "libre", True))
         Me.LibreCheckBox.Location = New System.Drawing.Point(660, 136)
         Me.LibreCheckBox.Name = "LibreCheckBox"
         Me.LibreCheckBox.TabIndex = 102
@@ -1787,7 +1791,7 @@ Partial Class configurar
         'HabilitadaCheckBox
         '
         Me.HabilitadaCheckBox.AutoSize = True
-        Me.HabilitadaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PuestosBindingSource, "habilitada", True))
+        Me.HabilitadaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "habilitada", True))
         Me.HabilitadaCheckBox.Location = New System.Drawing.Point(550, 58)
         Me.HabilitadaCheckBox.Name = "HabilitadaCheckBox"
         Me.HabilitadaCheckBox.TabIndex = 122
@@ -1797,7 +1801,7 @@ Partial Class configurar
         'Atender_prioridadCheckBox
         '
         Me.Atender_prioridadCheckBox.AutoSize = True
-        Me.Atender_prioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PuestosBindingSource, "atender_prioridad", True))
+        Me.Atender_prioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "atender_prioridad", True))
         Me.Atender_prioridadCheckBox.Location = New System.Drawing.Point(660, 58)
         Me.Atender_prioridadCheckBox.Name = "Atender_prioridadCheckBox"
         Me.Atender_prioridadCheckBox.TabIndex = 123
@@ -2009,7 +2013,7 @@ Partial Class configurar
         'HabilitadoCheckBox1
         '
         Me.HabilitadoCheckBox1.AutoSize = True
-        Me.HabilitadoCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OperacionesBindingSource, "habilitado", True))
+        Me.HabilitadoCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OperacionesBindingSource, "habilitado", True))
         Me.HabilitadoCheckBox1.Location = New System.Drawing.Point(550, 58)
         Me.HabilitadoCheckBox1.Name = "HabilitadoCheckBox1"
         Me.HabilitadoCheckBox1.TabIndex = 144
@@ -2368,7 +2372,7 @@ Partial Class configurar
         'HabilitadoCheckBox2
         '
         Me.HabilitadoCheckBox2.AutoSize = True
-        Me.HabilitadoCheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BotonesBindingSource, "habilitado", True))
+        Me.HabilitadoCheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "habilitado", True))
         Me.HabilitadoCheckBox2.Location = New System.Drawing.Point(550, 318)
         Me.HabilitadoCheckBox2.Name = "HabilitadoCheckBox2"
         Me.HabilitadoCheckBox2.TabIndex = 178
@@ -2378,7 +2382,7 @@ Partial Class configurar
         'PrioridadCheckBox
         '
         Me.PrioridadCheckBox.AutoSize = True
-        Me.PrioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BotonesBindingSource, "prioridad", True))
+        Me.PrioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "prioridad", True))
         Me.PrioridadCheckBox.Location = New System.Drawing.Point(650, 318)
         Me.PrioridadCheckBox.Name = "PrioridadCheckBox"
         Me.PrioridadCheckBox.TabIndex = 179
@@ -2388,7 +2392,7 @@ Partial Class configurar
         'TarjetaCheckBox
         '
         Me.TarjetaCheckBox.AutoSize = True
-        Me.TarjetaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BotonesBindingSource, "tarjeta", True))
+        Me.TarjetaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "tarjeta", True))
         Me.TarjetaCheckBox.Location = New System.Drawing.Point(750, 318)
         Me.TarjetaCheckBox.Name = "TarjetaCheckBox"
         Me.TarjetaCheckBox.TabIndex = 180
@@ -2821,11 +2825,13 @@ Partial Class configurar
         Me.GroupBox26.Controls.Add(txtPedirNumeroColorNumeroLabel)
         Me.GroupBox26.Controls.Add(Me.txtPedirNumeroColorNumero)
         Me.GroupBox26.Controls.Add(Me.btnPedirNumeroColorNumero)
+        Me.GroupBox26.Controls.Add(txtPedirNumeroTituloTextoLabel)
+        Me.GroupBox26.Controls.Add(Me.txtPedirNumeroTituloTexto)
         Me.GroupBox26.Controls.Add(Me.btnPedirNumeroSeleccionarTituloFont)
         Me.GroupBox26.Controls.Add(Me.btnPedirNumeroNumeroFont)
         Me.GroupBox26.Location = New System.Drawing.Point(586, 6)
         Me.GroupBox26.Name = "GroupBox26"
-        Me.GroupBox26.Size = New System.Drawing.Size(280, 230)
+        Me.GroupBox26.Size = New System.Drawing.Size(280, 262)
         Me.GroupBox26.TabIndex = 222
         Me.GroupBox26.TabStop = False
         Me.GroupBox26.Text = "Pedir número"
@@ -2931,21 +2937,37 @@ Partial Class configurar
         Me.btnPedirNumeroColorNumero.Text = "..."
         Me.btnPedirNumeroColorNumero.UseVisualStyleBackColor = True
         '
+        'txtPedirNumeroTituloTextoLabel
+        '
+        txtPedirNumeroTituloTextoLabel.AutoSize = True
+        txtPedirNumeroTituloTextoLabel.Location = New System.Drawing.Point(8, 151)
+        txtPedirNumeroTituloTextoLabel.Name = "txtPedirNumeroTituloTextoLabel"
+        txtPedirNumeroTituloTextoLabel.TabIndex = 235
+        txtPedirNumeroTituloTextoLabel.Text = "Título"
+        '
+        'txtPedirNumeroTituloTexto
+        '
+        Me.txtPedirNumeroTituloTexto.Location = New System.Drawing.Point(110, 148)
+        Me.txtPedirNumeroTituloTexto.Name = "txtPedirNumeroTituloTexto"
+        Me.txtPedirNumeroTituloTexto.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "pedirnumero_titulo_texto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.txtPedirNumeroTituloTexto.Size = New System.Drawing.Size(156, 20)
+        Me.txtPedirNumeroTituloTexto.TabIndex = 236
+        '
         'btnPedirNumeroSeleccionarTituloFont
         '
-        Me.btnPedirNumeroSeleccionarTituloFont.Location = New System.Drawing.Point(8, 152)
+        Me.btnPedirNumeroSeleccionarTituloFont.Location = New System.Drawing.Point(8, 178)
         Me.btnPedirNumeroSeleccionarTituloFont.Name = "btnPedirNumeroSeleccionarTituloFont"
         Me.btnPedirNumeroSeleccionarTituloFont.Size = New System.Drawing.Size(125, 23)
-        Me.btnPedirNumeroSeleccionarTituloFont.TabIndex = 235
+        Me.btnPedirNumeroSeleccionarTituloFont.TabIndex = 237
         Me.btnPedirNumeroSeleccionarTituloFont.Text = "Fuente del título"
         Me.btnPedirNumeroSeleccionarTituloFont.UseVisualStyleBackColor = True
         '
         'btnPedirNumeroNumeroFont
         '
-        Me.btnPedirNumeroNumeroFont.Location = New System.Drawing.Point(141, 152)
+        Me.btnPedirNumeroNumeroFont.Location = New System.Drawing.Point(141, 178)
         Me.btnPedirNumeroNumeroFont.Name = "btnPedirNumeroNumeroFont"
         Me.btnPedirNumeroNumeroFont.Size = New System.Drawing.Size(125, 23)
-        Me.btnPedirNumeroNumeroFont.TabIndex = 236
+        Me.btnPedirNumeroNumeroFont.TabIndex = 238
         Me.btnPedirNumeroNumeroFont.Text = "Fuente del número"
         Me.btnPedirNumeroNumeroFont.UseVisualStyleBackColor = True
         '
