@@ -1,0 +1,274 @@
+Imports System.IO
+Imports System.Reflection
+Imports FilaVirtual_tickets
+
+''' <summary>The kiosk's configuration window: each tab's job through the form's own handlers, over the database stand-in.</summary>
+Public Class ConfigurarTests
+    Implements IClassFixture(Of StandInDatabase), IDisposable
+
+    Private ReadOnly db As StandInDatabase
+    Private ReadOnly Property ajustes
+        Get
+            Return FilaVirtual_tickets.My.MySettings.Default
+        End Get
+    End Property
+    Private ReadOnly antes As New Dictionary(Of String, Object)
+    Private ReadOnly f As configurar
+
+    Public Sub New(db As StandInDatabase)
+        Me.db = db
+        ' The handlers save My.Settings; what they change is put back when the test ends.
+        For Each p As Configuration.SettingsProperty In ajustes.Properties
+            antes(p.Name) = ajustes(p.Name)
+        Next
+        ajustes.conexion = db.ConnectionString
+        f = New configurar
+        f.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        f.Close()
+        For Each kv In antes
+            ajustes(kv.Key) = kv.Value
+        Next
+        ajustes.Save()
+    End Sub
+
+    ''' <summary>Raises a control's event as the user's action would (Leave, MouseClick, Scroll).</summary>
+    Private Shared Sub Lanzar(control As Control, metodo As String, Optional e As EventArgs = Nothing)
+        control.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Answers the next modal window (message box or dialog) once it shows.</summary>
+    Private Shared Sub Responder(respuesta As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                               If d Is Nothing Then Return
+                               t.Stop()
+                               respuesta(d)
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared ReadOnly Property Kiosco As Touch
+        Get
+            Return FilaVirtual_tickets.My.MyProject.Forms.Touch
+        End Get
+    End Property
+
+    Private Function Cuenta(sql As String, ParamArray valores() As Object) As Integer
+        Return CInt(db.Scalar(sql, valores))
+    End Function
+
+    <Fact>
+    Public Sub GeneralesGuardaLosAjustesDeImpresion()
+        Assert.Equal(ajustes.imprimirTitulo, f.txtTitulo.Text)
+        f.txtTitulo.Text = "Banco Central"
+        f.txt_mensaje1.Text = "Gracias"
+        f.numImprimirAnchoPagina.Value = 300
+        Lanzar(f.numImprimirAnchoPagina, "OnLeave")
+        f.tamNroTicket.Value = 40
+        Lanzar(f.tamNroTicket, "OnLeave")
+        Lanzar(f.radAlinearDerecha, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+        f.chkPrioridadHabilitar.Checked = Not ajustes.habilitar_prioridad
+
+        ajustes.Reload()
+        Assert.Equal("Banco Central", ajustes.imprimirTitulo)
+        Assert.Equal("Gracias", ajustes.imprimirMensaje1)
+        Assert.Equal(300D, ajustes.imprimirAnchoPagina)
+        Assert.Equal(40, ajustes.tamNroTicket)
+        Assert.Equal(2, ajustes.imprimirAlineacion)
+        Assert.Equal(f.chkPrioridadHabilitar.Checked, ajustes.habilitar_prioridad)
+    End Sub
+
+    <Fact>
+    Public Sub MensajesSeAgreganEditanYEliminan()
+        f.btnNvoMensaje.PerformClick()
+        f.NombreTextBox.Text = "aviso"
+        f.TextoTextBox.Text = "Mensaje de prueba"
+        f.ColorTextBox.Text = "Green"
+        f.NumericUpDown1.Value = 5
+        f.EstadoCheckBox.Checked = True
+        f.BtnGuardarMensaje.PerformClick()
+        Dim id = db.Scalar("SELECT id FROM mensajes WHERE texto = @p0 AND orden = 5 AND estado = 1", "Mensaje de prueba")
+        Assert.NotNull(id)
+
+        f.MensajesBindingSource.Position = f.MensajesBindingSource.Find("id", id)
+        f.TextoTextBox.Text = "Mensaje editado"
+        f.BtnGuardarMensaje.PerformClick()
+        Assert.Equal("Mensaje editado", db.Scalar("SELECT texto FROM mensajes WHERE id = @p0", id))
+
+        f.BtnElimMensaje.PerformClick()
+        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM mensajes WHERE id = @p0", id))
+    End Sub
+
+    <Fact>
+    Public Sub OperadoresSeGuardanYSusAjustesVanYVuelvenDeLaBase()
+        f.BtnNvoOperador.PerformClick()
+        f.NombreTextBox2.Text = "Ana"
+        f.UsuarioTextBox.Text = "ana"
+        f.PasswordTextBox.Text = "clave"
+        f.HabilitadoCheckBox.Checked = True
+        f.BtnGuardOperador.PerformClick()
+        Dim id = db.Scalar("SELECT id FROM personas WHERE usuario = @p0 AND habilitado = 1", "ana")
+        Assert.NotNull(id)
+        f.PersonasBindingSource.Position = f.PersonasBindingSource.Find("id", id)
+        f.BtnElimOperador.PerformClick()
+        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM personas WHERE id = @p0", id))
+
+        f.config_emergente.Value = 7
+        f.configAutenticarRol.Checked = Not f.configAutenticarRol.Checked
+        f.configRol.Text = "cajero"
+        Dim rol = f.configAutenticarRol.Checked
+        Using otra As New configurar
+            otra.Show()
+            Assert.Equal(7D, otra.config_emergente.Value)
+            ' The role request is read under the name it is written.
+            Assert.Equal(rol, otra.configAutenticarRol.Checked)
+            Assert.Equal("cajero", otra.configRol.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PuestosSeAgreganYEliminan()
+        f.BtnNvoPuesto.PerformClick()
+        f.NombreTextBox1.Text = "Caja 9"
+        f.Atender_prioridadCheckBox.Checked = True
+        f.BtnGuardarPuesto.PerformClick()
+        Dim id = db.Scalar("SELECT id FROM puestos WHERE nombre = @p0 AND atender_prioridad = 1", "Caja 9")
+        Assert.NotNull(id)
+        f.BtnEliminarPuesto.PerformClick()
+        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM puestos WHERE id = @p0", id))
+    End Sub
+
+    <Fact>
+    Public Sub ServiciosSeAgreganYEliminan()
+        f.BtnNvoServicio.PerformClick()
+        f.IdTextBox2.Text = "Z"
+        f.DescripcionTextBox.Text = "Consultas"
+        f.BtnGuardaServicio.PerformClick()
+        Assert.Equal("Consultas", db.Scalar("SELECT descripcion FROM servicios WHERE id = @p0", "Z"))
+        f.Servicios1BindingSource.Position = f.Servicios1BindingSource.Find("id", "Z")
+        f.BtnElimServicio.PerformClick()
+        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM servicios WHERE id = @p0", "Z"))
+    End Sub
+
+    <Fact>
+    Public Sub OperacionesSeAgreganYEliminan()
+        f.BtnNvoOperaciones.PerformClick()
+        f.OperacionTextBox.Text = "Depósito"
+        f.HabilitadoCheckBox1.Checked = True
+        f.BtnGuardOperaciones.PerformClick()
+        Assert.Equal(1, Cuenta("SELECT COUNT(*) FROM operaciones WHERE operacion = @p0 AND habilitado = 1", "Depósito"))
+        f.BtnElimOperaciones.PerformClick()
+        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM operaciones WHERE operacion = @p0", "Depósito"))
+    End Sub
+
+    <Fact>
+    Public Sub BotonesGuardadosCambianLosBotonesDelKiosco()
+        f.botonesAddButton.PerformClick()
+        f.NombreTextBox3.Text = "Cajas"
+        f.TextoTextBox1.Text = "Cajas"
+        f.IdpadreTextBox.Text = "0"
+        f.ServicioTextBox1.Text = "A"
+        f.OrdenNumericUpDown.Value = 1
+        f.HabilitadoCheckBox2.Checked = True
+        f.botonesGuardarBtn.PerformClick()
+        Dim id = db.Scalar("SELECT id FROM botones WHERE texto = @p0 AND idpadre = 0 AND habilitado = 1", "Cajas")
+        Assert.NotNull(id)
+        Assert.True(Kiosco.panelBotones.Controls.Cast(Of Control)().Any(Function(b) b.Text = "Cajas"))
+
+        f.BotonesBindingSource.Position = f.BotonesBindingSource.Find("id", id)
+        f.botonesEliminarBtn.PerformClick()
+        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM botones WHERE id = @p0", id))
+        Assert.False(Kiosco.panelBotones.Controls.Cast(Of Control)().Any(Function(b) b.Text = "Cajas"))
+    End Sub
+
+    <Fact>
+    Public Sub ReiniciarContadoresSoloTrasElSi()
+        db.Scalar("INSERT INTO servicios (id, descripcion, ticket) VALUES (@p0, @p1, 7)", "R", "Reinicio")
+        db.Scalar("INSERT INTO tickets (nroticket, servicio, emitido) VALUES (@p0, @p1, @p2)", "R-7", "R", Date.Now)
+        Responder(Sub(d) d.DialogResult = DialogResult.No)
+        f.Button3.PerformClick()
+        Assert.Equal(1, Cuenta("SELECT COUNT(*) FROM tickets WHERE servicio = @p0", "R"))
+
+        Responder(Sub(d) d.DialogResult = DialogResult.Yes)
+        f.Button3.PerformClick()
+        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM tickets WHERE servicio = @p0", "R"))
+        Assert.Equal(0, Cuenta("SELECT ticket FROM servicios WHERE id = @p0", "R"))
+    End Sub
+
+    <Fact>
+    Public Sub DisenoCambiaElKioscoEnMarcha()
+        f.margenIzq.Value = 40
+        Lanzar(f.margenIzq, "OnScroll")
+        f.TrackBar2.Value = 70
+        Lanzar(f.TrackBar2, "OnScroll")
+        f.mensajesTicketsPosicionY.Value = 90
+        Lanzar(f.mensajesTicketsPosicionY, "OnScroll")
+        f.botonAncho.Value = 250
+        Lanzar(f.botonAncho, "OnScroll")
+        f.numIntervaloRestBotones.Value = 45
+        f.ordenarBotonesHorizontal.Checked = True
+        f.ordenarBotonesVertical.Checked = True
+        f.CheckBox3.Checked = Not ajustes.mensajeTicketsMostrarEmergente
+
+        Assert.Equal(40, Kiosco.panelBotones.Padding.Left)
+        Assert.Equal(70, Kiosco.btnVolver.Left)
+        Assert.Equal(90, Kiosco.mensajeTicketsPanel.Top)
+        Assert.Equal(45000, Kiosco.TimerMenu.Interval)
+        Assert.Equal(FlowDirection.TopDown, Kiosco.panelBotones.FlowDirection)
+        ajustes.Reload()
+        Assert.Equal(250, ajustes.boton_ancho)
+        Assert.Equal(70, ajustes.volver_izq)
+        Assert.Equal(1, ajustes.ordenarBotones)
+        Assert.Equal(f.CheckBox3.Checked, ajustes.mensajeTicketsMostrarEmergente)
+    End Sub
+
+    <Fact>
+    Public Sub TarjetaContrasenaYPedirNumeroSeGuardan()
+        f.chkTarjetaObligatorio.Checked = Not ajustes.tarjeta_obligatorio
+        f.txtTarjetaIntervalo.Text = "3"
+        f.txtpassword.Text = "1234"
+        f.checkpedirpassword.Checked = True
+        f.chkPedirNumeroHabilitar.Checked = True
+        f.numTiempoEsperaPedirNumero.Value = 12
+        f.ColorDialog1.Color = Color.Orange
+        Responder(Sub(d) d.DialogResult = DialogResult.OK)
+        f.btnPedirNumeroColorFondo.PerformClick()
+
+        Assert.Equal(6000, Kiosco.TimerVaciarDatosTarjeta.Interval)
+        Dim obligatorio = f.chkTarjetaObligatorio.Checked
+        ajustes.Reload()
+        Assert.Equal(obligatorio, ajustes.tarjeta_obligatorio)
+        Assert.Equal(3, ajustes.tarjeta_intervaloLectura)
+        Assert.Equal("1234", ajustes.adminpassword)
+        Assert.True(ajustes.adminpedirpassword)
+        Assert.True(ajustes.pedirnumero_habilitar)
+        Assert.Equal(12, ajustes.pedirnumero_tiempoParaVolver)
+        Assert.Equal(Color.Orange.ToArgb(), ajustes.pedirnumero_colorfondo.ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub ConexionElegidaSeGuardaYSeUsa()
+        Dim elegida = db.ConnectionString & ";Connect Timeout=5"
+        Responder(Sub(d)
+                      CType(d, SQL_Connection_Dialog.SQL_Connection_Dialog).ConnectionString = elegida
+                      d.DialogResult = DialogResult.OK
+                  End Sub)
+        f.ToolStripDropDownButton1.PerformClick()
+        Assert.Equal(elegida, ajustes.conexion)
+        Assert.Equal(elegida, ajustes.colavirtualConnectionString)
+        Assert.Equal("Conectado...", f.lbl_statusbar.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LogsAbreLaCarpeta()
+        Dim carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), ajustes.logs)
+        If Directory.Exists(carpeta) AndAlso Directory.GetFileSystemEntries(carpeta).Length = 0 Then Directory.Delete(carpeta)
+        f.ToolStripSplitButton1.PerformButtonClick()
+        Assert.True(Directory.Exists(carpeta))
+    End Sub
+
+End Class
