@@ -84,6 +84,7 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub MensajesSeAgreganEditanYEliminan()
+        f.TabControl1.SelectedTab = f.tab_mensajes
         f.btnNvoMensaje.PerformClick()
         f.NombreTextBox.Text = "aviso"
         f.TextoTextBox.Text = "Mensaje de prueba"
@@ -105,6 +106,7 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub OperadoresSeGuardanYSusAjustesVanYVuelvenDeLaBase()
+        f.TabControl1.SelectedTab = f.tab_operadores
         f.BtnNvoOperador.PerformClick()
         f.NombreTextBox2.Text = "Ana"
         f.UsuarioTextBox.Text = "ana"
@@ -132,6 +134,7 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub PuestosSeAgreganYEliminan()
+        f.TabControl1.SelectedTab = f.tab_puestos
         f.BtnNvoPuesto.PerformClick()
         f.NombreTextBox1.Text = "Caja 9"
         f.Atender_prioridadCheckBox.Checked = True
@@ -144,6 +147,7 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub ServiciosSeAgreganYEliminan()
+        f.TabControl1.SelectedTab = f.tab_servicios
         f.BtnNvoServicio.PerformClick()
         f.IdTextBox2.Text = "Z"
         f.DescripcionTextBox.Text = "Consultas"
@@ -156,6 +160,7 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub OperacionesSeAgreganYEliminan()
+        f.TabControl1.SelectedTab = f.tab_operaciones
         f.BtnNvoOperaciones.PerformClick()
         f.OperacionTextBox.Text = "Depósito"
         f.HabilitadoCheckBox1.Checked = True
@@ -167,6 +172,7 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub BotonesGuardadosCambianLosBotonesDelKiosco()
+        f.TabControl1.SelectedTab = f.tab_botones
         f.botonesAddButton.PerformClick()
         f.NombreTextBox3.Text = "Cajas"
         f.TextoTextBox1.Text = "Cajas"
@@ -201,6 +207,7 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub DisenoCambiaElKioscoEnMarcha()
+        f.TabControl1.SelectedTab = f.ta_disenoPantalla
         f.margenIzq.Value = 40
         Lanzar(f.margenIzq, "OnScroll")
         f.TrackBar2.Value = 70
@@ -228,6 +235,7 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub TarjetaContrasenaYPedirNumeroSeGuardan()
+        f.TabControl1.SelectedTab = f.ta_disenoPantalla
         f.chkTarjetaObligatorio.Checked = Not ajustes.tarjeta_obligatorio
         f.txtTarjetaIntervalo.Text = "3"
         f.txtpassword.Text = "1234"
@@ -267,7 +275,14 @@ Public Class ConfigurarTests
     Public Sub LogsAbreLaCarpeta()
         Dim carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), ajustes.logs)
         If Directory.Exists(carpeta) AndAlso Directory.GetFileSystemEntries(carpeta).Length = 0 Then Directory.Delete(carpeta)
-        f.ToolStripSplitButton1.PerformButtonClick()
+        ' Without a display the explorer stand-in only lists the folder, and leaves no window open.
+        Dim pantalla = Environment.GetEnvironmentVariable("DISPLAY")
+        Environment.SetEnvironmentVariable("DISPLAY", Nothing)
+        Try
+            f.ToolStripSplitButton1.PerformButtonClick()
+        Finally
+            Environment.SetEnvironmentVariable("DISPLAY", pantalla)
+        End Try
         Assert.True(Directory.Exists(carpeta))
     End Sub
 

@@ -476,7 +476,7 @@ Partial Public Class configurar
     Private Sub ToolStripSplitButton1_ButtonClick_1(sender As Object, e As EventArgs) Handles ToolStripSplitButton1.ButtonClick
         ' The log folder lives under the roaming application data folder. The logs setting gives
         ' its subfolder name.
-        Dim logDir As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & My.Settings.logs & "\"
+        Dim logDir As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & IO.Path.DirectorySeparatorChar & My.Settings.logs & IO.Path.DirectorySeparatorChar
         If Not IO.Directory.Exists(logDir) Then
             ' Created first so Explorer opens this folder instead of falling back to a default
             ' location.

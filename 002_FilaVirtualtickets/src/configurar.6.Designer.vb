@@ -1324,7 +1324,7 @@ Partial Class configurar
         '
         'NombreTextBox
         '
-        Me.NombreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "nombre", True))
+        Me.NombreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "nombre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NombreTextBox.Location = New System.Drawing.Point(550, 6)
         Me.NombreTextBox.Name = "NombreTextBox"
         Me.NombreTextBox.Size = New System.Drawing.Size(300, 20)
@@ -1340,7 +1340,7 @@ Partial Class configurar
         '
         'TextoTextBox
         '
-        Me.TextoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "texto", True))
+        Me.TextoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "texto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextoTextBox.Location = New System.Drawing.Point(550, 32)
         Me.TextoTextBox.Name = "TextoTextBox"
         Me.TextoTextBox.Size = New System.Drawing.Size(300, 20)
@@ -1356,7 +1356,7 @@ Partial Class configurar
         '
         'ColorTextBox
         '
-        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "color", True))
+        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ColorTextBox.Location = New System.Drawing.Point(550, 58)
         Me.ColorTextBox.Name = "ColorTextBox"
         Me.ColorTextBox.Size = New System.Drawing.Size(150, 20)
@@ -1381,7 +1381,7 @@ Partial Class configurar
         '
         'OrdenTextBox
         '
-        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True))
+        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OrdenTextBox.Location = New System.Drawing.Point(550, 84)
         Me.OrdenTextBox.Name = "OrdenTextBox"
         Me.OrdenTextBox.Size = New System.Drawing.Size(60, 20)
@@ -1398,7 +1398,7 @@ Partial Class configurar
         'EstadoCheckBox
         '
         Me.EstadoCheckBox.AutoSize = True
-        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MensajesBindingSource, "estado", True))
+        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MensajesBindingSource, "estado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EstadoCheckBox.Location = New System.Drawing.Point(550, 110)
         Me.EstadoCheckBox.Name = "EstadoCheckBox"
         Me.EstadoCheckBox.TabIndex = 82
@@ -1509,7 +1509,7 @@ Partial Class configurar
         '
         'IdTextBox1
         '
-        Me.IdTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "id", True))
+        Me.IdTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdTextBox1.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox1.Name = "IdTextBox1"
         Me.IdTextBox1.ReadOnly = True
@@ -1526,7 +1526,7 @@ Partial Class configurar
         '
         'NombreTextBox2
         '
-        Me.NombreTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "nombre", True))
+        Me.NombreTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "nombre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NombreTextBox2.Location = New System.Drawing.Point(550, 32)
         Me.NombreTextBox2.Name = "NombreTextBox2"
         Me.NombreTextBox2.Size = New System.Drawing.Size(300, 20)
@@ -1542,7 +1542,7 @@ Partial Class configurar
         '
         'UsuarioTextBox
         '
-        Me.UsuarioTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "usuario", True))
+        Me.UsuarioTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "usuario", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UsuarioTextBox.Location = New System.Drawing.Point(550, 58)
         Me.UsuarioTextBox.Name = "UsuarioTextBox"
         Me.UsuarioTextBox.Size = New System.Drawing.Size(150, 20)
@@ -1558,7 +1558,7 @@ Partial Class configurar
         '
         'PasswordTextBox
         '
-        Me.PasswordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "password", True))
+        Me.PasswordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "password", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PasswordTextBox.Location = New System.Drawing.Point(550, 84)
         Me.PasswordTextBox.Name = "PasswordTextBox"
         Me.PasswordTextBox.Size = New System.Drawing.Size(150, 20)
@@ -1575,7 +1575,7 @@ Partial Class configurar
         '
         'RegistroDateTimePicker
         '
-        Me.RegistroDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PersonasBindingSource, "registro", True))
+        Me.RegistroDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PersonasBindingSource, "registro", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.RegistroDateTimePicker.Location = New System.Drawing.Point(550, 110)
         Me.RegistroDateTimePicker.Name = "RegistroDateTimePicker"
         Me.RegistroDateTimePicker.Size = New System.Drawing.Size(200, 20)
@@ -1584,7 +1584,7 @@ Partial Class configurar
         'HabilitadoCheckBox
         '
         Me.HabilitadoCheckBox.AutoSize = True
-        Me.HabilitadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "habilitado", True))
+        Me.HabilitadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "habilitado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.HabilitadoCheckBox.Location = New System.Drawing.Point(550, 136)
         Me.HabilitadoCheckBox.Name = "HabilitadoCheckBox"
         Me.HabilitadoCheckBox.TabIndex = 101
@@ -1594,7 +1594,7 @@ Partial Class configurar
         'LibreCheckBox
         '
         Me.LibreCheckBox.AutoSize = True
-        Me.LibreCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "libre", True))
+        Me.LibreCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "libre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LibreCheckBox.Location = New System.Drawing.Point(660, 136)
         Me.LibreCheckBox.Name = "LibreCheckBox"
         Me.LibreCheckBox.TabIndex = 102
@@ -1765,7 +1765,7 @@ Partial Class configurar
         '
         'IdTextBox
         '
-        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PuestosBindingSource, "id", True))
+        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PuestosBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdTextBox.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox.Name = "IdTextBox"
         Me.IdTextBox.ReadOnly = True
@@ -1782,7 +1782,7 @@ Partial Class configurar
         '
         'NombreTextBox1
         '
-        Me.NombreTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PuestosBindingSource, "nombre", True))
+        Me.NombreTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PuestosBindingSource, "nombre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NombreTextBox1.Location = New System.Drawing.Point(550, 32)
         Me.NombreTextBox1.Name = "NombreTextBox1"
         Me.NombreTextBox1.Size = New System.Drawing.Size(300, 20)
@@ -1791,7 +1791,7 @@ Partial Class configurar
         'HabilitadaCheckBox
         '
         Me.HabilitadaCheckBox.AutoSize = True
-        Me.HabilitadaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "habilitada", True))
+        Me.HabilitadaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "habilitada", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.HabilitadaCheckBox.Location = New System.Drawing.Point(550, 58)
         Me.HabilitadaCheckBox.Name = "HabilitadaCheckBox"
         Me.HabilitadaCheckBox.TabIndex = 122
@@ -1801,7 +1801,7 @@ Partial Class configurar
         'Atender_prioridadCheckBox
         '
         Me.Atender_prioridadCheckBox.AutoSize = True
-        Me.Atender_prioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "atender_prioridad", True))
+        Me.Atender_prioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "atender_prioridad", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Atender_prioridadCheckBox.Location = New System.Drawing.Point(660, 58)
         Me.Atender_prioridadCheckBox.Name = "Atender_prioridadCheckBox"
         Me.Atender_prioridadCheckBox.TabIndex = 123
@@ -1886,7 +1886,7 @@ Partial Class configurar
         '
         'IdTextBox2
         '
-        Me.IdTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Servicios1BindingSource, "id", True))
+        Me.IdTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Servicios1BindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdTextBox2.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox2.Name = "IdTextBox2"
         Me.IdTextBox2.Size = New System.Drawing.Size(60, 20)
@@ -1902,7 +1902,7 @@ Partial Class configurar
         '
         'DescripcionTextBox
         '
-        Me.DescripcionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Servicios1BindingSource, "descripcion", True))
+        Me.DescripcionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Servicios1BindingSource, "descripcion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DescripcionTextBox.Location = New System.Drawing.Point(550, 32)
         Me.DescripcionTextBox.Name = "DescripcionTextBox"
         Me.DescripcionTextBox.Size = New System.Drawing.Size(300, 20)
@@ -1987,7 +1987,7 @@ Partial Class configurar
         '
         'IdTextBox3
         '
-        Me.IdTextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OperacionesBindingSource, "id", True))
+        Me.IdTextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OperacionesBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdTextBox3.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox3.Name = "IdTextBox3"
         Me.IdTextBox3.ReadOnly = True
@@ -2004,7 +2004,7 @@ Partial Class configurar
         '
         'OperacionTextBox
         '
-        Me.OperacionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OperacionesBindingSource, "operacion", True))
+        Me.OperacionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OperacionesBindingSource, "operacion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OperacionTextBox.Location = New System.Drawing.Point(550, 32)
         Me.OperacionTextBox.Name = "OperacionTextBox"
         Me.OperacionTextBox.Size = New System.Drawing.Size(300, 20)
@@ -2013,7 +2013,7 @@ Partial Class configurar
         'HabilitadoCheckBox1
         '
         Me.HabilitadoCheckBox1.AutoSize = True
-        Me.HabilitadoCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OperacionesBindingSource, "habilitado", True))
+        Me.HabilitadoCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OperacionesBindingSource, "habilitado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.HabilitadoCheckBox1.Location = New System.Drawing.Point(550, 58)
         Me.HabilitadoCheckBox1.Name = "HabilitadoCheckBox1"
         Me.HabilitadoCheckBox1.TabIndex = 144
@@ -2158,7 +2158,7 @@ Partial Class configurar
         '
         'IdTextBox5
         '
-        Me.IdTextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "id", True))
+        Me.IdTextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdTextBox5.Location = New System.Drawing.Point(550, 32)
         Me.IdTextBox5.Name = "IdTextBox5"
         Me.IdTextBox5.ReadOnly = True
@@ -2175,7 +2175,7 @@ Partial Class configurar
         '
         'NombreTextBox3
         '
-        Me.NombreTextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "nombre", True))
+        Me.NombreTextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "nombre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NombreTextBox3.Location = New System.Drawing.Point(550, 58)
         Me.NombreTextBox3.Name = "NombreTextBox3"
         Me.NombreTextBox3.Size = New System.Drawing.Size(300, 20)
@@ -2191,7 +2191,7 @@ Partial Class configurar
         '
         'PrefijoTextBox
         '
-        Me.PrefijoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "prefijo", True))
+        Me.PrefijoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "prefijo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PrefijoTextBox.Location = New System.Drawing.Point(550, 84)
         Me.PrefijoTextBox.Name = "PrefijoTextBox"
         Me.PrefijoTextBox.Size = New System.Drawing.Size(60, 20)
@@ -2207,7 +2207,7 @@ Partial Class configurar
         '
         'TextoTextBox1
         '
-        Me.TextoTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "texto", True))
+        Me.TextoTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "texto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextoTextBox1.Location = New System.Drawing.Point(550, 110)
         Me.TextoTextBox1.Name = "TextoTextBox1"
         Me.TextoTextBox1.Size = New System.Drawing.Size(300, 20)
@@ -2223,7 +2223,7 @@ Partial Class configurar
         '
         'ColorTextBox1
         '
-        Me.ColorTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "color", True))
+        Me.ColorTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ColorTextBox1.Location = New System.Drawing.Point(550, 136)
         Me.ColorTextBox1.Name = "ColorTextBox1"
         Me.ColorTextBox1.Size = New System.Drawing.Size(150, 20)
@@ -2248,7 +2248,7 @@ Partial Class configurar
         '
         'FondoTextBox
         '
-        Me.FondoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "fondo", True))
+        Me.FondoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "fondo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.FondoTextBox.Location = New System.Drawing.Point(550, 162)
         Me.FondoTextBox.Name = "FondoTextBox"
         Me.FondoTextBox.Size = New System.Drawing.Size(250, 20)
@@ -2273,7 +2273,7 @@ Partial Class configurar
         '
         'IdpadreTextBox
         '
-        Me.IdpadreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpadre", True))
+        Me.IdpadreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpadre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdpadreTextBox.Location = New System.Drawing.Point(550, 188)
         Me.IdpadreTextBox.Name = "IdpadreTextBox"
         Me.IdpadreTextBox.Size = New System.Drawing.Size(60, 20)
@@ -2289,7 +2289,7 @@ Partial Class configurar
         '
         'ServicioTextBox1
         '
-        Me.ServicioTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "servicio", True))
+        Me.ServicioTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "servicio", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ServicioTextBox1.Location = New System.Drawing.Point(550, 214)
         Me.ServicioTextBox1.Name = "ServicioTextBox1"
         Me.ServicioTextBox1.Size = New System.Drawing.Size(60, 20)
@@ -2297,7 +2297,7 @@ Partial Class configurar
         '
         'ComboBox4
         '
-        Me.ComboBox4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.BotonesBindingSource, "servicio", True))
+        Me.ComboBox4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.BotonesBindingSource, "servicio", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ComboBox4.DataSource = Me.ServiciosBindingSource3
         Me.ComboBox4.DisplayMember = "descripcion"
         Me.ComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
@@ -2317,7 +2317,7 @@ Partial Class configurar
         '
         'IdpuestoTextBox
         '
-        Me.IdpuestoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpuesto", True))
+        Me.IdpuestoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpuesto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdpuestoTextBox.Location = New System.Drawing.Point(550, 240)
         Me.IdpuestoTextBox.Name = "IdpuestoTextBox"
         Me.IdpuestoTextBox.Size = New System.Drawing.Size(60, 20)
@@ -2325,7 +2325,7 @@ Partial Class configurar
         '
         'ComboBox3
         '
-        Me.ComboBox3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.BotonesBindingSource, "idpuesto", True))
+        Me.ComboBox3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.BotonesBindingSource, "idpuesto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ComboBox3.DataSource = Me.PuestosBindingSource2
         Me.ComboBox3.DisplayMember = "nombre"
         Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
@@ -2345,7 +2345,7 @@ Partial Class configurar
         '
         'OrdenNumericUpDown
         '
-        Me.OrdenNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BotonesBindingSource, "orden", True))
+        Me.OrdenNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BotonesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OrdenNumericUpDown.Location = New System.Drawing.Point(550, 266)
         Me.OrdenNumericUpDown.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
         Me.OrdenNumericUpDown.Name = "OrdenNumericUpDown"
@@ -2362,7 +2362,7 @@ Partial Class configurar
         '
         'IdpantallaNumericUpDown
         '
-        Me.IdpantallaNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BotonesBindingSource, "idpantalla", True))
+        Me.IdpantallaNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BotonesBindingSource, "idpantalla", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdpantallaNumericUpDown.Location = New System.Drawing.Point(550, 292)
         Me.IdpantallaNumericUpDown.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
         Me.IdpantallaNumericUpDown.Name = "IdpantallaNumericUpDown"
@@ -2372,7 +2372,7 @@ Partial Class configurar
         'HabilitadoCheckBox2
         '
         Me.HabilitadoCheckBox2.AutoSize = True
-        Me.HabilitadoCheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "habilitado", True))
+        Me.HabilitadoCheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "habilitado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.HabilitadoCheckBox2.Location = New System.Drawing.Point(550, 318)
         Me.HabilitadoCheckBox2.Name = "HabilitadoCheckBox2"
         Me.HabilitadoCheckBox2.TabIndex = 178
@@ -2382,7 +2382,7 @@ Partial Class configurar
         'PrioridadCheckBox
         '
         Me.PrioridadCheckBox.AutoSize = True
-        Me.PrioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "prioridad", True))
+        Me.PrioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "prioridad", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PrioridadCheckBox.Location = New System.Drawing.Point(650, 318)
         Me.PrioridadCheckBox.Name = "PrioridadCheckBox"
         Me.PrioridadCheckBox.TabIndex = 179
@@ -2392,7 +2392,7 @@ Partial Class configurar
         'TarjetaCheckBox
         '
         Me.TarjetaCheckBox.AutoSize = True
-        Me.TarjetaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "tarjeta", True))
+        Me.TarjetaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "tarjeta", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TarjetaCheckBox.Location = New System.Drawing.Point(750, 318)
         Me.TarjetaCheckBox.Name = "TarjetaCheckBox"
         Me.TarjetaCheckBox.TabIndex = 180
