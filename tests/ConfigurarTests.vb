@@ -1,12 +1,13 @@
+Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Reflection
 Imports FilaVirtual_tickets
 
 ''' <summary>The kiosk's configuration window: each tab's job through the form's own handlers, over the database stand-in.</summary>
 Public Class ConfigurarTests
-    Implements IClassFixture(Of StandInDatabase), IDisposable
+    Implements IClassFixture(Of StandInServer), IDisposable
 
-    Private ReadOnly db As StandInDatabase
+    Private ReadOnly cs As String
     Private ReadOnly Property ajustes
         Get
             Return FilaVirtual_tickets.My.MySettings.Default
@@ -15,13 +16,13 @@ Public Class ConfigurarTests
     Private ReadOnly antes As New Dictionary(Of String, Object)
     Private ReadOnly f As configurar
 
-    Public Sub New(db As StandInDatabase)
-        Me.db = db
+    Public Sub New(server As StandInServer)
+        cs = server.ConnectionString
         ' The handlers save My.Settings; what they change is put back when the test ends.
         For Each p As Configuration.SettingsProperty In ajustes.Properties
             antes(p.Name) = ajustes(p.Name)
         Next
-        ajustes.conexion = db.ConnectionString
+        ajustes.conexion = cs
         f = New configurar
         f.Show()
     End Sub
@@ -57,8 +58,18 @@ Public Class ConfigurarTests
         End Get
     End Property
 
+    Private Function Valor(sql As String, ParamArray valores() As Object) As Object
+        Using cn As New SqlConnection(cs), cmd As New SqlCommand(sql, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
     Private Function Cuenta(sql As String, ParamArray valores() As Object) As Integer
-        Return CInt(db.Scalar(sql, valores))
+        Return CInt(Valor(sql, valores))
     End Function
 
     <Fact>
@@ -92,13 +103,13 @@ Public Class ConfigurarTests
         f.NumericUpDown1.Value = 5
         f.EstadoCheckBox.Checked = True
         f.BtnGuardarMensaje.PerformClick()
-        Dim id = db.Scalar("SELECT id FROM mensajes WHERE texto = @p0 AND orden = 5 AND estado = 1", "Mensaje de prueba")
+        Dim id = Valor("SELECT id FROM mensajes WHERE texto = @p0 AND orden = 5 AND estado = 1", "Mensaje de prueba")
         Assert.NotNull(id)
 
         f.MensajesBindingSource.Position = f.MensajesBindingSource.Find("id", id)
         f.TextoTextBox.Text = "Mensaje editado"
         f.BtnGuardarMensaje.PerformClick()
-        Assert.Equal("Mensaje editado", db.Scalar("SELECT texto FROM mensajes WHERE id = @p0", id))
+        Assert.Equal("Mensaje editado", Valor("SELECT texto FROM mensajes WHERE id = @p0", id))
 
         f.BtnElimMensaje.PerformClick()
         Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM mensajes WHERE id = @p0", id))
@@ -113,7 +124,7 @@ Public Class ConfigurarTests
         f.PasswordTextBox.Text = "clave"
         f.HabilitadoCheckBox.Checked = True
         f.BtnGuardOperador.PerformClick()
-        Dim id = db.Scalar("SELECT id FROM personas WHERE usuario = @p0 AND habilitado = 1", "ana")
+        Dim id = Valor("SELECT id FROM personas WHERE usuario = @p0 AND habilitado = 1", "ana")
         Assert.NotNull(id)
         f.PersonasBindingSource.Position = f.PersonasBindingSource.Find("id", id)
         f.BtnElimOperador.PerformClick()
@@ -139,7 +150,7 @@ Public Class ConfigurarTests
         f.NombreTextBox1.Text = "Caja 9"
         f.Atender_prioridadCheckBox.Checked = True
         f.BtnGuardarPuesto.PerformClick()
-        Dim id = db.Scalar("SELECT id FROM puestos WHERE nombre = @p0 AND atender_prioridad = 1", "Caja 9")
+        Dim id = Valor("SELECT id FROM puestos WHERE nombre = @p0 AND atender_prioridad = 1", "Caja 9")
         Assert.NotNull(id)
         f.BtnEliminarPuesto.PerformClick()
         Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM puestos WHERE id = @p0", id))
@@ -152,7 +163,7 @@ Public Class ConfigurarTests
         f.IdTextBox2.Text = "Z"
         f.DescripcionTextBox.Text = "Consultas"
         f.BtnGuardaServicio.PerformClick()
-        Assert.Equal("Consultas", db.Scalar("SELECT descripcion FROM servicios WHERE id = @p0", "Z"))
+        Assert.Equal("Consultas", Valor("SELECT descripcion FROM servicios WHERE id = @p0", "Z"))
         f.Servicios1BindingSource.Position = f.Servicios1BindingSource.Find("id", "Z")
         f.BtnElimServicio.PerformClick()
         Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM servicios WHERE id = @p0", "Z"))
@@ -181,7 +192,7 @@ Public Class ConfigurarTests
         f.OrdenNumericUpDown.Value = 1
         f.HabilitadoCheckBox2.Checked = True
         f.botonesGuardarBtn.PerformClick()
-        Dim id = db.Scalar("SELECT id FROM botones WHERE texto = @p0 AND idpadre = 0 AND habilitado = 1", "Cajas")
+        Dim id = Valor("SELECT id FROM botones WHERE texto = @p0 AND idpadre = 0 AND habilitado = 1", "Cajas")
         Assert.NotNull(id)
         Assert.True(Kiosco.panelBotones.Controls.Cast(Of Control)().Any(Function(b) b.Text = "Cajas"))
 
@@ -193,8 +204,8 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub ReiniciarContadoresSoloTrasElSi()
-        db.Scalar("INSERT INTO servicios (id, descripcion, ticket) VALUES (@p0, @p1, 7)", "R", "Reinicio")
-        db.Scalar("INSERT INTO tickets (nroticket, servicio, emitido) VALUES (@p0, @p1, @p2)", "R-7", "R", Date.Now)
+        Valor("INSERT INTO servicios (id, descripcion, ticket) VALUES (@p0, @p1, 7)", "R", "Reinicio")
+        Valor("INSERT INTO tickets (nroticket, servicio, emitido) VALUES (@p0, @p1, @p2)", "R-7", "R", Date.Now)
         Responder(Sub(d) d.DialogResult = DialogResult.No)
         f.Button3.PerformClick()
         Assert.Equal(1, Cuenta("SELECT COUNT(*) FROM tickets WHERE servicio = @p0", "R"))
@@ -260,7 +271,7 @@ Public Class ConfigurarTests
 
     <Fact>
     Public Sub ConexionElegidaSeGuardaYSeUsa()
-        Dim elegida = db.ConnectionString & ";Connect Timeout=5"
+        Dim elegida = cs & ";Connect Timeout=5"
         Responder(Sub(d)
                       CType(d, SQL_Connection_Dialog.SQL_Connection_Dialog).ConnectionString = elegida
                       d.DialogResult = DialogResult.OK
