@@ -1,0 +1,27 @@
+Imports FilaVirtual_tickets
+
+Public Class formNumeroTests
+
+    <Fact>
+    Public Sub ElTecladoEscribeBorraAceptaYVolverDescarta()
+        Using f As New formNumero()
+            f.Show()
+            f.bt1.PerformClick()
+            f.bt2.PerformClick()
+            f.bt3.PerformClick()
+            f.btBorrar.PerformClick()
+            Assert.Equal("12", f.txtNumero.Text)
+            f.btok.PerformClick()
+            Assert.False(f.Visible)
+            Assert.Equal("12", f.txtNumero.Text)
+        End Using
+        Using f As New formNumero()
+            f.Show()
+            f.bt7.PerformClick()
+            f.btVolver.PerformClick()
+            Assert.False(f.Visible)
+            Assert.Equal("", f.txtNumero.Text)
+        End Using
+    End Sub
+
+End Class
