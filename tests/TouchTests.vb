@@ -158,4 +158,19 @@ Public Class TouchTests
         Assert.Empty(Tickets())
     End Sub
 
+    <Fact>
+    Public Sub ConfigurarSeAbreSoloConLaContrasena()
+        Settings.adminpedirpassword = True
+        Settings.adminpassword = "clave"
+        For Each intento In {"otra", "clave"}
+            CuandoSeAbra(Of Form)(Sub(f)
+                                      f.Controls.OfType(Of TextBox).Single().Text = intento
+                                      f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                                  End Sub)
+            Kiosco.panelBotones_DoubleClick(Kiosco.panelBotones, EventArgs.Empty)
+            Assert.Equal(intento = "clave", Application.OpenForms.OfType(Of configurar).Any())
+        Next
+        Application.OpenForms.OfType(Of configurar).Single().Close()
+    End Sub
+
 End Class

@@ -119,6 +119,12 @@ Public Class Touch
         If idpadreActual <> 0 Then crear_botones(0)
     End Sub
 
+    ''' <summary>Doble clic en un lugar libre de la pantalla abre configurar, con adminpassword si adminpedirpassword.</summary>
+    Friend Sub panelBotones_DoubleClick(sender As Object, e As EventArgs) Handles panelBotones.DoubleClick
+        If My.Settings.adminpedirpassword AndAlso InputBox("Contraseña", "Configurar") <> My.Settings.adminpassword Then Exit Sub
+        configurar.Show()
+    End Sub
+
     Private Function modoTarjeta() As Boolean
         Return My.Settings.tarjeta_obligatorio OrElse My.Settings.modo_inicio = "tarjeta"
     End Function
