@@ -43,7 +43,7 @@ Public Class Touch
             btnVolver.Location = New Point(My.Settings.volver_izq, My.Settings.volver_sup)
             btnVolver.Font = My.Settings.boton_fuente
             TimerMenu.Interval = My.Settings.menu_intervalorestaurar * 1000
-            TimerVaciarDatosTarjeta.Interval = CInt(My.Settings.tarjeta_intervaloLectura) * 1000
+            TimerVaciarDatosTarjeta.Interval = CInt(My.Settings.tarjeta_intervaloLectura) * 2000
             mensajeTicketsPanel.Location = New Point(My.Settings.mensajeTicketsPosicionX, My.Settings.mensajeTicketsPosicionY)
             lblMensajeTickets.Font = My.Settings.mensajeTicketsFuente
             lblTarjeta.Visible = modoTarjeta()
