@@ -117,6 +117,7 @@ Public Class PantallaTests
         File.WriteAllText(Path.Combine(Carpeta, "sub", "dos.avi"), "")
         File.WriteAllText(Path.Combine(Carpeta, "notas.txt"), "")
         Settings.carpetaVideos = Carpeta
+        Settings.extensionesVideo = "*.mp4|*.avi|" ' the configuration window saves it as typed
         Pantalla.cargarVideos(True)
         Assert.Equal({"dos", "uno"}, Enumerable.Range(0, Pantalla.Playlist.count).Select(Function(i) Pantalla.Playlist.Item(i).name))
         Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, Pantalla.playercontrol.playState)
@@ -133,6 +134,7 @@ Public Class PantallaTests
         Next
         File.WriteAllText(Path.Combine(Carpeta, "notas.txt"), "")
         Settings.carpetaBanners = Carpeta
+        Settings.extensionesImagenes = "*.png|*.jpg"
         Settings.timerBanner = 4
         Pantalla.cargarBannerImagenes(True)
         Assert.Equal(Path.Combine(Carpeta, "a.png"), Pantalla.bannerImagenes.ImageLocation)

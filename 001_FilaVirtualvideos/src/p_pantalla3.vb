@@ -343,12 +343,12 @@ Public Class p_pantalla3
 
     ''' <summary>
     ''' Los archivos de la carpeta y sus subcarpetas que coinciden con alguno de los filtros separados
-    ''' por "|" (por ejemplo "*.mp4|*.avi"); una carpeta que no existe no da ninguno.
+    ''' por "|" (por ejemplo "*.mp4|*.avi|", la barra final no cuenta); una carpeta que no existe no da ninguno.
     ''' </summary>
     Private Function buscarArchivos(ByVal carpeta As String, ByVal filtros As String) As List(Of String)
         Dim archivos As New List(Of String)
         If Directory.Exists(carpeta) Then
-            For Each filtro As String In filtros.Split("|"c)
+            For Each filtro As String In filtros.Split(New Char() {"|"c}, StringSplitOptions.RemoveEmptyEntries)
                 archivos.AddRange(Directory.GetFiles(carpeta, filtro, SearchOption.AllDirectories))
             Next
         End If
