@@ -44,8 +44,10 @@ Public Class ConfigurarPantallaTests
         ajustes.imagen1scroll = 35
         ajustes.timerBanner = 7
         ajustes.ModoPantalla = "TV"
+        ajustes.extensionesVideo = "*.mp4"
         Abrir()
         Assert.Equal("Conectado...", f.lbl_statusbar.Text)
+        Assert.Equal("*.mp4", ajustes.extensionesVideo)
         Assert.Equal(35, f.imagen1size.Value)
         Assert.True(f.ModoPantallaTV.Checked)
         Assert.Equal(7, f.numBannerTimer.Value)

@@ -131,7 +131,7 @@ Partial Public Class p_configurar3
 
     Private Sub ModoPantalla_CheckedChanged(sender As Object, e As EventArgs) Handles ModoPantallaTV.CheckedChanged, ModoPantallaVideo.CheckedChanged
         Dim modo As String = If(ModoPantallaTV.Checked, "TV", "Video")
-        If FlagConfigCargada And My.Settings.ModoPantalla <> modo Then
+        If FlagConfigCargada And sender.Checked And My.Settings.ModoPantalla <> modo Then
             My.Settings.ModoPantalla = modo
             My.Settings.Save()
             Play(If(ModoPantallaTV.Checked, tipoPantalla.TV, tipoPantalla.Video))
@@ -183,8 +183,10 @@ Partial Public Class p_configurar3
     Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles txtExtensionesVideo.TextChanged
         ' Saved on every keystroke, partial text included. The videos are only reloaded when
         ' btnCargarVideos is pressed.
-        My.Settings.extensionesVideo = txtExtensionesVideo.Text
-        My.Settings.Save()
+        If Me.Visible = True Then
+            My.Settings.extensionesVideo = txtExtensionesVideo.Text
+            My.Settings.Save()
+        End If
     End Sub
 
     Private Sub btnCargarVideos_Click(sender As Object, e As EventArgs) Handles btnCargarVideos.Click
