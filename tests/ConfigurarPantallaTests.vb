@@ -148,7 +148,10 @@ Public Class ConfigurarPantallaTests
     Public Sub TV_detecta_previsualiza_con_el_canal_y_vuelve_a_lo_predeterminado()
         Abrir()
         f.TvCanal.Value = 7
+        pantalla.cargarTV(True)
+        Dim capturaAnterior = pantalla.capture
         Manejar("btnTVprevisualizar_Click")
+        Assert.Null(capturaAnterior.PreviewWindow)
         Assert.True(f.cboVideoDevices.Items.Contains("TV Tuner (stand-in)"))
         Assert.Equal(7, pantalla.capture.Tuner.Channel)
         Assert.Equal(591, pantalla.capture.Tuner.CountryCode)

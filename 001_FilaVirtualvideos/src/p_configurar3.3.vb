@@ -121,6 +121,7 @@ Partial Public Class p_configurar3
             p_pantalla3.cargarTV(True)
         Else
             p_pantalla3.cargarTV(False)
+            p_pantalla3.panelTV.Visible = False
             p_pantalla3.playercontrol.Visible = True
             p_pantalla3.cargarVideos(True)
 

@@ -350,6 +350,7 @@ Partial Public Class p_configurar3
     Protected Sub IniciarTVpreview()
         If filters.VideoInputDevices.Count > 0 Then
             detectar()
+            p_pantalla3.cargarTV(False)
             p_pantalla3.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(0), Nothing, True)
             p_pantalla3.capture.Tuner.CountryCode = DefaultCountryCode
             p_pantalla3.capture.Tuner.TuningSpace = 1
