@@ -219,6 +219,10 @@ Public Class ConfigurarTests
     <Fact>
     Public Sub DisenoCambiaElKioscoEnMarcha()
         f.TabControl1.SelectedTab = f.ta_disenoPantalla
+        ' Opening the window keeps the saved values.
+        Assert.Equal(CDec(antes("menu_intervalorestaurar")), f.numIntervaloRestBotones.Value)
+        Assert.Equal(CDec(antes("pedirnumero_tiempoParaVolver")), f.numTiempoEsperaPedirNumero.Value)
+        Assert.Equal(CInt(antes("margen_izq")), f.margenIzq.Value)
         f.margenIzq.Value = 40
         Lanzar(f.margenIzq, "OnScroll")
         f.TrackBar2.Value = 70

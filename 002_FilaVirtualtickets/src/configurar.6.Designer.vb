@@ -2737,7 +2737,6 @@ Partial Class configurar
         '
         Me.numIntervaloRestBotones.Location = New System.Drawing.Point(150, 20)
         Me.numIntervaloRestBotones.Maximum = New Decimal(New Integer() {3600, 0, 0, 0})
-        Me.numIntervaloRestBotones.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numIntervaloRestBotones.Name = "numIntervaloRestBotones"
         Me.numIntervaloRestBotones.Size = New System.Drawing.Size(60, 20)
         Me.numIntervaloRestBotones.TabIndex = 214
@@ -2857,7 +2856,6 @@ Partial Class configurar
         '
         Me.numTiempoEsperaPedirNumero.Location = New System.Drawing.Point(150, 44)
         Me.numTiempoEsperaPedirNumero.Maximum = New Decimal(New Integer() {3600, 0, 0, 0})
-        Me.numTiempoEsperaPedirNumero.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numTiempoEsperaPedirNumero.Name = "numTiempoEsperaPedirNumero"
         Me.numTiempoEsperaPedirNumero.Size = New System.Drawing.Size(60, 20)
         Me.numTiempoEsperaPedirNumero.TabIndex = 225
