@@ -289,7 +289,9 @@ Public Class SqlEngine
     Shared Function Receive(queue As String, timeoutMs As Integer, attention As Func(Of Boolean)) As Result
         Dim r As New Result With {.HasCount = True, .CurCmd = &HC1, .Cols = New List(Of Col) From {
             New Col("message_type_name", "nvarchar", 256), New Col("conversation_handle", "uniqueidentifier"), New Col("message_body", "xml")}}
-        Dim deadline = DateTime.UtcNow.AddMilliseconds(timeoutMs)
+        ' At most a second: SqlDependency.Stop, called from OnChange while the listener queues its next RECEIVE,
+        ' cancels nothing and waits for that RECEIVE to end; an empty answer is a timeout, and the listener asks again.
+        Dim deadline = DateTime.UtcNow.AddMilliseconds(Math.Min(timeoutMs, 1000))
         SyncLock Gate
             Do
                 Dim q As Queue(Of Object()) = Nothing
