@@ -183,13 +183,16 @@ Public Class ConfigurarPantallaTests
     <Fact>
     Public Sub Logs_el_boton_crea_la_carpeta_que_abre()
         Abrir()
+        Dim carpetaLogs = ajustes.logs
+        ajustes("logs") = Path.GetFileName(carpeta) ' a folder of this test, not the user's logs
         Dim logs = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), ajustes.logs)
-        If Directory.Exists(logs) Then Directory.Delete(logs, True)
         Dim pantallaX = Environment.GetEnvironmentVariable("DISPLAY")
         Environment.SetEnvironmentVariable("DISPLAY", Nothing) ' explorer.exe's stand-in then only lists the folder
         Manejar("ToolStripSplitButton1_ButtonClick")
         Environment.SetEnvironmentVariable("DISPLAY", pantallaX)
+        ajustes("logs") = carpetaLogs
         Assert.True(Directory.Exists(logs))
+        Directory.Delete(logs, True)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
