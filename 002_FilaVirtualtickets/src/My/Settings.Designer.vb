@@ -168,7 +168,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("20")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("130")>  _
         Public Property margen_sup() As Integer
             Get
                 Return CType(Me("margen_sup"),Integer)
@@ -228,7 +228,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("20")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("60")>  _
         Public Property volver_sup() As Integer
             Get
                 Return CType(Me("volver_sup"),Integer)
