@@ -23,6 +23,14 @@ Public Class ConfigurarTests
             antes(p.Name) = ajustes(p.Name)
         Next
         ajustes.conexion = cs
+        ' One row in each table, so that a new row is added beside it.
+        Valor("DELETE FROM mensajes; DELETE FROM personas; DELETE FROM puestos; DELETE FROM servicios; DELETE FROM operaciones; DELETE FROM botones;" &
+              "INSERT INTO mensajes (nombre, texto, color, estado, orden) VALUES (N'fijo', N'Existente', N'Red', 1, 1);" &
+              "INSERT INTO personas (nombre, usuario, habilitado) VALUES (N'Existente', N'luis', 1);" &
+              "INSERT INTO puestos (nombre, habilitada) VALUES (N'Existente', 1);" &
+              "INSERT INTO servicios (id, descripcion, ticket) VALUES (N'A', N'Existente', 0);" &
+              "INSERT INTO operaciones (operacion, habilitado) VALUES (N'Existente', 1);" &
+              "INSERT INTO botones (nombre, texto, idpadre, habilitado, orden) VALUES (N'fijo', N'Existente', 0, 1, 1)")
         f = New configurar
         f.Show()
     End Sub
@@ -38,6 +46,14 @@ Public Class ConfigurarTests
     ''' <summary>Raises a control's event as the user's action would (Leave, MouseClick, Scroll).</summary>
     Private Shared Sub Lanzar(control As Control, metodo As String, Optional e As EventArgs = Nothing)
         control.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Types into a box and leaves it, which is when a box of whole numbers writes to its row.</summary>
+    Private Shared Sub Escribir(caja As TextBox, texto As String)
+        caja.Text = texto
+        For Each b As Binding In caja.DataBindings
+            b.WriteValue()
+        Next
     End Sub
 
     ''' <summary>Answers the next modal window (message box or dialog) once it shows.</summary>
@@ -67,6 +83,11 @@ Public Class ConfigurarTests
             Return cmd.ExecuteScalar()
         End Using
     End Function
+
+    ''' <summary>The row that was there before a new one was added is still there as it was.</summary>
+    Private Sub ExistenteIntacto(tabla As String, columna As String)
+        Assert.Equal(1, Cuenta("SELECT COUNT(*) FROM " & tabla & " WHERE " & columna & " = N'Existente'"))
+    End Sub
 
     Private Function Cuenta(sql As String, ParamArray valores() As Object) As Integer
         Return CInt(Valor(sql, valores))
@@ -105,12 +126,14 @@ Public Class ConfigurarTests
         f.BtnGuardarMensaje.PerformClick()
         Dim id = Valor("SELECT id FROM mensajes WHERE texto = @p0 AND orden = 5 AND estado = 1", "Mensaje de prueba")
         Assert.NotNull(id)
+        ExistenteIntacto("mensajes", "texto")
 
         f.MensajesBindingSource.Position = f.MensajesBindingSource.Find("id", id)
         f.TextoTextBox.Text = "Mensaje editado"
         f.BtnGuardarMensaje.PerformClick()
         Assert.Equal("Mensaje editado", Valor("SELECT texto FROM mensajes WHERE id = @p0", id))
 
+        f.MensajesBindingSource.Position = f.MensajesBindingSource.Find("id", id)
         f.BtnElimMensaje.PerformClick()
         Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM mensajes WHERE id = @p0", id))
     End Sub
@@ -126,6 +149,7 @@ Public Class ConfigurarTests
         f.BtnGuardOperador.PerformClick()
         Dim id = Valor("SELECT id FROM personas WHERE usuario = @p0 AND habilitado = 1", "ana")
         Assert.NotNull(id)
+        ExistenteIntacto("personas", "nombre")
         f.PersonasBindingSource.Position = f.PersonasBindingSource.Find("id", id)
         f.BtnElimOperador.PerformClick()
         Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM personas WHERE id = @p0", id))
@@ -152,6 +176,8 @@ Public Class ConfigurarTests
         f.BtnGuardarPuesto.PerformClick()
         Dim id = Valor("SELECT id FROM puestos WHERE nombre = @p0 AND atender_prioridad = 1", "Caja 9")
         Assert.NotNull(id)
+        ExistenteIntacto("puestos", "nombre")
+        f.PuestosBindingSource.Position = f.PuestosBindingSource.Find("id", id)
         f.BtnEliminarPuesto.PerformClick()
         Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM puestos WHERE id = @p0", id))
     End Sub
@@ -164,6 +190,7 @@ Public Class ConfigurarTests
         f.DescripcionTextBox.Text = "Consultas"
         f.BtnGuardaServicio.PerformClick()
         Assert.Equal("Consultas", Valor("SELECT descripcion FROM servicios WHERE id = @p0", "Z"))
+        ExistenteIntacto("servicios", "descripcion")
         f.Servicios1BindingSource.Position = f.Servicios1BindingSource.Find("id", "Z")
         f.BtnElimServicio.PerformClick()
         Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM servicios WHERE id = @p0", "Z"))
@@ -176,9 +203,12 @@ Public Class ConfigurarTests
         f.OperacionTextBox.Text = "Depósito"
         f.HabilitadoCheckBox1.Checked = True
         f.BtnGuardOperaciones.PerformClick()
-        Assert.Equal(1, Cuenta("SELECT COUNT(*) FROM operaciones WHERE operacion = @p0 AND habilitado = 1", "Depósito"))
+        Dim id = Valor("SELECT id FROM operaciones WHERE operacion = @p0 AND habilitado = 1", "Depósito")
+        Assert.NotNull(id)
+        ExistenteIntacto("operaciones", "operacion")
+        f.OperacionesBindingSource.Position = f.OperacionesBindingSource.Find("id", id)
         f.BtnElimOperaciones.PerformClick()
-        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM operaciones WHERE operacion = @p0", "Depósito"))
+        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM operaciones WHERE id = @p0", id))
     End Sub
 
     <Fact>
@@ -187,13 +217,14 @@ Public Class ConfigurarTests
         f.botonesAddButton.PerformClick()
         f.NombreTextBox3.Text = "Cajas"
         f.TextoTextBox1.Text = "Cajas"
-        f.IdpadreTextBox.Text = "0"
+        Escribir(f.IdpadreTextBox, "0")
         f.ServicioTextBox1.Text = "A"
         f.OrdenNumericUpDown.Value = 1
         f.HabilitadoCheckBox2.Checked = True
         f.botonesGuardarBtn.PerformClick()
         Dim id = Valor("SELECT id FROM botones WHERE texto = @p0 AND idpadre = 0 AND habilitado = 1", "Cajas")
         Assert.NotNull(id)
+        ExistenteIntacto("botones", "texto")
         Assert.True(Kiosco.panelBotones.Controls.Cast(Of Control)().Any(Function(b) b.Text = "Cajas"))
 
         f.BotonesBindingSource.Position = f.BotonesBindingSource.Find("id", id)

@@ -326,6 +326,7 @@ Partial Public Class configurar
 #Region "Configuración de Touchscreen"
     Private Sub btnNvoMensaje_Click(sender As Object, e As EventArgs) Handles btnNvoMensaje.Click
         MensajesBindingSource.AddNew()
+        MensajesBindingSource.MoveLast()
     End Sub
 
     Private Sub BtnGuardarMensaje_Click(sender As Object, e As EventArgs) Handles BtnGuardarMensaje.Click
@@ -347,6 +348,7 @@ Partial Public Class configurar
 
     Private Sub BtnNvoOperador_Click(sender As Object, e As EventArgs) Handles BtnNvoOperador.Click
         PersonasBindingSource.AddNew()
+        PersonasBindingSource.MoveLast()
     End Sub
 
     Private Sub BtnGuardOperador_Click(sender As Object, e As EventArgs) Handles BtnGuardOperador.Click
@@ -362,6 +364,7 @@ Partial Public Class configurar
 
     Private Sub BtnNvoServicio_Click(sender As Object, e As EventArgs) Handles BtnNvoServicio.Click
         Servicios1BindingSource.AddNew()
+        Servicios1BindingSource.MoveLast()
     End Sub
 
     Private Sub BtnGuardaServicio_Click(sender As Object, e As EventArgs) Handles BtnGuardaServicio.Click
@@ -380,6 +383,7 @@ Partial Public Class configurar
 
     Private Sub BtnNvoPuesto_Click(sender As Object, e As EventArgs) Handles BtnNvoPuesto.Click
         PuestosBindingSource.AddNew()
+        PuestosBindingSource.MoveLast()
     End Sub
 
     Private Sub BtnGuardarPuesto_Click(sender As Object, e As EventArgs) Handles BtnGuardarPuesto.Click
@@ -395,6 +399,7 @@ Partial Public Class configurar
 
     Private Sub BtnNvoOperaciones_Click(sender As Object, e As EventArgs) Handles BtnNvoOperaciones.Click
         OperacionesBindingSource.AddNew()
+        OperacionesBindingSource.MoveLast()
     End Sub
 
     Private Sub BtnGuardOperaciones_Click(sender As Object, e As EventArgs) Handles BtnGuardOperaciones.Click
@@ -434,6 +439,7 @@ Partial Public Class configurar
 
     Private Sub botonesAddButton_Click(sender As Object, e As EventArgs) Handles botonesAddButton.Click
         BotonesBindingSource.AddNew()
+        BotonesBindingSource.MoveLast()
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged

@@ -1381,7 +1381,7 @@ Partial Class configurar
         '
         'OrdenTextBox
         '
-        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True))
         Me.OrdenTextBox.Location = New System.Drawing.Point(550, 84)
         Me.OrdenTextBox.Name = "OrdenTextBox"
         Me.OrdenTextBox.Size = New System.Drawing.Size(60, 20)
@@ -1389,6 +1389,7 @@ Partial Class configurar
         '
         'NumericUpDown1
         '
+        Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MensajesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0D))
         Me.NumericUpDown1.Location = New System.Drawing.Point(616, 84)
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
         Me.NumericUpDown1.Name = "NumericUpDown1"
@@ -1398,7 +1399,7 @@ Partial Class configurar
         'EstadoCheckBox
         '
         Me.EstadoCheckBox.AutoSize = True
-        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MensajesBindingSource, "estado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MensajesBindingSource, "estado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.EstadoCheckBox.Location = New System.Drawing.Point(550, 110)
         Me.EstadoCheckBox.Name = "EstadoCheckBox"
         Me.EstadoCheckBox.TabIndex = 82
@@ -1509,7 +1510,7 @@ Partial Class configurar
         '
         'IdTextBox1
         '
-        Me.IdTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "id", True))
         Me.IdTextBox1.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox1.Name = "IdTextBox1"
         Me.IdTextBox1.ReadOnly = True
@@ -1575,7 +1576,7 @@ Partial Class configurar
         '
         'RegistroDateTimePicker
         '
-        Me.RegistroDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PersonasBindingSource, "registro", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.RegistroDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PersonasBindingSource, "registro", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
         Me.RegistroDateTimePicker.Location = New System.Drawing.Point(550, 110)
         Me.RegistroDateTimePicker.Name = "RegistroDateTimePicker"
         Me.RegistroDateTimePicker.Size = New System.Drawing.Size(200, 20)
@@ -1584,7 +1585,7 @@ Partial Class configurar
         'HabilitadoCheckBox
         '
         Me.HabilitadoCheckBox.AutoSize = True
-        Me.HabilitadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "habilitado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.HabilitadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "habilitado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.HabilitadoCheckBox.Location = New System.Drawing.Point(550, 136)
         Me.HabilitadoCheckBox.Name = "HabilitadoCheckBox"
         Me.HabilitadoCheckBox.TabIndex = 101
@@ -1594,7 +1595,7 @@ Partial Class configurar
         'LibreCheckBox
         '
         Me.LibreCheckBox.AutoSize = True
-        Me.LibreCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "libre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.LibreCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonasBindingSource, "libre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.LibreCheckBox.Location = New System.Drawing.Point(660, 136)
         Me.LibreCheckBox.Name = "LibreCheckBox"
         Me.LibreCheckBox.TabIndex = 102
@@ -1765,7 +1766,7 @@ Partial Class configurar
         '
         'IdTextBox
         '
-        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PuestosBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PuestosBindingSource, "id", True))
         Me.IdTextBox.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox.Name = "IdTextBox"
         Me.IdTextBox.ReadOnly = True
@@ -1791,7 +1792,7 @@ Partial Class configurar
         'HabilitadaCheckBox
         '
         Me.HabilitadaCheckBox.AutoSize = True
-        Me.HabilitadaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "habilitada", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.HabilitadaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "habilitada", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.HabilitadaCheckBox.Location = New System.Drawing.Point(550, 58)
         Me.HabilitadaCheckBox.Name = "HabilitadaCheckBox"
         Me.HabilitadaCheckBox.TabIndex = 122
@@ -1801,7 +1802,7 @@ Partial Class configurar
         'Atender_prioridadCheckBox
         '
         Me.Atender_prioridadCheckBox.AutoSize = True
-        Me.Atender_prioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "atender_prioridad", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Atender_prioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PuestosBindingSource, "atender_prioridad", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.Atender_prioridadCheckBox.Location = New System.Drawing.Point(660, 58)
         Me.Atender_prioridadCheckBox.Name = "Atender_prioridadCheckBox"
         Me.Atender_prioridadCheckBox.TabIndex = 123
@@ -1987,7 +1988,7 @@ Partial Class configurar
         '
         'IdTextBox3
         '
-        Me.IdTextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OperacionesBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdTextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OperacionesBindingSource, "id", True))
         Me.IdTextBox3.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox3.Name = "IdTextBox3"
         Me.IdTextBox3.ReadOnly = True
@@ -2013,7 +2014,7 @@ Partial Class configurar
         'HabilitadoCheckBox1
         '
         Me.HabilitadoCheckBox1.AutoSize = True
-        Me.HabilitadoCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OperacionesBindingSource, "habilitado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.HabilitadoCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OperacionesBindingSource, "habilitado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.HabilitadoCheckBox1.Location = New System.Drawing.Point(550, 58)
         Me.HabilitadoCheckBox1.Name = "HabilitadoCheckBox1"
         Me.HabilitadoCheckBox1.TabIndex = 144
@@ -2158,7 +2159,7 @@ Partial Class configurar
         '
         'IdTextBox5
         '
-        Me.IdTextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdTextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "id", True))
         Me.IdTextBox5.Location = New System.Drawing.Point(550, 32)
         Me.IdTextBox5.Name = "IdTextBox5"
         Me.IdTextBox5.ReadOnly = True
@@ -2273,7 +2274,7 @@ Partial Class configurar
         '
         'IdpadreTextBox
         '
-        Me.IdpadreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpadre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdpadreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpadre", True))
         Me.IdpadreTextBox.Location = New System.Drawing.Point(550, 188)
         Me.IdpadreTextBox.Name = "IdpadreTextBox"
         Me.IdpadreTextBox.Size = New System.Drawing.Size(60, 20)
@@ -2317,7 +2318,7 @@ Partial Class configurar
         '
         'IdpuestoTextBox
         '
-        Me.IdpuestoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpuesto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdpuestoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpuesto", True))
         Me.IdpuestoTextBox.Location = New System.Drawing.Point(550, 240)
         Me.IdpuestoTextBox.Name = "IdpuestoTextBox"
         Me.IdpuestoTextBox.Size = New System.Drawing.Size(60, 20)
@@ -2345,7 +2346,7 @@ Partial Class configurar
         '
         'OrdenNumericUpDown
         '
-        Me.OrdenNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BotonesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.OrdenNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BotonesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0D))
         Me.OrdenNumericUpDown.Location = New System.Drawing.Point(550, 266)
         Me.OrdenNumericUpDown.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
         Me.OrdenNumericUpDown.Name = "OrdenNumericUpDown"
@@ -2362,7 +2363,7 @@ Partial Class configurar
         '
         'IdpantallaNumericUpDown
         '
-        Me.IdpantallaNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BotonesBindingSource, "idpantalla", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdpantallaNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BotonesBindingSource, "idpantalla", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0D))
         Me.IdpantallaNumericUpDown.Location = New System.Drawing.Point(550, 292)
         Me.IdpantallaNumericUpDown.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
         Me.IdpantallaNumericUpDown.Name = "IdpantallaNumericUpDown"
@@ -2372,7 +2373,7 @@ Partial Class configurar
         'HabilitadoCheckBox2
         '
         Me.HabilitadoCheckBox2.AutoSize = True
-        Me.HabilitadoCheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "habilitado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.HabilitadoCheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "habilitado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.HabilitadoCheckBox2.Location = New System.Drawing.Point(550, 318)
         Me.HabilitadoCheckBox2.Name = "HabilitadoCheckBox2"
         Me.HabilitadoCheckBox2.TabIndex = 178
@@ -2382,7 +2383,7 @@ Partial Class configurar
         'PrioridadCheckBox
         '
         Me.PrioridadCheckBox.AutoSize = True
-        Me.PrioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "prioridad", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PrioridadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "prioridad", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PrioridadCheckBox.Location = New System.Drawing.Point(650, 318)
         Me.PrioridadCheckBox.Name = "PrioridadCheckBox"
         Me.PrioridadCheckBox.TabIndex = 179
@@ -2392,7 +2393,7 @@ Partial Class configurar
         'TarjetaCheckBox
         '
         Me.TarjetaCheckBox.AutoSize = True
-        Me.TarjetaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "tarjeta", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TarjetaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BotonesBindingSource, "tarjeta", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TarjetaCheckBox.Location = New System.Drawing.Point(750, 318)
         Me.TarjetaCheckBox.Name = "TarjetaCheckBox"
         Me.TarjetaCheckBox.TabIndex = 180
