@@ -37,6 +37,7 @@ Partial Class p_pantalla2
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 2000
         '
         'p_pantalla2

@@ -31,6 +31,7 @@ Partial Public Class p_pantalla3
         Me.bannerImagenes = New System.Windows.Forms.PictureBox()
         Me.panelTicketsLayout = New Syncfusion.Windows.Forms.Tools.GridLayout(Me.components)
         Me.TimerBanner = New System.Windows.Forms.Timer(Me.components)
+        Me.TimerTickets = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'PictureBox1
@@ -87,6 +88,10 @@ Partial Public Class p_pantalla3
         '
         Me.TimerBanner.Interval = 5000
         '
+        'TimerTickets
+        '
+        Me.TimerTickets.Interval = 2000
+        '
         'p_pantalla3
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -115,4 +120,5 @@ Partial Public Class p_pantalla3
     Friend WithEvents bannerImagenes As System.Windows.Forms.PictureBox
     Friend WithEvents panelTicketsLayout As Syncfusion.Windows.Forms.Tools.GridLayout
     Friend WithEvents TimerBanner As System.Windows.Forms.Timer
+    Friend WithEvents TimerTickets As System.Windows.Forms.Timer
 End Class

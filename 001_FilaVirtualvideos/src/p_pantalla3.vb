@@ -44,6 +44,7 @@ Public Class p_pantalla3
             End If
             cargarBannerImagenes(My.Settings.mostrarBanner)
             If flagConectado Then actualizar()
+            TimerTickets.Enabled = flagConectado
         Catch ex As Exception
             log.WriteToLog(TimeOfDay.ToString & "Error:(p_pantalla3_Load)")
             log.WriteToLog(ex)
@@ -183,6 +184,14 @@ Public Class p_pantalla3
         Else
             cargarTickets(True)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Como el Timer1 de p_pantalla2: vuelve a leer cada dos segundos, porque otra ventana que detiene y
+    ''' reinicia SqlDependency (p_pantalla2 lo hace en cada lectura) deja sin aviso a esta suscripción.
+    ''' </summary>
+    Private Sub TimerTickets_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTickets.Tick
+        cargarTickets(True)
     End Sub
 
     Private Sub leerTicket(ByVal ticket As String, ByVal puesto As String, ByVal servicio As String)
