@@ -150,4 +150,23 @@ Public Class PantallaTests
         Assert.False(Pantalla.TimerBanner.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub PantallaDosMuestraLosTresUltimosAtendidosYSeRefrescaSola()
+        Llamar("D-1", "CAJA 1")
+        Llamar("D-2", "CAJA 2")
+        Llamar("D-3", "CAJA 3")
+        Llamar("D-4", "CAJA 4")
+        Using p2 As New FilaVirtual_videos.p_pantalla2
+            p2.Show()
+            Assert.Equal({"D-4 Caja", "D-3 Caja", "D-2 Caja"}, p2.ListBox1.Items.Cast(Of String)().ToArray())
+            Llamar("D-5", "CAJA 5")
+            Dim limite = DateTime.Now.AddSeconds(10)
+            While CStr(p2.ListBox1.Items(0)) <> "D-5 Caja" AndAlso DateTime.Now < limite
+                Application.DoEvents()
+                Thread.Sleep(50)
+            End While
+            Assert.Equal("D-5 Caja", p2.ListBox1.Items(0))
+        End Using
+    End Sub
+
 End Class
