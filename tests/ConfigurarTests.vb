@@ -36,7 +36,9 @@ Public Class ConfigurarTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        f.Close()
+        If Not f.IsDisposed Then f.Close()
+        ' The kiosk that configurar drove goes too, with its timers.
+        FilaVirtual_tickets.My.MyProject.Forms.Touch = Nothing
         For Each kv In antes
             ajustes(kv.Key) = kv.Value
         Next
@@ -164,6 +166,7 @@ Public Class ConfigurarTests
             ' The role request is read under the name it is written.
             Assert.Equal(rol, otra.configAutenticarRol.Checked)
             Assert.Equal("cajero", otra.configRol.Text)
+            otra.Close()
         End Using
     End Sub
 
@@ -231,6 +234,9 @@ Public Class ConfigurarTests
         f.botonesEliminarBtn.PerformClick()
         Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM botones WHERE id = @p0", id))
         Assert.False(Kiosco.panelBotones.Controls.Cast(Of Control)().Any(Function(b) b.Text = "Cajas"))
+        ' The remaining button has no desk: the window still closes.
+        f.Close()
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>

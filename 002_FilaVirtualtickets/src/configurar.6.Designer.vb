@@ -1381,9 +1381,10 @@ Partial Class configurar
         '
         'OrdenTextBox
         '
-        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True))
+        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.OrdenTextBox.Location = New System.Drawing.Point(550, 84)
         Me.OrdenTextBox.Name = "OrdenTextBox"
+        Me.OrdenTextBox.ReadOnly = True
         Me.OrdenTextBox.Size = New System.Drawing.Size(60, 20)
         Me.OrdenTextBox.TabIndex = 80
         '
@@ -1510,7 +1511,7 @@ Partial Class configurar
         '
         'IdTextBox1
         '
-        Me.IdTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "id", True))
+        Me.IdTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonasBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IdTextBox1.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox1.Name = "IdTextBox1"
         Me.IdTextBox1.ReadOnly = True
@@ -1766,7 +1767,7 @@ Partial Class configurar
         '
         'IdTextBox
         '
-        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PuestosBindingSource, "id", True))
+        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PuestosBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IdTextBox.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox.Name = "IdTextBox"
         Me.IdTextBox.ReadOnly = True
@@ -1988,7 +1989,7 @@ Partial Class configurar
         '
         'IdTextBox3
         '
-        Me.IdTextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OperacionesBindingSource, "id", True))
+        Me.IdTextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OperacionesBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IdTextBox3.Location = New System.Drawing.Point(550, 6)
         Me.IdTextBox3.Name = "IdTextBox3"
         Me.IdTextBox3.ReadOnly = True
@@ -2159,7 +2160,7 @@ Partial Class configurar
         '
         'IdTextBox5
         '
-        Me.IdTextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "id", True))
+        Me.IdTextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IdTextBox5.Location = New System.Drawing.Point(550, 32)
         Me.IdTextBox5.Name = "IdTextBox5"
         Me.IdTextBox5.ReadOnly = True
@@ -2274,7 +2275,7 @@ Partial Class configurar
         '
         'IdpadreTextBox
         '
-        Me.IdpadreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpadre", True))
+        Me.IdpadreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpadre", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.IdpadreTextBox.Location = New System.Drawing.Point(550, 188)
         Me.IdpadreTextBox.Name = "IdpadreTextBox"
         Me.IdpadreTextBox.Size = New System.Drawing.Size(60, 20)
@@ -2318,9 +2319,10 @@ Partial Class configurar
         '
         'IdpuestoTextBox
         '
-        Me.IdpuestoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpuesto", True))
+        Me.IdpuestoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BotonesBindingSource, "idpuesto", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IdpuestoTextBox.Location = New System.Drawing.Point(550, 240)
         Me.IdpuestoTextBox.Name = "IdpuestoTextBox"
+        Me.IdpuestoTextBox.ReadOnly = True
         Me.IdpuestoTextBox.Size = New System.Drawing.Size(60, 20)
         Me.IdpuestoTextBox.TabIndex = 172
         '
