@@ -116,15 +116,25 @@ Public Class ConfigurarPantallaTests
     End Sub
 
     <Fact>
-    Public Sub Mensajes_un_mensaje_nuevo_queda_en_la_base()
+    Public Sub Mensajes_la_pestana_muestra_los_mensajes_y_uno_nuevo_queda_en_la_base()
+        Sql("INSERT INTO mensajes (nombre, texto, color, estado, orden) VALUES ('m1', 'Hola', 'Red', 1, 1)")
         Abrir()
+        f.TabControl1.SelectedTab = f.Mensajes
+        Application.DoEvents()
+        f.MensajesBindingSource.Position = 0
+        Assert.Equal("Hola", f.TextoTextBox.Text)
+        Assert.True(f.EstadoCheckBox.Checked)
         f.Ds_config.mensajes.AddmensajesRow("prueba", "Bienvenidos a la prueba", "Red", True, 9)
         Manejar("MensajesBindingNavigatorSaveItem_Click")
-        Using con As New SqlConnection(cs), cmd As New SqlCommand("SELECT COUNT(*) FROM mensajes WHERE texto = 'Bienvenidos a la prueba'", con)
-            con.Open()
-            Assert.Equal(1, CInt(cmd.ExecuteScalar()))
-        End Using
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM mensajes WHERE texto = 'Bienvenidos a la prueba'")))
     End Sub
+
+    Private Function Sql(texto As String) As Object
+        Using con As New SqlConnection(cs), cmd As New SqlCommand(texto, con)
+            con.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
 
     <Fact>
     Public Sub Videos_play_y_stop_cargan_la_lista_y_el_modo_TV_cambia_y_se_guarda()
@@ -184,7 +194,7 @@ Public Class ConfigurarPantallaTests
     Public Sub Logs_el_boton_crea_la_carpeta_que_abre()
         Abrir()
         Dim carpetaLogs = ajustes.logs
-        ajustes("logs") = Path.GetFileName(carpeta) ' a folder of this test, not the user's logs
+        ajustes("logs") = Path.Combine(carpeta, "logs") ' a folder of this test, not the user's logs
         Dim logs = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), ajustes.logs)
         Dim pantallaX = Environment.GetEnvironmentVariable("DISPLAY")
         Environment.SetEnvironmentVariable("DISPLAY", Nothing) ' explorer.exe's stand-in then only lists the folder
@@ -192,7 +202,6 @@ Public Class ConfigurarPantallaTests
         Environment.SetEnvironmentVariable("DISPLAY", pantallaX)
         ajustes("logs") = carpetaLogs
         Assert.True(Directory.Exists(logs))
-        Directory.Delete(logs, True)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -1597,7 +1597,7 @@ Partial Class p_configurar3
         '
         'EstadoCheckBox
         '
-        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MensajesBindingSource, "estado", True))
+        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MensajesBindingSource, "estado", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.EstadoCheckBox.Location = New System.Drawing.Point(390, 41)
         Me.EstadoCheckBox.Name = "EstadoCheckBox"
         Me.EstadoCheckBox.Size = New System.Drawing.Size(15, 24)
