@@ -10,6 +10,10 @@ Namespace Global.DShowNET
     Public Enum AnalogVideoStandard
         None = 0
         NTSC_M = 1
+        NTSC_M_J = 2
+        NTSC_433 = 4
+        PAL_M = &H400
+        PAL_N = &H800
     End Enum
 
     Public Enum AMTunerModeType
