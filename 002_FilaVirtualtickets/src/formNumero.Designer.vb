@@ -50,7 +50,7 @@ Partial Class formNumero
         Me.bt1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt1.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt1.ForeColor = System.Drawing.Color.Transparent
+        Me.bt1.ForeColor = System.Drawing.Color.White
         Me.bt1.Location = New System.Drawing.Point(244, 198)
         Me.bt1.Name = "bt1"
         Me.bt1.Size = New System.Drawing.Size(80, 80)
@@ -66,7 +66,7 @@ Partial Class formNumero
         Me.bt2.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt2.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt2.ForeColor = System.Drawing.Color.Transparent
+        Me.bt2.ForeColor = System.Drawing.Color.White
         Me.bt2.Location = New System.Drawing.Point(330, 198)
         Me.bt2.Name = "bt2"
         Me.bt2.Size = New System.Drawing.Size(80, 80)
@@ -82,7 +82,7 @@ Partial Class formNumero
         Me.bt3.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt3.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt3.ForeColor = System.Drawing.Color.Transparent
+        Me.bt3.ForeColor = System.Drawing.Color.White
         Me.bt3.Location = New System.Drawing.Point(416, 198)
         Me.bt3.Name = "bt3"
         Me.bt3.Size = New System.Drawing.Size(80, 80)
@@ -98,7 +98,7 @@ Partial Class formNumero
         Me.bt4.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt4.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt4.ForeColor = System.Drawing.Color.Transparent
+        Me.bt4.ForeColor = System.Drawing.Color.White
         Me.bt4.Location = New System.Drawing.Point(244, 284)
         Me.bt4.Name = "bt4"
         Me.bt4.Size = New System.Drawing.Size(80, 80)
@@ -114,7 +114,7 @@ Partial Class formNumero
         Me.bt5.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt5.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt5.ForeColor = System.Drawing.Color.Transparent
+        Me.bt5.ForeColor = System.Drawing.Color.White
         Me.bt5.Location = New System.Drawing.Point(330, 284)
         Me.bt5.Name = "bt5"
         Me.bt5.Size = New System.Drawing.Size(80, 80)
@@ -130,7 +130,7 @@ Partial Class formNumero
         Me.bt6.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt6.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt6.ForeColor = System.Drawing.Color.Transparent
+        Me.bt6.ForeColor = System.Drawing.Color.White
         Me.bt6.Location = New System.Drawing.Point(416, 284)
         Me.bt6.Name = "bt6"
         Me.bt6.Size = New System.Drawing.Size(80, 80)
@@ -146,7 +146,7 @@ Partial Class formNumero
         Me.bt7.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt7.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt7.ForeColor = System.Drawing.Color.Transparent
+        Me.bt7.ForeColor = System.Drawing.Color.White
         Me.bt7.Location = New System.Drawing.Point(244, 370)
         Me.bt7.Name = "bt7"
         Me.bt7.Size = New System.Drawing.Size(80, 80)
@@ -162,7 +162,7 @@ Partial Class formNumero
         Me.bt8.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt8.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt8.ForeColor = System.Drawing.Color.Transparent
+        Me.bt8.ForeColor = System.Drawing.Color.White
         Me.bt8.Location = New System.Drawing.Point(330, 370)
         Me.bt8.Name = "bt8"
         Me.bt8.Size = New System.Drawing.Size(80, 80)
@@ -178,7 +178,7 @@ Partial Class formNumero
         Me.bt9.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt9.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt9.ForeColor = System.Drawing.Color.Transparent
+        Me.bt9.ForeColor = System.Drawing.Color.White
         Me.bt9.Location = New System.Drawing.Point(416, 370)
         Me.bt9.Name = "bt9"
         Me.bt9.Size = New System.Drawing.Size(80, 80)
@@ -194,7 +194,7 @@ Partial Class formNumero
         Me.bt0.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bt0.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bt0.Font = New System.Drawing.Font("Calibri", 35.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.bt0.ForeColor = System.Drawing.Color.Transparent
+        Me.bt0.ForeColor = System.Drawing.Color.White
         Me.bt0.Location = New System.Drawing.Point(330, 456)
         Me.bt0.Name = "bt0"
         Me.bt0.Size = New System.Drawing.Size(80, 80)
@@ -210,7 +210,7 @@ Partial Class formNumero
         Me.btok.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.btok.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btok.Font = New System.Drawing.Font("Calibri", 25.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(254, Byte))
-        Me.btok.ForeColor = System.Drawing.Color.Transparent
+        Me.btok.ForeColor = System.Drawing.Color.White
         Me.btok.Location = New System.Drawing.Point(502, 284)
         Me.btok.Name = "btok"
         Me.btok.Size = New System.Drawing.Size(80, 80)
