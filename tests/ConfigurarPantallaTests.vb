@@ -116,7 +116,7 @@ Public Class ConfigurarPantallaTests
     End Sub
 
     <Fact>
-    Public Sub Mensajes_la_pestana_muestra_los_mensajes_y_lo_editado_y_agregado_queda_en_la_base()
+    Public Sub Mensajes_la_pestana_muestra_los_mensajes_y_lo_escrito_y_agregado_queda_en_la_base()
         Sql("INSERT INTO mensajes (nombre, texto, color, estado, orden) VALUES ('m1', 'Hola', 'Red', 1, 1)")
         Abrir()
         f.TabControl1.SelectedTab = f.Mensajes
@@ -124,11 +124,16 @@ Public Class ConfigurarPantallaTests
         f.MensajesBindingSource.Position = 0
         Assert.Equal("Hola", f.TextoTextBox.Text)
         Assert.True(f.EstadoCheckBox.Checked)
-        f.Ds_config.mensajes(0).texto = "Hola editado"
-        f.Ds_config.mensajes.AddmensajesRow("prueba", "Bienvenidos a la prueba", "Red", True, 9)
-        Manejar("MensajesBindingNavigatorSaveItem_Click")
-        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM mensajes WHERE texto = 'Bienvenidos a la prueba'")))
+        f.TextoTextBox.Text = "Hola editado"
+        f.BindingNavigatorAddNewItem.PerformClick()
+        f.TextoTextBox.Text = "Bienvenidos a la prueba"
+        f.EstadoCheckBox.Checked = True
+        f.OrdenTextBox.Focus()
+        f.OrdenTextBox.Text = "9"
+        f.MensajesBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM mensajes WHERE texto = 'Bienvenidos a la prueba' AND estado = 1 AND orden = 9")))
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM mensajes WHERE texto = 'Hola editado'")))
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM mensajes")))
     End Sub
 
     Private Function Sql(texto As String) As Object

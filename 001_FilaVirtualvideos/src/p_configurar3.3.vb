@@ -81,6 +81,10 @@ Partial Public Class p_configurar3
         End Try
 
     End Sub
+    Private Sub MensajesBindingSource_ListChanged(sender As Object, e As ComponentModel.ListChangedEventArgs) Handles MensajesBindingSource.ListChanged
+        ' The navigator's new row becomes the current one (Mono's AddNew stays on the current row).
+        If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso CType(MensajesBindingSource(e.NewIndex), DataRowView).IsNew Then MensajesBindingSource.Position = e.NewIndex
+    End Sub
  
  
 #End Region

@@ -1336,6 +1336,8 @@ Partial Class p_configurar3
         '
         'MensajesDataGridView
         '
+        ' Rows are added with the navigator: Mono's grid put its empty new row in the table, saved as a blank message.
+        Me.MensajesDataGridView.AllowUserToAddRows = False
         Me.MensajesDataGridView.AllowUserToOrderColumns = True
         Me.MensajesDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
@@ -1554,7 +1556,8 @@ Partial Class p_configurar3
         '
         'NombreTextBox
         '
-        Me.NombreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "nombre", True))
+        ' The message's boxes write on change: Mono has no ContainerControl.Validate and its EndEdit pulls no control values.
+        Me.NombreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "nombre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NombreTextBox.Location = New System.Drawing.Point(111, 43)
         Me.NombreTextBox.Name = "NombreTextBox"
         Me.NombreTextBox.Size = New System.Drawing.Size(213, 20)
@@ -1571,7 +1574,7 @@ Partial Class p_configurar3
         '
         'TextoTextBox
         '
-        Me.TextoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "texto", True))
+        Me.TextoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "texto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextoTextBox.Location = New System.Drawing.Point(111, 70)
         Me.TextoTextBox.MaxLength = 250
         Me.TextoTextBox.Multiline = True
@@ -1581,7 +1584,8 @@ Partial Class p_configurar3
         '
         'OrdenTextBox
         '
-        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True))
+        ' FormattingEnabled again: Mono's Binding drops the constructor's, and an empty box then throws instead of failing the parse.
+        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.OrdenTextBox.Location = New System.Drawing.Point(333, 100)
         Me.OrdenTextBox.Name = "OrdenTextBox"
         Me.OrdenTextBox.Size = New System.Drawing.Size(77, 20)
@@ -1589,7 +1593,7 @@ Partial Class p_configurar3
         '
         'ColorTextBox
         '
-        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "color", True))
+        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ColorTextBox.Location = New System.Drawing.Point(111, 100)
         Me.ColorTextBox.Name = "ColorTextBox"
         Me.ColorTextBox.Size = New System.Drawing.Size(115, 20)
@@ -1597,7 +1601,7 @@ Partial Class p_configurar3
         '
         'EstadoCheckBox
         '
-        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MensajesBindingSource, "estado", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
+        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MensajesBindingSource, "estado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.EstadoCheckBox.Location = New System.Drawing.Point(390, 41)
         Me.EstadoCheckBox.Name = "EstadoCheckBox"
         Me.EstadoCheckBox.Size = New System.Drawing.Size(15, 24)
