@@ -242,11 +242,12 @@ Partial Public Class p_configurar3
         End Try
     End Sub
     ''' <summary>
-    ''' Returns the files under SourceFolder that match any of the "|"-separated patterns.
+    ''' Returns the files under SourceFolder that match any of the "|"-separated patterns (an empty
+    ''' pattern, as from a trailing "|", is skipped: Mono's GetFiles refuses it).
     ''' Directory.GetFiles throws if the folder does not exist, which is why the caller checks
     ''' first.
     ''' </summary>
-    Function getFiles(SourceFolder As String,
+    Shared Function getFiles(SourceFolder As String,
                              Filter As String,
                              searchOption As System.IO.SearchOption) As String()
 
@@ -254,7 +255,7 @@ Partial Public Class p_configurar3
         Dim alFiles As New ArrayList
 
         ' Create an array of filter string
-        Dim MultipleFilters As String() = Filter.Split("|")
+        Dim MultipleFilters As String() = Filter.Split(New Char() {"|"c}, StringSplitOptions.RemoveEmptyEntries)
 
         ' for each filter find mathes
         For Each FileFilter As String In MultipleFilters

@@ -356,11 +356,7 @@ Public Class p_pantalla3
     ''' </summary>
     Private Function buscarArchivos(ByVal carpeta As String, ByVal filtros As String) As List(Of String)
         Dim archivos As New List(Of String)
-        If Directory.Exists(carpeta) Then
-            For Each filtro As String In filtros.Split(New Char() {"|"c}, StringSplitOptions.RemoveEmptyEntries)
-                archivos.AddRange(Directory.GetFiles(carpeta, filtro, SearchOption.AllDirectories))
-            Next
-        End If
+        If Directory.Exists(carpeta) Then archivos.AddRange(p_configurar3.getFiles(carpeta, filtros, SearchOption.AllDirectories))
         archivos.Sort()
         Return archivos
     End Function
