@@ -311,6 +311,16 @@ Public Class ConfigurarTests
     End Sub
 
     <Fact>
+    Public Sub TarjetaObligatoriaSigueTrasGuardar()
+        f.chkTarjetaObligatorio.Checked = True
+        f.TabControl1.SelectedTab = f.tab_botones
+        f.botonesGuardarBtn.PerformClick()
+        Assert.True(f.chkTarjetaObligatorio.Checked)
+        ajustes.Reload()
+        Assert.True(ajustes.tarjeta_obligatorio)
+    End Sub
+
+    <Fact>
     Public Sub ConexionElegidaSeGuardaYSeUsa()
         Dim elegida = cs & ";Connect Timeout=5"
         Responder(Sub(d)

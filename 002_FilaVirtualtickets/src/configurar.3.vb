@@ -72,11 +72,12 @@ Partial Public Class configurar
 
             chkPrioridadHabilitar.Checked = My.Settings.habilitar_prioridad
             ' Setting Checked raises chkTarjetaObligatorio.CheckedChanged when the value changes,
-            ' and that handler stores it in tarjeta_obligatorio and saves.
+            ' and that handler stores it in tarjeta_obligatorio and saves: without modo_inicio
+            ' "tarjeta" the box keeps the saved value.
             If My.Settings.modo_inicio = "tarjeta" Then
                 chkTarjetaObligatorio.Checked = True
             Else
-                chkTarjetaObligatorio.Checked = False
+                chkTarjetaObligatorio.Checked = My.Settings.tarjeta_obligatorio
             End If
 
             CheckBox3.Checked = My.Settings.mensajeTicketsMostrarEmergente
@@ -116,8 +117,7 @@ Partial Public Class configurar
 
             'TARJETA
             txtTarjetaMensaje.Text = My.Settings.tarjeta_mensaje
-            ' This overrides the state derived from modo_inicio. It reads tarjeta_obligatorio
-            ' after the handler for the earlier assignment has already run.
+            ' The saved value, which modo_inicio "tarjeta" has set above when it asks for cards.
             chkTarjetaObligatorio.Checked = My.Settings.tarjeta_obligatorio
             chkTarjetaMostrarNombre.Checked = My.Settings.tarjeta_mostrarNombre
             chkTarjetaSoloImprimirStaff.Checked = My.Settings.tarjeta_SoloImprimirStaff
