@@ -159,6 +159,46 @@ Public Class TouchTests
     End Sub
 
     <Fact>
+    Public Sub UnBotonConTarjetaPideTarjetaYElTicketLlevaSuPuesto()
+        Ejecutar("UPDATE botones SET tarjeta = 1, idpuesto = 3 WHERE nombre = N'caja'")
+        Kiosco.crear_botones(0)
+        Pulsar("Caja")
+        Assert.Empty(Tickets())
+        Assert.True(Kiosco.lblTarjeta.Visible)
+        Teclear("12345" & ChrW(Keys.Enter))
+        Pulsar("Caja")
+        Assert.Equal({"C-1 CAJ True"}, Tickets())
+        Using cn As New SqlConnection(Cs), cmd As New SqlCommand("SELECT idpuesto FROM tickets", cn)
+            cn.Open()
+            Assert.Equal(3, cmd.ExecuteScalar())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElLectorDeRedEnviaLaTarjetaEnUnaLinea()
+        Dim lector As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        lector.Start()
+        Settings.tarjeta_obligatorio = True
+        Settings.tarjeta_LectorIP = "127.0.0.1"
+        Settings.tarjeta_Puerto = CType(lector.LocalEndpoint, Net.IPEndPoint).Port.ToString
+        Kiosco.cargar_config()
+        Dim aceptada = lector.AcceptTcpClientAsync()
+        Assert.True(aceptada.Wait(10000), "the kiosk did not connect to the reader")
+        Using conexion = aceptada.Result, escritor As New IO.StreamWriter(conexion.GetStream)
+            escritor.WriteLine("12345")
+            escritor.Flush()
+            Dim hasta = Date.Now.AddSeconds(10)
+            While Kiosco.tarjetaLeida Is Nothing AndAlso Date.Now < hasta
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+        End Using
+        lector.Stop()
+        Pulsar("Caja")
+        Assert.Equal({"C-1 CAJ True"}, Tickets())
+    End Sub
+
+    <Fact>
     Public Sub ConfigurarSeAbreSoloConLaContrasena()
         Settings.adminpedirpassword = True
         Settings.adminpassword = "clave"

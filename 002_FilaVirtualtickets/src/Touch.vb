@@ -13,6 +13,7 @@ Public Class Touch
     Friend datosTarjeta As String = String.Empty
     Friend tarjetaLeida As ds_tickets.tarjetasRow
     Private formNumeroAbierto As formNumero
+    Private lectorRed As Net.Sockets.TcpClient
     ' Lo que se imprime del ticket actual: servicio, número, fecha y número del cliente.
     Private ticketServicio, ticketNro, ticketCliente As String
     Private ticketFecha As Date
@@ -51,6 +52,7 @@ Public Class Touch
             cargar_mensajes()
             crear_botones(0)
             TimerMenu.Start()
+            conectarLector()
         Catch ex As Exception
             log.WriteToLog(TimeOfDay & "Error en cargar_config:" & ex.Message)
         End Try
@@ -111,12 +113,20 @@ Public Class Touch
     End Sub
 
     Friend Sub btnVolver_Click(sender As Object, e As EventArgs) Handles btnVolver.Click
-        Dim padre = BotonesTableAdapter.traerIdpadre(idpadreActual)
-        crear_botones(If(padre Is Nothing, 0, CInt(padre)))
+        Try
+            Dim padre = BotonesTableAdapter.traerIdpadre(idpadreActual)
+            crear_botones(If(padre Is Nothing, 0, CInt(padre)))
+        Catch ex As Exception
+            log.WriteToLog(TimeOfDay & "Error en btnVolver_Click:" & ex.Message)
+        End Try
     End Sub
 
     Friend Sub TimerMenu_Tick(sender As Object, e As EventArgs) Handles TimerMenu.Tick
-        If idpadreActual <> 0 Then crear_botones(0)
+        Try
+            If idpadreActual <> 0 Then crear_botones(0)
+        Catch ex As Exception
+            log.WriteToLog(TimeOfDay & "Error en TimerMenu_Tick:" & ex.Message)
+        End Try
     End Sub
 
     ''' <summary>Doble clic en un lugar libre de la pantalla abre configurar, con adminpassword si adminpedirpassword.</summary>
@@ -130,12 +140,13 @@ Public Class Touch
     End Function
 
     ''' <summary>
-    ''' Guarda el próximo número del servicio en `tickets` y lo imprime. En modo tarjeta hace falta
-    ''' una tarjeta conocida; con pedirnumero_habilitar, un número del cliente.
+    ''' Guarda el próximo número del servicio en `tickets`, con el puesto del botón, y lo imprime. En modo
+    ''' tarjeta, o en un botón con tarjeta, hace falta una tarjeta conocida; con pedirnumero_habilitar, un número del cliente.
     ''' </summary>
     Friend Sub tomarTicket(fila As ds_tickets.botonesRow)
-        If modoTarjeta() AndAlso tarjetaLeida Is Nothing Then
+        If (modoTarjeta() OrElse fila("tarjeta").Equals(True)) AndAlso tarjetaLeida Is Nothing Then
             lblTarjeta.Text = My.Settings.tarjeta_mensaje
+            lblTarjeta.Visible = True
             Exit Sub
         End If
         ticketCliente = String.Empty
@@ -153,7 +164,7 @@ Public Class Touch
         ticketServicio = servicio("descripcion").ToString
         ticketFecha = Now
         Dim prioridad As Boolean = My.Settings.habilitar_prioridad AndAlso fila("prioridad").Equals(True)
-        TicketsTableAdapter.Insert(Nothing, Nothing, ticketNro, fila.servicio, tarjetaLeida IsNot Nothing, prioridad, ticketFecha, Nothing, Nothing, Nothing)
+        TicketsTableAdapter.Insert(If(fila.IsidpuestoNull, New Integer?, fila.idpuesto), Nothing, ticketNro, fila.servicio, tarjetaLeida IsNot Nothing, prioridad, ticketFecha, Nothing, Nothing, Nothing)
 
         If My.Settings.mensajeTicketsMostrarEmergente Then
             lblMensajeTickets.Text = ticketServicio & vbCrLf & ticketNro
@@ -215,16 +226,50 @@ Public Class Touch
     End Function
 
     Private Sub leerTarjeta(numero As String)
-        TarjetasTableAdapter.FillByidusuario(Ds_tickets.tarjetas, numero)
-        If Ds_tickets.tarjetas.Count = 0 Then
-            tarjetaLeida = Nothing
-            lblTarjeta.Text = "Tarjeta no registrada"
-        Else
-            tarjetaLeida = Ds_tickets.tarjetas(0)
-            lblTarjeta.Text = If(My.Settings.tarjeta_mostrarNombre, tarjetaLeida("nombre").ToString, String.Empty)
-        End If
-        TimerVaciarDatosTarjeta.Stop()
-        TimerVaciarDatosTarjeta.Start()
+        Try
+            TarjetasTableAdapter.FillByidusuario(Ds_tickets.tarjetas, numero)
+            If Ds_tickets.tarjetas.Count = 0 Then
+                tarjetaLeida = Nothing
+                lblTarjeta.Text = "Tarjeta no registrada"
+            Else
+                tarjetaLeida = Ds_tickets.tarjetas(0)
+                lblTarjeta.Text = If(My.Settings.tarjeta_mostrarNombre, tarjetaLeida("nombre").ToString, String.Empty)
+            End If
+            TimerVaciarDatosTarjeta.Stop()
+            TimerVaciarDatosTarjeta.Start()
+        Catch ex As Exception
+            log.WriteToLog(TimeOfDay & "Error en leerTarjeta:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Con tarjeta_LectorIP y tarjeta_Puerto, el lector de red: cada línea que envía es una tarjeta, leída
+    ''' como la del teclado. Se vuelve a conectar con cada cargar_config.
+    ''' </summary>
+    Private Sub conectarLector()
+        If lectorRed IsNot Nothing Then lectorRed.Close()
+        lectorRed = Nothing
+        If My.Settings.tarjeta_LectorIP = String.Empty OrElse My.Settings.tarjeta_Puerto = String.Empty Then Exit Sub
+        Dim lector As New Net.Sockets.TcpClient
+        Dim ip As String = My.Settings.tarjeta_LectorIP
+        Dim puerto As Integer = CInt(My.Settings.tarjeta_Puerto)
+        lectorRed = lector
+        Task.Run(Sub()
+                     Try
+                         lector.Connect(ip, puerto)
+                         Using lectura As New IO.StreamReader(lector.GetStream)
+                             Dim linea As String = lectura.ReadLine()
+                             While linea IsNot Nothing
+                                 Dim numero As String = linea.Trim
+                                 Me.BeginInvoke(New MethodInvoker(Sub() leerTarjeta(numero)))
+                                 linea = lectura.ReadLine()
+                             End While
+                         End Using
+                     Catch ex As Exception
+                         ' Cerrado por una nueva conexión: no es un error.
+                         If lectorRed Is lector Then log.WriteToLog(TimeOfDay & "Error en el lector de tarjetas " & ip & ":" & puerto & ":" & ex.Message)
+                     End Try
+                 End Sub)
     End Sub
 
     Friend Sub TimerVaciarDatosTarjeta_Tick(sender As Object, e As EventArgs) Handles TimerVaciarDatosTarjeta.Tick
