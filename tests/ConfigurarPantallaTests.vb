@@ -167,9 +167,12 @@ Public Class ConfigurarPantallaTests
         f.TvCanal.Value = 7
         pantalla.cargarTV(True)
         Dim capturaAnterior = pantalla.capture
+        pantalla.cargarTV(True) ' one capture at a time: the running one is released
+        Assert.Null(capturaAnterior.PreviewWindow)
+        capturaAnterior = pantalla.capture
         Manejar("btnTVprevisualizar_Click")
         Assert.Null(capturaAnterior.PreviewWindow)
-        Assert.True(f.cboVideoDevices.Items.Contains("TV Tuner (stand-in)"))
+        Assert.Equal(pantalla.filters.VideoInputDevices.Select(Function(d) d.Name), f.cboVideoDevices.Items.Cast(Of String))
         Assert.Equal(7, pantalla.capture.Tuner.Channel)
         Assert.Equal(591, pantalla.capture.Tuner.CountryCode)
         Assert.Same(pantalla.panelTV, pantalla.capture.PreviewWindow)
@@ -177,6 +180,22 @@ Public Class ConfigurarPantallaTests
         Manejar("btnTVConfigPredet_Click")
         Assert.Equal(591, ajustes.TvCountryCode)
         Assert.Equal(New Size(720, 480), ajustes.TvFrameSize)
+    End Sub
+
+    <Fact>
+    Public Sub Mostrar_en_modo_TV_muestra_u_oculta_el_panel_de_TV()
+        ajustes.ModoPantalla = "TV"
+        pantalla.Show() ' a control is visible only on a form that shows
+        Try
+            Abrir()
+            f.chkMostrarVideo.Checked = False
+            Assert.False(pantalla.panelTV.Visible)
+            f.chkMostrarVideo.Checked = True
+            Assert.True(pantalla.panelTV.Visible)
+            Assert.False(pantalla.playercontrol.Visible)
+        Finally
+            pantalla.Close()
+        End Try
     End Sub
 
     <Fact>

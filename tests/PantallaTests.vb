@@ -38,11 +38,11 @@ Public Class PantallaTests
         End Using
     End Sub
 
-    ''' <summary>A called ticket, each one later than the one before.</summary>
-    Private Sub Llamar(nro As String, puesto As String)
+    ''' <summary>A called ticket, each one later than the one before; idticket names its row in tickets, if any.</summary>
+    Private Sub Llamar(nro As String, puesto As String, Optional idticket As Integer = 0)
         Hora = Hora.AddMinutes(1)
         Id += 1
-        Ejecutar("INSERT INTO temp_tickets_atendidos (hora, idticket, nroticket, puesto, servicio) VALUES (@p0, @p1, @p2, @p3, 'Caja')", Hora, Id, nro, puesto)
+        Ejecutar("INSERT INTO temp_tickets_atendidos (hora, idticket, nroticket, puesto, servicio) VALUES (@p0, @p1, @p2, @p3, 'Caja')", Hora, If(idticket = 0, Id, idticket), nro, puesto)
     End Sub
 
     Private Function Celdas() As String()
@@ -63,6 +63,22 @@ Public Class PantallaTests
         Llamar("B-3", "CAJA 3")
         Grilla(2, 1).cargarTickets(True)
         Assert.Equal({"B-3 - CAJA 3", "A-2 - CAJA 2"}, Celdas())
+    End Sub
+
+    <Fact>
+    Public Sub CadaGrupoDePantallaMuestraSusTicketsYLosDeServiciosSinPantalla()
+        ' Kiosk buttons: S1 on display 1, S2 on display 2, S3 on none (0).
+        Ejecutar("INSERT INTO botones (nombre, servicio, idpantalla) VALUES ('uno', 'S1', 1), ('dos', 'S2', 2), ('tres', 'S3', 0)")
+        Ejecutar("INSERT INTO tickets (id, nroticket, servicio) VALUES (1001, 'U-1', 'S1'), (1002, 'D-1', 'S2'), (1003, 'T-1', 'S3')")
+        Llamar("T-1", "CAJA 3", 1003)
+        Llamar("U-1", "CAJA 1", 1001)
+        Llamar("D-1", "CAJA 2", 1002)
+        Settings.grupoPantallas = 1
+        Grilla(2, 1).cargarTickets(True)
+        Assert.Equal({"U-1 - CAJA 1", "T-1 - CAJA 3"}, Celdas())
+        Settings.grupoPantallas = 2
+        Pantalla.cargarTickets(True)
+        Assert.Equal({"D-1 - CAJA 2", "T-1 - CAJA 3"}, Celdas())
     End Sub
 
     <Fact>

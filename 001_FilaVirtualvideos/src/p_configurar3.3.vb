@@ -153,7 +153,8 @@ Partial Public Class p_configurar3
 
     Private Sub chkMostrarVideo_CheckedChanged(sender As Object, e As EventArgs) Handles chkMostrarVideo.CheckedChanged
         If Me.Visible = True Then
-            p_pantalla3.playercontrol.Visible = chkMostrarVideo.Checked
+            p_pantalla3.playercontrol.Visible = chkMostrarVideo.Checked AndAlso My.Settings.ModoPantalla <> "TV"
+            p_pantalla3.panelTV.Visible = chkMostrarVideo.Checked AndAlso My.Settings.ModoPantalla = "TV"
             My.Settings.mostrarVideo = chkMostrarVideo.Checked
             My.Settings.Save()
         End If

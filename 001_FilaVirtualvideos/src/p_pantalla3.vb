@@ -132,7 +132,8 @@ Public Class p_pantalla3
     End Sub
 
     ''' <summary>
-    ''' Lee los últimos tickets llamados (como p_pantalla2) y los muestra en la grilla. La consulta
+    ''' Lee los últimos tickets llamados (como p_pantalla2) y los muestra en la grilla; se deja afuera un ticket
+    ''' cuyo servicio tiene botones del kiosco asignados a pantallas (idpantalla) y a ninguna de grupoPantallas. La consulta
     ''' queda suscripta con SqlDependency, así la lista se vuelve a cargar sola cuando se llama otro
     ''' ticket; cada ticket nuevo se lee en voz alta si Lectura está activa. Con False se vacía la grilla.
     ''' </summary>
@@ -145,7 +146,10 @@ Public Class p_pantalla3
                 SqlDependency.Start(My.Settings.colavirtualConnectionString1)
                 Using connection As New SqlConnection(My.Settings.colavirtualConnectionString1)
                     Using command As SqlCommand = connection.CreateCommand
-                        command.CommandText = "SELECT idticket, nroticket, puesto, servicio FROM temp_tickets_atendidos ORDER BY hora DESC"
+                        command.CommandText = "SELECT idticket, nroticket, puesto, servicio FROM temp_tickets_atendidos WHERE NOT EXISTS " &
+                            "(SELECT b.id FROM tickets t JOIN botones b ON b.servicio = t.servicio WHERE t.id = temp_tickets_atendidos.idticket AND b.idpantalla <> 0) " &
+                            "OR idticket IN (SELECT t.id FROM tickets t JOIN botones b ON b.servicio = t.servicio WHERE b.idpantalla = @grupo) ORDER BY hora DESC"
+                        command.Parameters.AddWithValue("@grupo", My.Settings.grupoPantallas)
                         command.Notification = Nothing
                         Dim dep As New SqlDependency(command)
                         AddHandler dep.OnChange, AddressOf dep_onchange
@@ -302,6 +306,7 @@ Public Class p_pantalla3
     Public Sub cargarTV(ByVal cargar As Boolean)
         Try
             If cargar Then
+                cargarTV(False)
                 If filters.VideoInputDevices.Count > 0 Then
                     capture = New DirectX.Capture.Capture(filters.VideoInputDevices(0), Nothing, True)
                     capture.Tuner.InputType = My.Settings.TvInputType
