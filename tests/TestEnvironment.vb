@@ -1,4 +1,8 @@
+Imports System.Data.SqlClient
+Imports System.Diagnostics
 Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
 
 ' Windows Forms under mono is not thread-safe: the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -17,3 +21,33 @@ Friend Module TestEnvironment
     End Property
 
 End Module
+
+''' <summary>Starts the stand-in on a free port of 127.0.0.1 with a new database in a temporary folder.</summary>
+Public Class StandInServer
+    Implements IDisposable
+    Public ReadOnly ConnectionString As String
+    ReadOnly Server As Process, Folder As String
+
+    Public Sub New()
+        Dim root = TestEnvironment.RepoRoot
+        Dim exe = Path.Combine(root, "stubs", "sqlserver", "bin", "Debug", "net48", "SqlServerStandIn.exe")
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Folder = Path.Combine(Path.GetTempPath(), "standin-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Folder)
+        Server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""", exe, port,
+            Path.Combine(Folder, "colavirtual.db"), Path.Combine(root, "database", "colavirtual.sql"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True})
+        Server.StandardOutput.ReadLine() ' "... listening on ..." once the schema is in place
+        ConnectionString = "Data Source=127.0.0.1," & port & ";Initial Catalog=colavirtual;User ID=sa"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SqlConnection.ClearAllPools()
+        Server.Kill()
+        Server.WaitForExit()
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
