@@ -102,7 +102,10 @@ Public Class ConfigurarPantallaTests
 
     <Fact>
     Public Sub Tickets_la_voz_elegida_lee_el_texto_de_prueba()
+        ajustes.LecturaVoz = ""
         Abrir()
+        ' Without a saved voice the test button logs the error and the window stays.
+        Manejar("btnPrueba_Click")
         f.TicketVoces.SelectedIndex = 0
         f.TicketTextoPrueba.Text = "Ticket A uno, caja dos"
         Environment.SetEnvironmentVariable("SPEECH_WAV_DIR", carpeta)

@@ -282,17 +282,22 @@ Partial Public Class p_configurar3
     End Sub
 
     Private Sub btnPrueba_Click(sender As Object, e As EventArgs) Handles btnPrueba.Click
-        ' SpeechSynthesizer only accepts Volume from 0 to 100 and Rate from -10 to 10, so the
-        ' track bar ranges must stay inside these.
-        p_objSynth.Volume = TicketVolumen.Value
-        p_objSynth.Rate = TicketVelocidad.Value
+        Try
+            ' SpeechSynthesizer only accepts Volume from 0 to 100 and Rate from -10 to 10, so the
+            ' track bar ranges must stay inside these.
+            p_objSynth.Volume = TicketVolumen.Value
+            p_objSynth.Rate = TicketVelocidad.Value
 
-        ' The saved name must match an installed voice; otherwise SelectVoice throws.
-        p_objSynth.SelectVoice(My.Settings.LecturaVoz)
+            ' The saved name must match an installed voice; otherwise SelectVoice throws.
+            p_objSynth.SelectVoice(My.Settings.LecturaVoz)
 
 
-        ' SpeakAsync returns at once, and repeated clicks queue their prompts one after another.
-        p_objSynth.SpeakAsync(Me.TicketTextoPrueba.Text)
+            ' SpeakAsync returns at once, and repeated clicks queue their prompts one after another.
+            p_objSynth.SpeakAsync(Me.TicketTextoPrueba.Text)
+        Catch ex As Exception
+            log.WriteToLog(TimeOfDay.ToString & "Error:(btnPrueba_Click)")
+            log.WriteToLog(ex)
+        End Try
     End Sub
 
     Private Sub trkVolumen_Scroll(sender As Object, e As EventArgs) Handles TicketVolumen.Scroll
