@@ -98,6 +98,13 @@ Public Class ConfigurarPantallaTests
         Assert.Equal("/", ajustes.separador)
         Assert.Equal(4, pantalla.panelTicketsLayout.Rows)
         Assert.Equal(4, ajustes.ticketsFilas)
+        ' The font colour leaves the tickets' background as it was.
+        Dim fondo = pantalla.panelTicketsv3.BackColor
+        f.ColorfondoDialog.Color = Color.Red
+        Responder(Sub(d) d.DialogResult = DialogResult.OK)
+        Manejar("btnTicketsColorFuente_Click")
+        Assert.Equal(fondo, pantalla.panelTicketsv3.BackColor)
+        Assert.Equal(Color.Red, ajustes.ticketsColorFuente)
     End Sub
 
     <Fact>

@@ -58,18 +58,6 @@ Public Class ConfigurarTests
         Next
     End Sub
 
-    ''' <summary>Answers the next modal window (message box or dialog) once it shows.</summary>
-    Private Shared Sub Responder(respuesta As Action(Of Form))
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
-                               If d Is Nothing Then Return
-                               t.Stop()
-                               respuesta(d)
-                           End Sub
-        t.Start()
-    End Sub
-
     Private Shared ReadOnly Property Kiosco As Touch
         Get
             Return FilaVirtual_tickets.My.MyProject.Forms.Touch

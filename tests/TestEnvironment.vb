@@ -20,6 +20,18 @@ Friend Module TestEnvironment
         End Get
     End Property
 
+    ''' <summary>Answers the next modal window (message box or dialog) once it shows.</summary>
+    Friend Sub Responder(respuesta As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                               If d Is Nothing Then Return
+                               t.Stop()
+                               respuesta(d)
+                           End Sub
+        t.Start()
+    End Sub
+
 End Module
 
 ''' <summary>Starts the stand-in on a free port of 127.0.0.1 with a new database in a temporary folder.</summary>

@@ -183,7 +183,7 @@ Partial Public Class p_configurar3
             res = ColorfondoDialog.ShowDialog
             If res = Windows.Forms.DialogResult.OK Then
                 ticketsColorFuente.Text = ColorfondoDialog.Color.ToString
-                p_pantalla3.panelTicketsv3.BackColor = ColorfondoDialog.Color
+                p_pantalla3.panelTicketsv3.ForeColor = ColorfondoDialog.Color
                 My.Settings.ticketsColorFuente = ColorfondoDialog.Color
                 My.Settings.Save()
             End If
