@@ -23,7 +23,7 @@ Public Class p_pantalla2
 
                     ' Set the command text.
                     command.CommandType = CommandType.Text
-                    command.CommandText = "SELECT TOP (3) hora, idticket, nroticket, puesto, servicio FROM temp_tickets_atendidos ORDER BY hora DESC"
+                    command.CommandText = "SELECT TOP (3) hora, idticket, nroticket, puesto, servicio FROM dbo.temp_tickets_atendidos ORDER BY hora DESC"
 
                     ' Create a SqlDependency object and associate it with the SqlCommand.
                     command.Notification = Nothing
@@ -53,6 +53,12 @@ Public Class p_pantalla2
 
     ' Handler method
     Private Sub dep_onchange(ByVal sender As Object, ByVal e As SqlNotificationEventArgs)
+
+        ' A subscription that the server rejected is not resubscribed; the timer still refreshes.
+        If e.Type = SqlNotificationType.Subscribe Then
+            RemoveHandler CType(sender, SqlDependency).OnChange, AddressOf dep_onchange
+            Return
+        End If
 
         ' Make sure the application is on the correct thread.
         If Me.InvokeRequired Then
