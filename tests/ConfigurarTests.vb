@@ -260,6 +260,12 @@ Public Class ConfigurarTests
         f.ordenarBotonesHorizontal.Checked = True
         f.ordenarBotonesVertical.Checked = True
         f.CheckBox3.Checked = Not ajustes.mensajeTicketsMostrarEmergente
+        ' A background dialog that is cancelled after an earlier choice changes nothing.
+        ' In an empty folder: Mono's dialog can hang when it closes while it still draws thumbnails of images.
+        f.OpenFileDialog1.FileName = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName, "elegido-antes.png")
+        Responder(Sub(d) d.DialogResult = DialogResult.Cancel)
+        f.btn_fondo.PerformClick()
+        Assert.Equal(antes("touch_fondo"), ajustes.touch_fondo)
 
         Assert.Equal(40, Kiosco.panelBotones.Padding.Left)
         Assert.Equal(70, Kiosco.btnVolver.Left)

@@ -254,21 +254,31 @@ Partial Public Class configurar
             If IO.Directory.Exists(Application.StartupPath) Then
                 Me.OpenFileDialog1.InitialDirectory = Application.StartupPath
             End If
-            Me.OpenFileDialog1.ShowDialog()
-            If Me.OpenFileDialog1.FileName <> String.Empty Then
+            Me.res = Me.OpenFileDialog1.ShowDialog()
+            If Me.res = Windows.Forms.DialogResult.OK AndAlso Me.OpenFileDialog1.FileName <> String.Empty Then
                 Me.txtFondoPantalla.Text = Me.OpenFileDialog1.FileName
                 Me.picFondoPantalla.ImageLocation = Me.OpenFileDialog1.FileName
                 My.Settings.touch_fondo = Me.OpenFileDialog1.FileName
                 ' The form and the button panel each get their own Image loaded from the same
                 ' file, so neither shares an Image object with the other.
-                Touch.BackgroundImage = Image.FromFile(Me.OpenFileDialog1.FileName)
-                Touch.panelBotones.BackgroundImage = Image.FromFile(Me.OpenFileDialog1.FileName)
+                Dim fondoAnterior As Image = Touch.BackgroundImage
+                Dim panelAnterior As Image = Touch.panelBotones.BackgroundImage
+                Touch.BackgroundImage = cargarImagenSinBloqueo(Me.OpenFileDialog1.FileName)
+                Touch.panelBotones.BackgroundImage = cargarImagenSinBloqueo(Me.OpenFileDialog1.FileName)
+                If fondoAnterior IsNot Nothing Then fondoAnterior.Dispose()
+                If panelAnterior IsNot Nothing AndAlso panelAnterior IsNot fondoAnterior Then panelAnterior.Dispose()
                 Touch.Refresh()
             End If
         Catch ex As Exception
             log.WriteToLog(TimeOfDay & "Error:" & ex.Message)
         End Try
     End Sub
+
+    Private Function cargarImagenSinBloqueo(ruta As String) As Image
+        Using original As Image = Image.FromFile(ruta)
+            Return New Bitmap(original)
+        End Using
+    End Function
 
     Private Sub tickets_font_Click_1(sender As Object, e As EventArgs) Handles tickets_font.Click
         Try
