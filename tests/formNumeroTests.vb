@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports FilaVirtual_tickets
 
 Public Class formNumeroTests
@@ -21,6 +22,14 @@ Public Class formNumeroTests
             f.btVolver.PerformClick()
             Assert.False(f.Visible)
             Assert.Equal("", f.txtNumero.Text)
+        End Using
+        Using f As New formNumero()
+            f.Show()
+            f.bt5.PerformClick()
+            f.btBorrar.PerformClick()
+            ' The delete button keeps the focus after a click, so the next key reaches it.
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.btBorrar, {New KeyPressEventArgs("7"c)})
+            Assert.Equal("7", f.txtNumero.Text)
         End Using
     End Sub
 

@@ -27,7 +27,7 @@ Public Class formNumero
     ''' <summary>
     ''' Keys arrive at whichever button has focus, so every focusable button is wired here.
     ''' </summary>
-    Private Sub IconButton3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles btVolver.KeyPress, bt0.KeyPress, bt1.KeyPress, bt2.KeyPress, bt3.KeyPress, bt4.KeyPress, bt5.KeyPress, bt6.KeyPress, bt7.KeyPress, bt8.KeyPress, bt9.KeyPress, btok.KeyPress, IconButton1.KeyPress
+    Private Sub IconButton3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles btVolver.KeyPress, bt0.KeyPress, bt1.KeyPress, bt2.KeyPress, bt3.KeyPress, bt4.KeyPress, bt5.KeyPress, bt6.KeyPress, bt7.KeyPress, bt8.KeyPress, bt9.KeyPress, btok.KeyPress, IconButton1.KeyPress, btBorrar.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             txtNumero.Text &= e.KeyChar
         End If
