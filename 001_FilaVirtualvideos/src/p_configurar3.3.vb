@@ -770,10 +770,8 @@ Partial Public Class p_configurar3
                 OpenFileDialog1.InitialDirectory = Application.StartupPath
             End If
 
-            OpenFileDialog1.ShowDialog()
-            ' The dialog result is not read; a non-empty FileName is taken as the choice. On first
-            ' use, a cancelled dialog leaves it empty and nothing changes.
-            If OpenFileDialog1.FileName <> String.Empty Then
+            res = OpenFileDialog1.ShowDialog()
+            If res = Windows.Forms.DialogResult.OK AndAlso OpenFileDialog1.FileName <> String.Empty Then
                 Me.imagen1Image.Text = OpenFileDialog1.FileName
                 p_pantalla3.PictureBox1.ImageLocation = OpenFileDialog1.FileName
 

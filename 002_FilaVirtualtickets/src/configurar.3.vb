@@ -544,8 +544,8 @@ Partial Public Class configurar
                 OpenFileDialog1.InitialDirectory = Application.StartupPath
             End If
 
-            OpenFileDialog1.ShowDialog()
-            If Not OpenFileDialog1.FileName = String.Empty Then
+            res = OpenFileDialog1.ShowDialog()
+            If res = Windows.Forms.DialogResult.OK AndAlso Not OpenFileDialog1.FileName = String.Empty Then
                 FondoTextBox.Text = OpenFileDialog1.FileName
                 PicBoton.ImageLocation = FondoTextBox.Text
             End If
