@@ -36,19 +36,21 @@ Partial Public Class p_configurar
     End Sub
 
     Private Sub btnPrueba_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrueba.Click
+        Try
+            ' SpeechSynthesizer accepts Volume 0 to 100 and Rate -10 to 10 and throws outside those
+            ' ranges, so the track bars must stay within them.
+            p_objSynth.Volume = TicketVolumen.Value
+            p_objSynth.Rate = TicketVelocidad.Value
 
-        ' SpeechSynthesizer accepts Volume 0 to 100 and Rate -10 to 10 and throws outside those
-        ' ranges, so the track bars must stay within them.
-        p_objSynth.Volume = TicketVolumen.Value
-        p_objSynth.Rate = TicketVelocidad.Value
+            ' SelectVoice needs the exact name of an installed voice and throws otherwise.
+            p_objSynth.SelectVoice(My.Settings.LecturaVoz) ' elige la voz
 
-        ' SelectVoice needs the exact name of an installed voice and throws otherwise. This
-        ' handler has no Try.
-        p_objSynth.SelectVoice(My.Settings.LecturaVoz) ' elige la voz
-
-        ' SpeakAsync returns at once, so repeated clicks queue further prompts.
-        p_objSynth.SpeakAsync(Me.TicketTextoPrueba.Text)
-
+            ' SpeakAsync returns at once, so repeated clicks queue further prompts.
+            p_objSynth.SpeakAsync(Me.TicketTextoPrueba.Text)
+        Catch ex As Exception
+            log.WriteToLog(TimeOfDay.ToString & "Error:(btnPrueba_Click)")
+            log.WriteToLog(ex)
+        End Try
     End Sub
 
     Private Sub trkVolumen_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TicketVolumen.Scroll
