@@ -183,6 +183,8 @@ Public Class p_pantalla3
     Private Sub dep_onchange(ByVal sender As Object, ByVal e As SqlNotificationEventArgs)
         ' Como en p_pantalla2: el aviso llega en otro hilo y sirve una sola vez; cargarTickets se suscribe de nuevo.
         RemoveHandler CType(sender, SqlDependency).OnChange, AddressOf dep_onchange
+        ' Una suscripción que el servidor rechazó no se renueva; TimerTickets sigue leyendo.
+        If e.Type = SqlNotificationType.Subscribe Then Return
         If Me.InvokeRequired Then
             Me.BeginInvoke(New MethodInvoker(Sub() cargarTickets(True)))
         Else
