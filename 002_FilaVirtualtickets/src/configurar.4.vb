@@ -256,8 +256,8 @@ Partial Public Class configurar
             End If
             Me.res = Me.OpenFileDialog1.ShowDialog()
             If Me.res = Windows.Forms.DialogResult.OK AndAlso Me.OpenFileDialog1.FileName <> String.Empty Then
+                ' txtFondoPantalla_TextChanged loads the preview; a second load while the first runs throws under Mono.
                 Me.txtFondoPantalla.Text = Me.OpenFileDialog1.FileName
-                Me.picFondoPantalla.ImageLocation = Me.OpenFileDialog1.FileName
                 My.Settings.touch_fondo = Me.OpenFileDialog1.FileName
                 ' The form and the button panel each get their own Image loaded from the same
                 ' file, so neither shares an Image object with the other.
