@@ -57,7 +57,7 @@ Public Class ConfigurarPantallaTests
     <Fact>
     Public Sub Diseno_aplica_el_modelo_a_la_pantalla_y_lo_guarda()
         Abrir()
-        Manejar("diseño1_Click")
+        Manejar("diseno1_DoubleClick")
         Assert.Equal(10, ajustes.mensajesHeight)
         Assert.Equal(69, ajustes.videoHeight)
         Assert.Equal(2, pantalla.panelTicketsLayout.Rows)
@@ -81,7 +81,7 @@ Public Class ConfigurarPantallaTests
         Dim pantallas = Screen.AllScreens
         Dim siguiente = pantallas((Array.IndexOf(pantallas, Screen.FromControl(f)) + 1) Mod pantallas.Length)
         f.Width = 5000
-        Manejar("p_configurar_KeyDown", New KeyEventArgs(Keys.F2))
+        Manejar("p_configurar3_KeyDown", New KeyEventArgs(Keys.F2))
         Assert.Equal(siguiente.Bounds.Width, f.Width)
         Assert.True(siguiente.Bounds.Contains(f.Location))
         f.Height = 5000
@@ -234,7 +234,7 @@ Public Class ConfigurarPantallaTests
         Dim logs = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), ajustes.logs)
         Dim pantallaX = Environment.GetEnvironmentVariable("DISPLAY")
         Environment.SetEnvironmentVariable("DISPLAY", Nothing) ' explorer.exe's stand-in then only lists the folder
-        Manejar("ToolStripSplitButton1_ButtonClick")
+        Manejar("botAbrirLogs_ButtonClick")
         Environment.SetEnvironmentVariable("DISPLAY", pantallaX)
         ajustes("logs") = carpetaLogs
         Assert.True(Directory.Exists(logs))

@@ -10,7 +10,7 @@ Imports System.Speech.Synthesis
 Partial Public Class p_configurar3
     Inherits System.Windows.Forms.Form
 
-    Private Sub configurar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub p_configurar3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Copied first so ConnectionString holds the saved connection before testConexion and
             ' the loaders below run.
@@ -70,7 +70,7 @@ Partial Public Class p_configurar3
     Protected Sub cargarLayoutConfig(ByVal cargar As Boolean)
         Try
             If cargar Then
-                ' Replaces the title set in configurar_Load.
+                ' Replaces the title set in p_configurar3_Load.
                 Me.Text = "Configurar - v." & My.Application.Info.Version.ToString
                 txt_pantalla.Text = My.Settings.monitorInicial
 
@@ -162,7 +162,7 @@ Partial Public Class p_configurar3
     End Sub
 
     ''' <summary>
-    ''' No Try here: an error goes to configurar_Load's handler, and the message and banner loads
+    ''' No Try here: an error goes to p_configurar3_Load's handler, and the message and banner loads
     ''' are then skipped.
     ''' </summary>
     Sub cargarVideosConfig(ByVal cargar As Boolean)

@@ -106,7 +106,7 @@ Partial Public Class p_configurar3
         End Try
     End Sub
 
-    Private Sub TrackBar2_Scroll(sender As Object, e As EventArgs) Handles volumen.Scroll
+    Private Sub volumen_Scroll(sender As Object, e As EventArgs) Handles volumen.Scroll
         My.Settings.videoVolumen = volumen.Value
         ' Applied to the running player at once. Windows Media Player volume runs from 0 to 100.
         p_pantalla3.playercontrol.settings.volume = volumen.Value
@@ -186,7 +186,7 @@ Partial Public Class p_configurar3
         End Try
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles txtExtensionesVideo.TextChanged
+    Private Sub txtExtensionesVideo_TextChanged(sender As Object, e As EventArgs) Handles txtExtensionesVideo.TextChanged
         ' Saved on every keystroke, partial text included. The videos are only reloaded when
         ' btnCargarVideos is pressed.
         If Me.Visible = True Then
@@ -491,7 +491,7 @@ Partial Public Class p_configurar3
     ''' <summary>
     ''' Despite the name, the preset is applied on a double click.
     ''' </summary>
-    Private Sub diseño1_Click(sender As Object, e As EventArgs) Handles diseno1.DoubleClick
+    Private Sub diseno1_DoubleClick(sender As Object, e As EventArgs) Handles diseno1.DoubleClick
         chkMostrarLogo.Checked = False
         'mensajes
         chkMostrarMensajes.Checked = True
@@ -632,27 +632,27 @@ Partial Public Class p_configurar3
     End Sub
 
 
-    Private Sub p_configurar_DoubleClick(sender As Object, e As EventArgs) Handles MyBase.DoubleClick
+    Private Sub p_configurar3_DoubleClick(sender As Object, e As EventArgs) Handles MyBase.DoubleClick
         CambiarPantalla()
     End Sub
 
-    Private Sub TabPage1_DoubleClick(sender As Object, e As EventArgs) Handles Videos.DoubleClick
+    Private Sub Videos_DoubleClick(sender As Object, e As EventArgs) Handles Videos.DoubleClick
         CambiarPantalla()
     End Sub
 
-    Private Sub TabPage2_DoubleClick(sender As Object, e As EventArgs) Handles Mensajes.DoubleClick
+    Private Sub Mensajes_DoubleClick(sender As Object, e As EventArgs) Handles Mensajes.DoubleClick
         CambiarPantalla()
     End Sub
 
-    Private Sub TabPage3_DoubleClick(sender As Object, e As EventArgs) Handles Tickets.DoubleClick
+    Private Sub Tickets_DoubleClick(sender As Object, e As EventArgs) Handles Tickets.DoubleClick
         CambiarPantalla()
     End Sub
 
-    Private Sub TabPage4_DoubleClick(sender As Object, e As EventArgs) Handles Diseño.DoubleClick
+    Private Sub Diseño_DoubleClick(sender As Object, e As EventArgs) Handles Diseño.DoubleClick
         CambiarPantalla()
     End Sub
 
-    Private Sub p_configurar_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub p_configurar3_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         ' Masking with Keys.KeyCode removes the modifiers, so Shift+F2 or Ctrl+F2 also switch the
         ' screen.
         If (e.KeyCode And Keys.KeyCode) = Keys.F2 Then
@@ -787,7 +787,7 @@ Partial Public Class p_configurar3
         End Try
     End Sub
 
-    Private Sub imagen1Visible_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMostrarLogo.CheckedChanged
+    Private Sub chkMostrarLogo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMostrarLogo.CheckedChanged
         Try
             p_pantalla3.PictureBox1.Visible = Me.chkMostrarLogo.Checked
             My.Settings.imagen1Visible = Me.chkMostrarLogo.Checked
@@ -817,7 +817,7 @@ Partial Public Class p_configurar3
     End Sub
 
 
-    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles botAbrirLogs.ButtonClick
+    Private Sub botAbrirLogs_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles botAbrirLogs.ButtonClick
 
         ' The logs folder is a subfolder of the user's roaming AppData named by the logs setting.
         ' It is created if missing so that Explorer always has a folder to open.

@@ -193,7 +193,7 @@ Partial Public Class p_configurar3
         End Try
     End Sub
 
-    Private Sub BbtnCarpetaImagenes_Click(sender As Object, e As EventArgs) Handles btnCarpetaImagenes.Click
+    Private Sub btnCarpetaImagenes_Click(sender As Object, e As EventArgs) Handles btnCarpetaImagenes.Click
         Try
             If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 carpetaVideos.Text = FolderBrowserDialog1.SelectedPath
