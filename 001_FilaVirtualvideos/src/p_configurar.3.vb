@@ -386,19 +386,19 @@ Partial Public Class p_configurar
         CambiarPantalla()
     End Sub
 
-    Private Sub TabPage1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Videos.DoubleClick
+    Private Sub Videos_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Videos.DoubleClick
         CambiarPantalla()
     End Sub
 
-    Private Sub TabPage2_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mensajes.DoubleClick
+    Private Sub Mensajes_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mensajes.DoubleClick
         CambiarPantalla()
     End Sub
 
-    Private Sub TabPage3_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tickets.DoubleClick
+    Private Sub Tickets_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tickets.DoubleClick
         CambiarPantalla()
     End Sub
 
-    Private Sub TabPage4_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Diseño.DoubleClick
+    Private Sub Diseño_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Diseño.DoubleClick
         CambiarPantalla()
     End Sub
 
