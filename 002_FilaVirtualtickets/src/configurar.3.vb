@@ -228,7 +228,7 @@ Partial Public Class configurar
         End Try
     End Sub
 
-    Private Sub txt_intervalo_TextChanged(sender As Object, e As EventArgs) Handles txtTarjetaIntervalo.TextChanged
+    Private Sub txtTarjetaIntervalo_TextChanged(sender As Object, e As EventArgs) Handles txtTarjetaIntervalo.TextChanged
         ' IsNumeric accepts forms such as "1.5", and CInt rounds them to even, so "2.5" becomes 2.
         If Not IsNumeric(txtTarjetaIntervalo.Text) Then Exit Sub
         My.Settings.tarjeta_intervaloLectura = txtTarjetaIntervalo.Text
@@ -237,7 +237,7 @@ Partial Public Class configurar
         My.Settings.Save()
     End Sub
 
-    Private Sub txt_empresa_TextChanged(sender As Object, e As EventArgs) Handles txtTitulo.TextChanged
+    Private Sub txtTitulo_TextChanged(sender As Object, e As EventArgs) Handles txtTitulo.TextChanged
         My.Settings.imprimirTitulo = txtTitulo.Text
         My.Settings.Save()
     End Sub
@@ -270,7 +270,7 @@ Partial Public Class configurar
         End If
     End Sub
 
-    Private Sub txt_sucursal_TextChanged(sender As Object, e As EventArgs) Handles txtSubtitulo.TextChanged
+    Private Sub txtSubtitulo_TextChanged(sender As Object, e As EventArgs) Handles txtSubtitulo.TextChanged
         My.Settings.imprimirSubtitulo = txtSubtitulo.Text
         My.Settings.Save()
     End Sub
@@ -309,7 +309,7 @@ Partial Public Class configurar
         My.Settings.Save()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrioridadHabilitar.CheckedChanged
+    Private Sub chkPrioridadHabilitar_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrioridadHabilitar.CheckedChanged
         My.Settings.habilitar_prioridad = chkPrioridadHabilitar.Checked
         My.Settings.Save()
     End Sub
@@ -460,7 +460,7 @@ Partial Public Class configurar
 
 #End Region
 
-    Private Sub CheckBox3_CheckedChanged(sender As Object, e As EventArgs) Handles chkTarjetaObligatorio.CheckedChanged
+    Private Sub chkTarjetaObligatorio_CheckedChanged(sender As Object, e As EventArgs) Handles chkTarjetaObligatorio.CheckedChanged
         My.Settings.tarjeta_obligatorio = chkTarjetaObligatorio.Checked
         My.Settings.Save()
     End Sub
@@ -469,7 +469,7 @@ Partial Public Class configurar
         System.Diagnostics.Process.Start("http://www.evtevan.com")
     End Sub
 
-    Private Sub TextBox9_TextChanged(sender As Object, e As EventArgs) Handles txtpassword.TextChanged
+    Private Sub txtpassword_TextChanged(sender As Object, e As EventArgs) Handles txtpassword.TextChanged
         My.Settings.adminpassword = txtpassword.Text
         My.Settings.Save()
     End Sub
@@ -496,7 +496,7 @@ Partial Public Class configurar
         My.Settings.Save()
     End Sub
 
-    Private Sub chkTarjetaImprimirTicket_CheckedChanged(sender As Object, e As EventArgs) Handles chkTarjetaSoloImprimirStaff.CheckedChanged
+    Private Sub chkTarjetaSoloImprimirStaff_CheckedChanged(sender As Object, e As EventArgs) Handles chkTarjetaSoloImprimirStaff.CheckedChanged
         My.Settings.tarjeta_SoloImprimirStaff = chkTarjetaSoloImprimirStaff.Checked
         My.Settings.Save()
     End Sub
@@ -511,12 +511,12 @@ Partial Public Class configurar
         My.Settings.Save()
     End Sub
 
-    Private Sub txtIP_TextChanged(sender As Object, e As EventArgs) Handles txtTarjetaIP.TextChanged
+    Private Sub txtTarjetaIP_TextChanged(sender As Object, e As EventArgs) Handles txtTarjetaIP.TextChanged
         My.Settings.tarjeta_LectorIP = txtTarjetaIP.Text
         My.Settings.Save()
     End Sub
 
-    Private Sub txtPort_TextChanged(sender As Object, e As EventArgs) Handles txtTarjetaPort.TextChanged
+    Private Sub txtTarjetaPort_TextChanged(sender As Object, e As EventArgs) Handles txtTarjetaPort.TextChanged
         My.Settings.tarjeta_Puerto = txtTarjetaPort.Text
         My.Settings.Save()
     End Sub
@@ -538,7 +538,7 @@ Partial Public Class configurar
         End Try
     End Sub
 
-    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles btnImagenBoton.Click
+    Private Sub btnImagenBoton_Click(sender As Object, e As EventArgs) Handles btnImagenBoton.Click
         Try
             If IO.Directory.Exists(Application.StartupPath) Then
                 OpenFileDialog1.InitialDirectory = Application.StartupPath

@@ -30,7 +30,7 @@ Partial Public Class configurar
 
     End Sub
 
-    Private Sub TrackBar4_Scroll_1(sender As System.Object, e As System.EventArgs) Handles mensajesTicketsPosicionX.Scroll
+    Private Sub mensajesTicketsPosicionX_Scroll(sender As System.Object, e As System.EventArgs) Handles mensajesTicketsPosicionX.Scroll
 
         My.Settings.mensajeTicketsPosicionX = mensajesTicketsPosicionX.Value
         My.Settings.Save()
@@ -40,7 +40,7 @@ Partial Public Class configurar
 
     End Sub
 
-    Private Sub TrackBar3_Scroll_1(sender As System.Object, e As System.EventArgs) Handles mensajesTicketsPosicionY.Scroll
+    Private Sub mensajesTicketsPosicionY_Scroll(sender As System.Object, e As System.EventArgs) Handles mensajesTicketsPosicionY.Scroll
 
         My.Settings.mensajeTicketsPosicionY = mensajesTicketsPosicionY.Value
         My.Settings.Save()
@@ -72,7 +72,7 @@ Partial Public Class configurar
 
     End Sub
 
-    Private Sub chkAutenticarWindows_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles configAutenticarWindows.CheckedChanged
+    Private Sub configAutenticarWindows_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles configAutenticarWindows.CheckedChanged
         If flagCargado Then
             daqueries.UpdateValorConfig(configAutenticarWindows.Checked, "OPERADOR", "AUTENTICAR_WINDOWS")
         End If
@@ -410,7 +410,7 @@ Partial Public Class configurar
         My.Settings.Save()
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles btnPedirNumeroColorFondo.Click
+    Private Sub btnPedirNumeroColorFondo_Click(sender As Object, e As EventArgs) Handles btnPedirNumeroColorFondo.Click
         Try
             Me.res = ColorDialog1.ShowDialog()
             If Me.res = Windows.Forms.DialogResult.OK Then
