@@ -7,7 +7,7 @@ Public Class formNumero
         ' it types.
         txtNumero.Text &= Replace(sender.name, "bt", "") 'Cargo el nro
     End Sub
-    Private Sub IconButton2_Click(sender As Object, e As EventArgs) Handles btBorrar.Click
+    Private Sub btBorrar_Click(sender As Object, e As EventArgs) Handles btBorrar.Click
         borrar() 'Borro el último dígito
     End Sub
     Private Sub btok_Click(sender As Object, e As EventArgs) Handles btok.Click
@@ -20,14 +20,14 @@ Public Class formNumero
         txtNumero.Text = String.Empty
     End Sub
 
-    Private Sub IconButton3_Click(sender As Object, e As EventArgs) Handles btVolver.Click
+    Private Sub btVolver_Click(sender As Object, e As EventArgs) Handles btVolver.Click
         cerrar()
     End Sub
 
     ''' <summary>
     ''' Keys arrive at whichever button has focus, so every focusable button is wired here.
     ''' </summary>
-    Private Sub IconButton3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles btVolver.KeyPress, bt0.KeyPress, bt1.KeyPress, bt2.KeyPress, bt3.KeyPress, bt4.KeyPress, bt5.KeyPress, bt6.KeyPress, bt7.KeyPress, bt8.KeyPress, bt9.KeyPress, btok.KeyPress, IconButton1.KeyPress, btBorrar.KeyPress
+    Private Sub botones_KeyPress(sender As Object, e As KeyPressEventArgs) Handles btVolver.KeyPress, bt0.KeyPress, bt1.KeyPress, bt2.KeyPress, bt3.KeyPress, bt4.KeyPress, bt5.KeyPress, bt6.KeyPress, bt7.KeyPress, bt8.KeyPress, bt9.KeyPress, btok.KeyPress, IconButton1.KeyPress, btBorrar.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             txtNumero.Text &= e.KeyChar
         End If
