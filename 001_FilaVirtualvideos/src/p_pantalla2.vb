@@ -78,7 +78,7 @@ Public Class p_pantalla2
 
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, _
+    Private Sub p_pantalla2_FormClosing(ByVal sender As Object, _
            ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles _
            Me.FormClosing
 
