@@ -188,7 +188,7 @@ Partial Public Class p_configurar3
                 My.Settings.Save()
             End If
         Catch ex As Exception
-            p_configurar3.log.WriteToLog(TimeOfDay.ToString & "Error:(btnTicketsColorFondo_Click)")
+            p_configurar3.log.WriteToLog(TimeOfDay.ToString & "Error:(btnTicketsColorFuente_Click)")
             p_configurar3.log.WriteToLog(ex)
         End Try
     End Sub
@@ -259,7 +259,7 @@ Partial Public Class p_configurar3
                 My.Settings.Save()
             End If
         Catch ex As Exception
-            p_configurar3.log.WriteToLog(TimeOfDay.ToString & "Error:(btnTicketsColorFondo_Click)")
+            p_configurar3.log.WriteToLog(TimeOfDay.ToString & "Error:(btnMensajesColorFondo_Click)")
             p_configurar3.log.WriteToLog(ex)
         End Try
     End Sub
