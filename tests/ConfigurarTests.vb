@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Reflection
 Imports FilaVirtual_tickets
 
 ''' <summary>The kiosk's configuration window: each tab's job through the form's own handlers, over the database stand-in.</summary>
@@ -43,11 +42,6 @@ Public Class ConfigurarTests
             ajustes(kv.Key) = kv.Value
         Next
         ajustes.Save()
-    End Sub
-
-    ''' <summary>Raises a control's event as the user's action would (Leave, MouseClick, Scroll).</summary>
-    Private Shared Sub Lanzar(control As Control, metodo As String, Optional e As EventArgs = Nothing)
-        control.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {If(e, EventArgs.Empty)})
     End Sub
 
     ''' <summary>Types into a box and leaves it, which is when a box of whole numbers writes to its row.</summary>

@@ -3,6 +3,7 @@ Imports System.Diagnostics
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
+Imports System.Reflection
 
 ' Windows Forms under mono is not thread-safe: the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -19,6 +20,11 @@ Friend Module TestEnvironment
             Return dir.FullName
         End Get
     End Property
+
+    ''' <summary>Raises a control's event as the user's action would (Leave, MouseClick, Scroll, KeyPress).</summary>
+    Friend Sub Lanzar(control As Control, metodo As String, Optional e As EventArgs = Nothing)
+        control.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {If(e, EventArgs.Empty)})
+    End Sub
 
     ''' <summary>Answers the next modal window (message box or dialog) once it shows.</summary>
     Friend Sub Responder(respuesta As Action(Of Form))

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports FilaVirtual_tickets
 
 Public Class formNumeroTests
@@ -28,7 +27,7 @@ Public Class formNumeroTests
             f.bt5.PerformClick()
             f.btBorrar.PerformClick()
             ' The delete button keeps the focus after a click, so the next key reaches it.
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.btBorrar, {New KeyPressEventArgs("7"c)})
+            Lanzar(f.btBorrar, "OnKeyPress", New KeyPressEventArgs("7"c))
             Assert.Equal("7", f.txtNumero.Text)
         End Using
     End Sub
