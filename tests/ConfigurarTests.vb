@@ -117,9 +117,15 @@ Public Class ConfigurarTests
         f.BtnGuardarMensaje.PerformClick()
         Assert.Equal("Mensaje editado", Valor("SELECT texto FROM mensajes WHERE id = @p0", id))
 
+        ' Sorted by a column header, the selected row is the one deleted; with none left, nothing is.
+        f.MensajesBindingSource.Sort = "texto DESC"
         f.MensajesBindingSource.Position = f.MensajesBindingSource.Find("id", id)
         f.BtnElimMensaje.PerformClick()
         Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM mensajes WHERE id = @p0", id))
+        ExistenteIntacto("mensajes", "texto")
+        f.BtnElimMensaje.PerformClick()
+        f.BtnElimMensaje.PerformClick()
+        Assert.Equal(0, Cuenta("SELECT COUNT(*) FROM mensajes"))
     End Sub
 
     <Fact>

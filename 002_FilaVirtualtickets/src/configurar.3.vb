@@ -339,9 +339,7 @@ Partial Public Class configurar
     End Sub
 
     Private Sub BtnElimMensaje_Click(sender As Object, e As EventArgs) Handles BtnElimMensaje.Click
-        ' Position indexes the binding source's view, and this relies on it matching the row's
-        ' index in the table. With no rows, Position is -1 and Rows(-1) throws.
-        Ds_config.mensajes.Rows(MensajesBindingSource.Position).Delete()
+        If MensajesBindingSource.Position >= 0 Then MensajesBindingSource.RemoveCurrent()
         Me.TableAdapterManager.UpdateAll(Me.Ds_config)
     End Sub
 
@@ -358,7 +356,7 @@ Partial Public Class configurar
     End Sub
 
     Private Sub BtnElimOperador_Click(sender As Object, e As EventArgs) Handles BtnElimOperador.Click
-        Ds_config.personas.Rows(PersonasBindingSource.Position).Delete()
+        If PersonasBindingSource.Position >= 0 Then PersonasBindingSource.RemoveCurrent()
         Me.TableAdapterManager.UpdateAll(Me.Ds_config)
     End Sub
 
@@ -377,7 +375,7 @@ Partial Public Class configurar
     End Sub
 
     Private Sub BtnElimServicio_Click(sender As Object, e As EventArgs) Handles BtnElimServicio.Click
-        Ds_config.servicios1.Rows(Servicios1BindingSource.Position).Delete()
+        If Servicios1BindingSource.Position >= 0 Then Servicios1BindingSource.RemoveCurrent()
         Me.TableAdapterManager.UpdateAll(Me.Ds_config)
     End Sub
 
@@ -393,7 +391,7 @@ Partial Public Class configurar
     End Sub
 
     Private Sub BtnEliminarPuesto_Click(sender As Object, e As EventArgs) Handles BtnEliminarPuesto.Click
-        Ds_config.puestos.Rows(PuestosBindingSource.Position).Delete()
+        If PuestosBindingSource.Position >= 0 Then PuestosBindingSource.RemoveCurrent()
         Me.TableAdapterManager.UpdateAll(Me.Ds_config)
     End Sub
 
@@ -410,7 +408,7 @@ Partial Public Class configurar
     End Sub
 
     Private Sub BtnElimOperaciones_Click(sender As Object, e As EventArgs) Handles BtnElimOperaciones.Click
-        Ds_config.operaciones.Rows(OperacionesBindingSource.Position).Delete()
+        If OperacionesBindingSource.Position >= 0 Then OperacionesBindingSource.RemoveCurrent()
         Me.TableAdapterManager.UpdateAll(Me.Ds_config)
     End Sub
 
@@ -431,7 +429,7 @@ Partial Public Class configurar
     End Sub
 
     Private Sub botonesEliminarBtn_Click(sender As Object, e As EventArgs) Handles botonesEliminarBtn.Click
-        Ds_config.botones.Rows(BotonesBindingSource.Position).Delete()
+        If BotonesBindingSource.Position >= 0 Then BotonesBindingSource.RemoveCurrent()
         Me.TableAdapterManager.UpdateAll(Me.Ds_config)
         ' Rebuilds the touchscreen buttons without the deleted row.
         Touch.crear_botones(IdpadreTextBox.Text)
