@@ -312,6 +312,14 @@ Public Class ConfigurarTests
         Assert.True(f.chkTarjetaObligatorio.Checked)
         ajustes.Reload()
         Assert.True(ajustes.tarjeta_obligatorio)
+
+        ' The card start mode checks the box while loading; the saved choice is what it shows.
+        f.chkTarjetaObligatorio.Checked = False
+        ajustes("modo_inicio") = "tarjeta"
+        f.botonesGuardarBtn.PerformClick()
+        Assert.False(f.chkTarjetaObligatorio.Checked)
+        ajustes.Reload()
+        Assert.False(ajustes.tarjeta_obligatorio)
     End Sub
 
     <Fact>

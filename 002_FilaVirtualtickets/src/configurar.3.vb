@@ -72,12 +72,13 @@ Partial Public Class configurar
 
             chkPrioridadHabilitar.Checked = My.Settings.habilitar_prioridad
             ' Setting Checked raises chkTarjetaObligatorio.CheckedChanged when the value changes,
-            ' and that handler stores it in tarjeta_obligatorio and saves: without modo_inicio
-            ' "tarjeta" the box keeps the saved value.
+            ' and that handler stores it in tarjeta_obligatorio and saves: the saved value is read
+            ' first, for the box under TARJETA.
+            Dim tarjetaObligatorio As Boolean = My.Settings.tarjeta_obligatorio
             If My.Settings.modo_inicio = "tarjeta" Then
                 chkTarjetaObligatorio.Checked = True
             Else
-                chkTarjetaObligatorio.Checked = My.Settings.tarjeta_obligatorio
+                chkTarjetaObligatorio.Checked = tarjetaObligatorio
             End If
 
             CheckBox3.Checked = My.Settings.mensajeTicketsMostrarEmergente
@@ -117,8 +118,8 @@ Partial Public Class configurar
 
             'TARJETA
             txtTarjetaMensaje.Text = My.Settings.tarjeta_mensaje
-            ' The saved value, which modo_inicio "tarjeta" has set above when it asks for cards.
-            chkTarjetaObligatorio.Checked = My.Settings.tarjeta_obligatorio
+            ' The saved value, as it was before modo_inicio "tarjeta" checked the box above.
+            chkTarjetaObligatorio.Checked = tarjetaObligatorio
             chkTarjetaMostrarNombre.Checked = My.Settings.tarjeta_mostrarNombre
             chkTarjetaSoloImprimirStaff.Checked = My.Settings.tarjeta_SoloImprimirStaff
             chkTarjetaHabilitarStaff.Checked = My.Settings.tarjeta_habilitarStaff
