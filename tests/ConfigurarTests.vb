@@ -117,6 +117,12 @@ Public Class ConfigurarTests
         f.BtnGuardarMensaje.PerformClick()
         Assert.Equal("Mensaje editado", Valor("SELECT texto FROM mensajes WHERE id = @p0", id))
 
+        ' A message's colour as the colour button writes it (ToHtml) colours the preview.
+        f.MensajesBindingSource.Position = 0
+        f.ColorTextBox.Text = "#FF8000"
+        f.BtnGuardarMensaje.PerformClick()
+        Assert.Equal(Color.FromArgb(255, 128, 0).ToArgb(), f.mensaje.Elements(0).ForeColor.ToArgb())
+
         ' Sorted by a column header, the selected row is the one deleted; with none left, nothing is.
         f.MensajesBindingSource.Sort = "texto DESC"
         f.MensajesBindingSource.Position = f.MensajesBindingSource.Find("id", id)

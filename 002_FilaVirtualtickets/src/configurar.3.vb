@@ -88,7 +88,13 @@ Partial Public Class configurar
                 If mensaje.Elements.Count > 0 Then
                     mensaje.Elements(0).Text = TextoTextBox.Text
                     mensaje.Elements(0).Font = f
-                    mensaje.Elements(0).ForeColor = Color.FromName(ColorTextBox.Text)
+                    ' The colour is stored as ToHtml writes it. A stored text that is not a colour
+                    ' leaves the preview's colour as it is, and loading goes on.
+                    Try
+                        mensaje.Elements(0).ForeColor = ColorTranslator.FromHtml(ColorTextBox.Text)
+                    Catch ex As Exception
+                        log.WriteToLog(TimeOfDay & "Error en cargar_config:" & ex.Message)
+                    End Try
                 End If
             End If
 
@@ -209,7 +215,13 @@ Partial Public Class configurar
             If mensaje.Elements.Count > 0 Then
                 mensaje.Elements(0).Text = TextoTextBox.Text
                 mensaje.Elements(0).Font = fuente
-                mensaje.Elements(0).ForeColor = Color.FromName(ColorTextBox.Text)
+                ' Text typed by hand may not be a colour, or not yet; then the preview keeps its
+                ' colour.
+                Try
+                    mensaje.Elements(0).ForeColor = ColorTranslator.FromHtml(ColorTextBox.Text)
+                Catch ex As Exception
+                    log.WriteToLog(TimeOfDay & "Error en MensajesBindingSource_CurrentItemChanged:" & ex.Message)
+                End Try
             End If
         End If
     End Sub
